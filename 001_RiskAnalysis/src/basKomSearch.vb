@@ -1,0 +1,73 @@
+Option Explicit On
+
+Friend Module basKomSearch
+
+    ''' <summary>
+    '''  顧問先検索データ取得
+    ''' </summary>
+    ''' <remarks>顧問先検索データ取得</remarks>
+    Public Function Select_Komonsaki(ByVal vstrLicenseNo As String, ByVal vstrSearchString As String, ByRef rdtData As dstKomSearch.KOMONSAKIDataTable) As Boolean
+        Dim cDB As New DBAccess(DBAccess.SQLTimeOutParameter.ShortTime) '' DBAccess クラスインスタンス
+
+        Dim dtData As New dstKomSearch.KOMONSAKIDataTable ''取得データ
+
+        Dim strSQL As New System.Text.StringBuilder ''SQL文
+
+        Dim strSearchString As String
+
+        Try
+
+            cDB.DbConnect() ''DB接続
+
+            ' 条件指定
+
+            strSQL.Clear()
+
+            strSQL.Append(" SELECT DISTINCT ")
+            strSQL.Append("        KS.KomonsakiCd ")
+            strSQL.Append("      , KS.KomonsakiNml COLLATE Japanese_CS_AS_KS_WS AS KomonsakiNml")
+            ' SELECT DISTINCT requires every ORDER BY expression in the select list, so the
+            ' numeric cast is selected too. A code that cannot convert to NUMERIC makes the query
+            ' fail.
+            strSQL.Append("      , CAST(KS.KomonsakiCd AS NUMERIC) AS KomonsakiCdNum ")
+
+            strSQL.Append("   FROM td_RenkeiKomonSaki KS")
+
+            strSQL.Append("  WHERE KS.LicenseNo       = " & SetSQLStr(vstrLicenseNo))
+
+            strSQL.Append("    AND KS.RenkeiEditKbnCd = " & SetSQLStr("2"))
+
+            ' Blank or whitespace-only search text adds no filter. Otherwise the untrimmed text is
+            ' wrapped in % for a contains match.
+            If Not vstrSearchString.Trim.Equals(String.Empty) Then
+                strSearchString = "%" + vstrSearchString + "%"
+
+                ' Matching is case-insensitive here, unlike the case-sensitive collation on the
+                ' selected name.
+                strSQL.Append("    AND (KS.KomonsakiNml LIKE " & SetSQLStr(strSearchString) & " COLLATE Japanese_CI_AS_KS")
+                strSQL.Append("         OR KS.KomonsakiCd LIKE " & SetSQLStr(strSearchString) & " COLLATE Japanese_CI_AS_KS)")
+            End If
+
+            strSQL.Append("  ORDER BY CAST(KS.KomonsakiCd AS NUMERIC)")
+
+            dtData = DirectCast(cDB.DbSelect(strSQL.ToString, dtData),  _
+                                RiskAnalysis.dstKomSearch.KOMONSAKIDataTable)
+
+            rdtData = dtData
+
+        Catch ex As Exception
+            ''データ取得失敗
+            ShowExErrorMsg(ex)
+
+            ' rdtData is left unchanged on failure.
+            Return False
+        Finally
+            ' 終了処理
+            cDB.DbDispose()
+        End Try
+
+        Return True
+
+    End Function
+
+End Module

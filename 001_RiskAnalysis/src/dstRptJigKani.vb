@@ -1,0 +1,2 @@
+Partial Class dstRptJigKani
+End Class

@@ -1,0 +1,5 @@
+Partial Public Class dstSettings03
+    Partial Public Class TDBACKUPLISTDataTable
+    End Class
+
+End Class

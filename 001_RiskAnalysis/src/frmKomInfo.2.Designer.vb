@@ -1,0 +1,53 @@
+Partial Class frmKomInfo
+    Inherits RiskAnalysis.frmBaseForm
+
+    Friend WithEvents pnlKmInfo_Kmnsk As System.Windows.Forms.Panel
+    Friend WithEvents tlblSub105 As System.Windows.Forms.Label
+    Friend WithEvents pnlFaxNo As System.Windows.Forms.Panel
+    Friend WithEvents txtFaxNoNmm As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents tlblSub109 As System.Windows.Forms.Label
+    Friend WithEvents pnlTelNo As System.Windows.Forms.Panel
+    Friend WithEvents txtTelNoNmm As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents tlblSub108 As System.Windows.Forms.Label
+    Friend WithEvents pnlAddr2Memo As System.Windows.Forms.Panel
+    Friend WithEvents txtAddr2Memo As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents pnlAddr1Memo As System.Windows.Forms.Panel
+    Friend WithEvents txtAddr1Memo As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents pnlPostCd As System.Windows.Forms.Panel
+    Friend WithEvents txtPostCdNms As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents tlblSub104 As System.Windows.Forms.Label
+    Friend WithEvents pnlKomonsakiNml As System.Windows.Forms.Panel
+    Friend WithEvents txtKomonsakiNml As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents tlblSub101 As System.Windows.Forms.Label
+    Friend WithEvents pnlKmInfo_Daihyo As System.Windows.Forms.Panel
+    Friend WithEvents lblBlock As System.Windows.Forms.Label
+    Friend WithEvents lblOperation As System.Windows.Forms.Label
+    Friend WithEvents pnlKmInfo_Yakuin As System.Windows.Forms.Panel
+    Friend WithEvents pnlKmInfo_Houjin As System.Windows.Forms.Panel
+    Friend WithEvents pnlKmInfo_Zaimu As System.Windows.Forms.Panel
+    Friend WithEvents pnlKmInfo_Joken As System.Windows.Forms.Panel
+    Friend WithEvents btnPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnNext As System.Windows.Forms.Button
+    Friend WithEvents pnlSub205 As System.Windows.Forms.Panel
+    Friend WithEvents cboDHSeibetu As GrapeCity.Win.Editors.GcComboBox
+    Friend WithEvents DropDownButton1 As GrapeCity.Win.Editors.DropDownButton
+    Friend WithEvents tlblSub205 As System.Windows.Forms.Label
+    Friend WithEvents pnlSub204 As System.Windows.Forms.Panel
+    Friend WithEvents datDHBirthYmd As GrapeCity.Win.Editors.GcDate
+    Friend WithEvents tlblSub204 As System.Windows.Forms.Label
+    Friend WithEvents pnlSub203 As System.Windows.Forms.Panel
+    Friend WithEvents txtDHYakuSyokuNml As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents tlblSub203 As System.Windows.Forms.Label
+    Friend WithEvents pnlSub202 As System.Windows.Forms.Panel
+    Friend WithEvents txtDHDaihyosyaKana As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents tlblSub202 As System.Windows.Forms.Label
+    Friend WithEvents pnlSub201 As System.Windows.Forms.Panel
+    Friend WithEvents txtDHDaihyosyaNml As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents tlblSub201 As System.Windows.Forms.Label
+    Friend WithEvents grdYakuin As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents numGridEditNenrei As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents txtGridEditYakushoku As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents txtGridEditKana As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents txtGridEditNm As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents datGridEditBirthday As GrapeCity.Win.Editors.GcDate
+End Class
