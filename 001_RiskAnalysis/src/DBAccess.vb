@@ -182,6 +182,25 @@ Public Class DBAccess
     End Function
 
     ''' <summary>
+    ''' 指定したSQLでバインド変数を使ってSELECT処理を行う
+    ''' </summary>
+    Public Function DbSelect(ByVal vstrSQL As String, ByRef rdtDt As DataTable, ByVal vclsBindParam As BindParameter) As DataTable
+        Dim clsCommand As SqlCommand = clsConnect.CreateCommand
+        Dim clsBindData As BindData
+
+        clsCommand.CommandTimeout = enmTimeOut
+        clsCommand.Transaction = clsTran
+        clsCommand.CommandText = vstrSQL
+        vclsBindParam.MoveFirst()
+        While vclsBindParam.IsNext
+            clsBindData = vclsBindParam.NextData
+            clsCommand.Parameters.AddWithValue(clsBindData.Key, clsBindData.Data)
+        End While
+        Call New SqlDataAdapter(clsCommand).Fill(rdtDt)
+        Return rdtDt
+    End Function
+
+    ''' <summary>
     ''' 指定したSQLでSELECT処理を行う
     ''' </summary>
     ''' <param name="vstrSQL">SQL文</param>

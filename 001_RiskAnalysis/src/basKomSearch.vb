@@ -70,4 +70,31 @@ Friend Module basKomSearch
 
     End Function
 
+    ''' <summary>
+    '''  顧問先の提案書(分析)一覧取得
+    ''' </summary>
+    Public Function Select_BunsekiList(ByVal vstrLicenseNo As String, ByVal vstrKomonsakiCd As String, ByRef rdtData As DataTable) As Boolean
+        Dim cDB As New DBAccess(DBAccess.SQLTimeOutParameter.ShortTime)
+        Dim cParam As New BindParameter
+
+        Try
+            cDB.DbConnect()
+
+            cParam.SetBindParameter("@LicenseNo", vstrLicenseNo)
+            cParam.SetBindParameter("@KomonsakiCd", vstrKomonsakiCd)
+            rdtData = cDB.DbSelect(" SELECT BunsekiRenban, TeianSyoMei, HenkoYmd FROM td_BunsekiH" & _
+                                   "  WHERE LicenseNo = @LicenseNo AND KomonsakiCd = @KomonsakiCd" & _
+                                   "  ORDER BY BunsekiRenban", New DataTable, cParam)
+
+        Catch ex As Exception
+            ShowExErrorMsg(ex)
+            Return False
+        Finally
+            cDB.DbDispose()
+        End Try
+
+        Return True
+
+    End Function
+
 End Module

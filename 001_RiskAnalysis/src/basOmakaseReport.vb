@@ -1054,10 +1054,10 @@ Module basOmakaseReport
             strKmkCdJugyoinKyuyo = String.Empty
             strKmkCdUriageDaka = String.Empty
 
-            If Not CalcKmkKingaku.funcKeisanRenkeiKingaku("1", strSiyouNensu, strSiyouti, vprmFormParams.strLicenseNo, vprmFormParams.decBunsekiRenban, vprmFormParams.strKinGakuTaniCd, dtCalcKmkKingakuBS, False) Then
+            If Not CalcKmkKingaku.CalcKmkKmk("1", strSiyouNensu, strSiyouti, vprmFormParams.strLicenseNo, vprmFormParams.decBunsekiRenban, vprmFormParams.strKinGakuTaniCd, dtCalcKmkKingakuBS, False) Then
                 Return False
             End If
-            If Not CalcKmkKingaku.funcKeisanRenkeiKingaku("2", strSiyouNensu, strSiyouti, vprmFormParams.strLicenseNo, vprmFormParams.decBunsekiRenban, vprmFormParams.strKinGakuTaniCd, dtCalcKmkKingakuPL, False) Then
+            If Not CalcKmkKingaku.CalcKmkKmk("2", strSiyouNensu, strSiyouti, vprmFormParams.strLicenseNo, vprmFormParams.decBunsekiRenban, vprmFormParams.strKinGakuTaniCd, dtCalcKmkKingakuPL, False) Then
                 Return False
             End If
 
@@ -2812,7 +2812,7 @@ Module basOmakaseReport
             dtCalcKmkKingaku = New dstCalcKmkKingaku.TDCALCKMKKINGAKUDataTable
             dtBunsekiH = New dstZaimuKyouka01.TDBUNSEKIHEDDataTable
 
-            If Not CalcKmkKingaku.funcKeisanRenkeiKingaku("2", strSiyouNensu, vstrSiyoti, vprmFormParams.strLicenseNo, vprmFormParams.decBunsekiRenban, vprmFormParams.strKinGakuTaniCd, dtCalcKmkKingaku, False) Then
+            If Not CalcKmkKingaku.CalcKmkKmk("2", strSiyouNensu, vstrSiyoti, vprmFormParams.strLicenseNo, vprmFormParams.decBunsekiRenban, vprmFormParams.strKinGakuTaniCd, dtCalcKmkKingaku, False) Then
                 Return False
             End If
             If dtCalcKmkKingaku Is Nothing Then

@@ -152,7 +152,7 @@ Partial Public Class frmJigHoshou01
 
             ' A False result from either call ends the load with False before any field on the
             ' screen is changed.
-            If CalcKmkKingaku.Main("1" _
+            If CalcKmkKingaku.CalcKmkKmk("1" _
                                    , cboNen.SelectedValue _
                                    , cboUseValue.SelectedValue _
                                    , fpParams.strLicenseNo _
@@ -162,7 +162,7 @@ Partial Public Class frmJigHoshou01
                                    , False) = False Then
                 Return False
             End If
-            If CalcKmkKingaku.Main("2" _
+            If CalcKmkKingaku.CalcKmkKmk("2" _
                                    , cboNen.SelectedValue _
                                    , cboUseValue.SelectedValue _
                                    , fpParams.strLicenseNo _

@@ -115,7 +115,7 @@ Partial Public Class frmJigHoshou01
         ' Only the yield input is reset here. The other inputs are refilled by
         ' SetRenkeiKingakuData.
         Try
-            '利回りの初期値をセット(0.12)
+            '必要補償額月数の初期値をセット(12)
             numSiki2_04.Value = NC_CALC_NUM0_12
 
             '選択されている関数のパラメータを取得

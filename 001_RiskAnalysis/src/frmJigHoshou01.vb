@@ -81,6 +81,7 @@ Partial Public Class frmJigHoshou01
     ''' </summary>
     Private Const mcstrFunctionID As String = "JigHoshou01"
     Private Const mcstrDefaultValue As String = "DefaultValue.Sec"
+    Private Const NC_CALC_NUM0_12 As Decimal = 12D            '必要補償額月数の初期値
 #End Region
 
     ''' <summary>

@@ -807,7 +807,7 @@ Public Class frmJigHoshou03
 
 			dtRenkeiKingaku = New dstCalcKmkKingaku.TDCALCKMKKINGAKUDataTable
 
-			If Not CalcKmkKingaku.CalcKmkKingaku("1", cboNen.SelectedValue, cboUseValue.SelectedValue _
+			If Not CalcKmkKingaku.CalcKmkKmk("1", cboNen.SelectedValue, cboUseValue.SelectedValue _
 			 , fpParams.strLicenseNo, fpParams.decBunsekiRenban, fpParams.strKinGakuTaniCd, dtRenkeiKingaku, False) Then
 				Return False
 			End If

@@ -82,7 +82,7 @@ Partial Public Class frmJigHoshou04
             '小数桁数の取得
             mintKeta = GetKingakuKetaSu(fpParams.strKinGakuTaniCd)
             '金額単位の名称の設定
-            lblKinGakuTani_Ka.Text = GetKinGakuTani(fpParams.strKinGakuTaniCd)
+            lblKinGakuTani_Ka.Text = Common.GetKinGakuTani(fpParams.strKinGakuTaniCd)
             ' All amount unit labels show the same unit text as the loan label.
             lblKinGakuTani_U.Text = lblKinGakuTani_Ka.Text
             lblKinGakuTani_Ji.Text = lblKinGakuTani_Ka.Text

@@ -1,8 +1,6 @@
-Imports ShisanCommon
-Imports ShisanDataAccess.DataAccess
 
 Partial Public Class frmJigHoshou04
-    Inherits ShisanCommon.frmBaseForm
+    Inherits frmBaseForm
 
 #Region "プライベート変数"
 

@@ -682,7 +682,7 @@ Partial Public Class frmJigHoshou04
 
             '再計算するなら値を代入
             '再計算しない場合 または 自社株価格テーブルに値がない場合は0
-            If mstrJisyaKabuReCalcKbnCd.Equals(enmKbn.KBN_NONE) Or mdttJisyaKabu.Rows.Count = 0 Then
+            If mstrJisyaKabuReCalcKbnCd.Equals(ReCalcKbn.Suru) Or mdttJisyaKabu.Rows.Count = 0 Then
                 numJishaKabuKakaku_Ji.Value = 0
             Else
                 If optJyunsisanHoushiki_Ji.Checked = True Then

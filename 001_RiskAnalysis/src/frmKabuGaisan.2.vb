@@ -6,16 +6,6 @@ Imports System
 Partial Public Class frmKabuGaisan
     Inherits RiskAnalysis.frmBaseForm
 
-    Friend WithEvents TlblHukumieki2 As System.Windows.Forms.Label
-    Friend WithEvents pnlHukumieki1 As System.Windows.Forms.Panel
-    Friend WithEvents Label52 As System.Windows.Forms.Label
-    Friend WithEvents Label32 As System.Windows.Forms.Label
-    Friend WithEvents numHukumieki1 As GrapeCity.Win.Editors.GcNumber
-    Friend WithEvents TlblHukumieki1 As System.Windows.Forms.Label
-    Friend WithEvents Label47 As System.Windows.Forms.Label
-    Friend WithEvents numHoujinzei1 As GrapeCity.Win.Editors.GcNumber
-    Friend WithEvents Label37 As System.Windows.Forms.Label
-    Friend WithEvents TlblHoujinzei1 As System.Windows.Forms.Label
 
 #Region "フォームロード"
 

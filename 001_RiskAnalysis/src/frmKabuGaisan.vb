@@ -51,6 +51,8 @@ Partial Public Class frmKabuGaisan
     ''' This is a constant, so every instance of the form shares the same ID.
     ''' </summary>
     Private Const mcstrFunctionID As String = "KabuHyouka"  '機能ID
+    Private Const DEFAULT_VAL_00 As Decimal = 0D                '初期値
+    Private Const DEFAULT_VAL_37 As Decimal = 37D               '法人税等の税率(%)の初期値
 
     ''' <summary>
     ''' The controls below exist only after InitializeComponent returns. Any code that reads or sets

@@ -60,7 +60,7 @@ Partial Public Class frmKomInfo
     Private Function PanelLoad_Kmnsk() As Boolean
         Try
 
-            mdtRkKmSkOrg = Select_tdRenkeiKomonSaki(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "1")
+            mdtRkKmSkOrg = basKomInfo.Select_tdRenkeiKomonSaki(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "1")
             ' A Nothing result ends the load quietly with False, while an empty result throws with
             ' a message. The two cases reach the caller differently.
             If mdtRkKmSkOrg Is Nothing Then Return False
@@ -70,7 +70,7 @@ Partial Public Class frmKomInfo
             End If
 
             '分析連携顧問先データ取得
-            Dim dtRkKmSk As dstKomInfo.TDRENKEIKOMONSAKIDataTable = Select_tdRenkeiKomonSaki(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
+            Dim dtRkKmSk As dstKomInfo.TDRENKEIKOMONSAKIDataTable = basKomInfo.Select_tdRenkeiKomonSaki(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
             If dtRkKmSk Is Nothing Then Return False
             '変換元(連携先)データ確認 *** 2016/05/26
             If dtRkKmSk.Rows.Count = 0 Then
@@ -103,7 +103,7 @@ Partial Public Class frmKomInfo
                 Throw New Exception("性別区分マスタが存在しません。")
             End If
             '分析連携代表者データ取得
-            dtRkDhs = Select_tdRenkeiDaihyosya(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
+            dtRkDhs = basKomInfo.Select_tdRenkeiDaihyosya(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
             If dtRkDhs Is Nothing Then Return False
 
             'コンボボックスの設定
@@ -175,10 +175,10 @@ Partial Public Class frmKomInfo
                 ReCalcKbnCd = dtTdBunsekiState(0).ReCalcKbnCd
             End If
 
-            Dim dtRkYakuin As dstKomInfo.TDRENKEIYAKUINDataTable = Select_tdRenkeiYakuin(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
+            Dim dtRkYakuin As dstKomInfo.TDRENKEIYAKUINDataTable = basKomInfo.Select_tdRenkeiYakuin(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
             If dtRkYakuin Is Nothing Then Return False
 
-            Me.mdtTaiKos = Select_tdTaishokuKouseki(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
+            Me.mdtTaiKos = basKomInfo.Select_tdTaishokuKouseki(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
             If Me.mdtTaiKos Is Nothing Then Return False
 
             '役員台帳セット処理
@@ -287,7 +287,7 @@ Partial Public Class frmKomInfo
     Private Function PanelLoad_Houjin() As Boolean
         Try
             '分析連携法人データ取得
-            Me.mdtRkHjnOrg = Select_tdRenkeiHoujin(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "1")
+            Me.mdtRkHjnOrg = basKomInfo.Select_tdRenkeiHoujin(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "1")
             If Me.mdtRkHjnOrg Is Nothing Then Return False
 
             '変換元(連携元)データ確認
@@ -296,7 +296,7 @@ Partial Public Class frmKomInfo
             End If
 
             '複製元分析連携法人データ
-            Dim dtRkHjn As dstKomInfo.TDRENKEIHOUJINDataTable = Select_tdRenkeiHoujin(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
+            Dim dtRkHjn As dstKomInfo.TDRENKEIHOUJINDataTable = basKomInfo.Select_tdRenkeiHoujin(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
             If dtRkHjn Is Nothing Then Return False
 
             '変換元(連携先)データ確認
@@ -310,13 +310,13 @@ Partial Public Class frmKomInfo
 
             'コンボボックスデータ取得(2014/02/25) *************************************************
             '業種マスタ
-            Dim dtGyoushu As dstKomInfo.TMGYOUSHUDataTable = Select_tmGyoushu()
+            Dim dtGyoushu As dstKomInfo.TMGYOUSHUDataTable = basKomInfo.Select_tmGyoushu()
             If dtGyoushu Is Nothing Then Return False
             If dtGyoushu.Rows.Count = 0 Then
                 Throw New Exception("業種マスタが存在しません。")
             End If
             '売上規模
-            Dim dtJuugyouinsu As dstKomInfo.TMJUUGYOUINSUDataTable = Select_tmJuugyouinsu()
+            Dim dtJuugyouinsu As dstKomInfo.TMJUUGYOUINSUDataTable = basKomInfo.Select_tmJuugyouinsu()
             If dtJuugyouinsu Is Nothing Then Return False
             If dtJuugyouinsu.Rows.Count = 0 Then
                 Throw New Exception("従業員数マスタが存在しません。")

@@ -121,7 +121,7 @@ Partial Public Class frmKomInfo
         Next
         ' Reloaded so YakuinRenBan reflects the new numbering. The save has already happened when
         ' this returns Nothing.
-        mdtTaiKos = Select_tdTaishokuKouseki(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
+        mdtTaiKos = basKomInfo.Select_tdTaishokuKouseki(fpParams.strLicenseNo, fpParams.decBunsekiRenban, "2")
 
         If mdtTaiKos Is Nothing Then
             Return False

@@ -612,7 +612,7 @@ Public Class frmZaiKyouka01
             dtBunsekiH = New dstZaimuKyouka01.TDBUNSEKIHEDDataTable
             ' 損益計算書前回分計算結果を取得
             ' 値が取得できた場合、各項目に値をセットする
-            If CalcKmkKingaku.GetGcbCalcKmkKingaku("2", cboNen.SelectedValue, vstrSiyoti, fpParams.strLicenseNo, _
+            If CalcKmkKingaku.CalcKmkKmk("2", cboNen.SelectedValue, vstrSiyoti, fpParams.strLicenseNo, _
                                        fpParams.decBunsekiRenban, fpParams.strKinGakuTaniCd, dtCalcKmkKingaku, False) = False Then
                 ' When no calculation result is found, the column is left as it was and no error
                 ' is raised.

@@ -49,7 +49,7 @@ Partial Public Class frmZaiKyouka02
         ' Kind "2" requests the default item amounts for the chosen years of use and use code. On
         ' failure the method leaves before any table is rebuilt and before the header is fetched,
         ' so the screen keeps what it showed before.
-        If Not CalcKmkKingaku.GetDefaultCalcKmkKingaku("2", _
+        If Not CalcKmkKingaku.CalcKmkKmk("2", _
                                                        cboShiyouNensu.SelectedValue, _
                                                        cboShiyouchi.SelectedValue, _
                                                        fpParams.strLicenseNo, _

@@ -90,37 +90,6 @@ Partial Public Class frmZaiKyouka02
     ''' <summary>機能毎いったんデータコード</summary>
     Private mstrKityuDataCd As String = String.Empty
 
-    ''' <summary>勘定科目順</summary>
-    '収益項目COLの科目順 タイプ1
-    Private Shared ReadOnly mcaryKmkRiekiSuii_Type1()() As String
-    '収益項目COLの科目順 タイプ2
-    Private Shared ReadOnly mcaryKmkRiekiSuii_Type2()() As String
-    '収益項目COLの科目順 タイプ3
-    Private Shared ReadOnly mcaryKmkRiekiSuii_Type3()() As String
-
-    '返戻率グラフ画面のCol科目順
-    '残存シミュレーション
-    '第1階層
-    Private Shared ReadOnly mcaryKmkSimulationSuii_Type1()() As String
-    '第2階層
-    Private Shared ReadOnly mcaryKmkSimulationSuii_Type2()() As String
-    '第3階層
-    Private Shared ReadOnly mcaryKmkSimulationSuii_Type3()() As String
-    '返戻率向け(共通)
-    Private Shared ReadOnly mcaryKmkHenreiKingaku()() As String
-    '収益（ツリー形式）第4階層のCol科目順 タイプ1
-    Private Shared ReadOnly mcaryKmkRiekiTaxSagaku_Type1()() As String
-    '収益（ツリー形式）第4階層のCol科目順 タイプ2
-    Private Shared ReadOnly mcaryKmkRiekiTaxSagaku_Type2()() As String
-    '収益（ツリー形式）第4階層のCol科目順 タイプ3
-    Private Shared ReadOnly mcaryKmkRiekiTaxSagaku_Type3()() As String
-    ''' <summary>
-    ''' These arrays are Shared and ReadOnly. ReadOnly fixes only the array reference, so an element
-    ''' changed by one form instance is seen by every other instance.
-    ''' </summary>
-    Private Shared ReadOnly mcaryKmkKaiyakuSonsitu_Type1()() As String
-    Private Shared ReadOnly mcaryKmkKaiyakuSonsitu_Type2()() As String
-    Private Shared ReadOnly mcaryKmkKaiyakuSonsitu_Type3()() As String
 #End Region
 
 #Region "変数定義"
