@@ -1,0 +1,25 @@
+#!/usr/bin/env bash
+# Starts RiskAnalysis: the SQL Server stand-in in the background (it creates the database on first
+# use), then the program under mono (inside xvfb-run when there is no display).
+# Settings (environment): RISK_HOME  working folder of the program and the stand-in's data (default ./run)
+#                         SQL_PORT   TCP port of the SQL Server stand-in (default 14330)
+set -u
+repo=$(cd "$(dirname "$0")" && pwd)
+home=${RISK_HOME:-$repo/run}
+port=${SQL_PORT:-14330}
+mkdir -p "$home/data"
+# First start: place the install settings file where the program looks for it
+# (C:\RiskAnalysisInstTemp\RiskAnalysis.ini, which mono resolves under the working folder).
+if [ ! -f "$home/data/RiskAnalysis.db" ]; then
+  mkdir -p "$home/C:/RiskAnalysisInstTemp"
+  cp "$repo/001_RiskAnalysis/setup/RiskAnalysis.ini" "$home/C:/RiskAnalysisInstTemp/RiskAnalysis.ini"
+fi
+if ! (exec 3<>/dev/tcp/127.0.0.1/$port) 2>/dev/null; then
+  mono "$repo/stubs/SqlServer/bin/Debug/net48/SqlServer.exe" --port "$port" --data "$home/data" \
+       --db "$repo/001_RiskAnalysis/db" > "$home/sqlserver.log" 2>&1 &
+  for i in $(seq 1 100); do grep -q ready "$home/sqlserver.log" 2>/dev/null && break; sleep 0.2; done
+fi
+cd "$home"
+export MONO_IOMAP=all
+exe="$repo/001_RiskAnalysis/src/bin/Debug/net48/RiskAnalysis.exe"
+if [ -n "${DISPLAY:-}" ]; then exec mono "$exe" "$@"; else exec xvfb-run -a mono "$exe" "$@"; fi
