@@ -16,7 +16,7 @@ if [ ! -f "$home/data/RiskAnalysis.db" ]; then
 fi
 if ! (exec 3<>/dev/tcp/127.0.0.1/$port) 2>/dev/null; then
   mono "$repo/stubs/SqlServer/bin/Debug/net48/SqlServer.exe" --port "$port" --data "$home/data" \
-       --db "$repo/001_RiskAnalysis/db" > "$home/sqlserver.log" 2>&1 &
+       --db "$repo/001_RiskAnalysis/db" --root "$home" > "$home/sqlserver.log" 2>&1 &
   for i in $(seq 1 100); do grep -q ready "$home/sqlserver.log" 2>/dev/null && break; sleep 0.2; done
 fi
 cd "$home"
