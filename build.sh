@@ -2,7 +2,7 @@
 # Builds both programs, the stand-ins and the tests (Debug). Usage: bash build.sh
 set -e
 cd "$(dirname "$0")"
-for p in stubs/SqlServer/SqlServer.vbproj \
+for p in stubs/SqlServer/SqlServer.vbproj 002_RiskAnalysisUpdate/src/RiskAnalysisUpdate.vbproj \
          tests/RiskAnalysis.Tests/RiskAnalysis.Tests.vbproj tests/RiskAnalysisUpdate.Tests/RiskAnalysisUpdate.Tests.vbproj; do
   [ -f "$p" ] && dotnet build -nologo -v q "$p"
 done

@@ -613,7 +613,7 @@ Module Common
     ''' <param name="vintShosuKeta">小数部桁数</param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function AdjustToMaxMin(ByVal vdecVal As Decimal, ByVal vintSeisuKeta As Integer, ByVal vintShosuKeta As Integer) As Decimal
+    Public Function AdjustToMaxMin(ByVal vdecVal As Decimal, ByVal vintSeisuKeta As Integer, Optional ByVal vintShosuKeta As Integer = 0) As Decimal
         ' With 3 integer digits and 2 decimals the range is -999.99 to 999.99. Out-of-range values
         ' return the bound; in-range values are truncated to 2 decimals. With both counts zero
         ' every value becomes 0.
@@ -1170,7 +1170,7 @@ Module Common
         Try
             '需要設定ファイル読み込み
             Dim CLSID_FileSystemObject As New System.Guid("0D43FE01-F093-11CF-8940-00A0C9054228")
-            Dim api As Scripting.FileSystemObject = CType(Activator.CreateInstance(Type.GetTypeFromCLSID(CLSID_FileSystemObject)), Scripting.FileSystemObject)
+            Dim api As Scripting.FileSystemObject = CType(CreateObject("Scripting.FileSystemObject"), Scripting.FileSystemObject)
             ' False means the file is not created when it is missing. TristateFalse reads it as
             ' ANSI text in the system code page.
             Dim objReadFile As Object = api.OpenTextFile(strFilePath, Scripting.IOMode.ForReading, False, Scripting.Tristate.TristateFalse)

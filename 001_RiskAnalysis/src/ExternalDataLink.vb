@@ -1037,4 +1037,67 @@ Module ExternalDataLink
             Throw ex
         End Try
     End Function
+
+    ''' <summary>
+    ''' Reads one period's accounts written by the interface. The file is Shift-JIS and
+    ''' comma-separated; the first two rows are headers. Columns by position: account code, name,
+    ''' SeiZanKbn, BsPlKbn, KamokuBunsekiCd, YosanKbn, opening balance, then the 12 monthly
+    ''' amounts. Every row's Kino is the period index vintYearLoopCnt, and the array holds exactly
+    ''' rintKaikeiDataCnt entries.
+    ''' </summary>
+    Private Function GetCsvApiKaikeiData(ByVal vintYearLoopCnt As Integer, ByVal vstrTrgFileName As String, ByRef rudtKaikeiData() As ptypKaikeiKamokuKinGakuData, ByRef rintKaikeiDataCnt As Integer) As Boolean
+        Try
+            Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(vstrTrgFileName, System.Text.Encoding.GetEncoding("SHIFT-JIS"))
+                MyReader.TextFieldType = FileIO.FieldType.Delimited
+                MyReader.SetDelimiters(",")
+                Dim intRecCnt As Integer
+                Dim intFldCnt As Integer
+                intRecCnt = 0
+                rintKaikeiDataCnt = 0
+                rudtKaikeiData = Nothing
+                While Not MyReader.EndOfData
+                    Dim currentRow As String() = MyReader.ReadFields()
+                    intRecCnt = intRecCnt + 1
+                    If intRecCnt <= 2 Then
+                        'ﾍｯﾀﾞｰ 処理なし
+
+                    Else
+                        rintKaikeiDataCnt = rintKaikeiDataCnt + 1
+                        ReDim Preserve rudtKaikeiData(rintKaikeiDataCnt - 1)
+                        With rudtKaikeiData(rintKaikeiDataCnt - 1)
+                            .Kino = vintYearLoopCnt
+                            ReDim .MonthKinGaku(11)
+                            intFldCnt = -1
+                            Dim currentField As String
+                            For Each currentField In currentRow
+                                intFldCnt = intFldCnt + 1
+                                Select Case intFldCnt
+                                    Case 0
+                                        .KamokuCd = currentField
+                                    Case 1
+                                        .KamokuNm = currentField
+                                    Case 2
+                                        .SeiZanKbn = CInt(currentField)
+                                    Case 3
+                                        .BsPlKbn = CInt(currentField)
+                                    Case 4
+                                        .KamokuBunsekiCd = CInt(currentField)
+                                    Case 5
+                                        .YosanKbn = CInt(currentField)
+                                    Case 6
+                                        .KisyuZandaka = CDec(currentField)
+                                    Case 7 To 18
+                                        .MonthKinGaku(intFldCnt - 7) = CDec(currentField)
+                                End Select
+                            Next
+                        End With
+                    End If
+
+                End While
+            End Using
+            Return True
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Function
 End Module

@@ -1,4 +1,4 @@
-Public Class rptZaimuKyokaSimuKakoSubNoHed
+Partial Public Class rptZaimuKyokaSimuKakoSubNoHed
 
 #Region "ActiveReportイベント"
     ''' <summary>

@@ -76,8 +76,8 @@ Friend Module basSettings04
                 ' Only the first row is written; an empty table throws here and the rollback
                 ' restores the deleted rows.
                 With vdtData(0)
-                    .Append("   ").Append(DBConvert.SetSQLStr(.NxRenkeiDir))
-                    .Append(" , ").Append(DBConvert.SetSQLStr(.NaviRenkeiDir))
+                    strSql.Append("   ").Append(DBConvert.SetSQLStr(.NxRenkeiDir))
+                    strSql.Append(" , ").Append(DBConvert.SetSQLStr(.NaviRenkeiDir))
                 End With
                 .Append(" ) ")
             End With

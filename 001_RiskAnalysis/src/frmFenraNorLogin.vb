@@ -83,7 +83,7 @@ Public Class frmFenraNorLogin
             Me.ActiveControl = rdoConnect1
 
             '環境情報テーブルデータ取得
-            If Not Select_tmFenraNorKankyo(mdtTMFENRANORKANKYO) Then
+            If Not basFenraNorLogin.Select_tmFenraNorKankyo(mdtTMFENRANORKANKYO) Then
                 Exit Sub
             End If
 

@@ -20,7 +20,7 @@ Public Class frmSystemLogin
             Dim objTMKIHON As New dstSystemLogin.TMKIHONDataTable
 
             'tmKihonTableより、対象行を取得する
-            Call Select_tmKihon(objTMKIHON)
+            Call basSystemLogin.Select_tmKihon(objTMKIHON)
 
             If objTMKIHON.Rows.Count = 0 Then
                 'tmKihonTableに、データが無い場合
@@ -31,7 +31,7 @@ Public Class frmSystemLogin
                 End If
 
                 'tmKihonTableより、対象行を取得する
-                If Not Select_tmKihon(objTMKIHON) Then
+                If Not basSystemLogin.Select_tmKihon(objTMKIHON) Then
                     Me.Close()
                     'Errorの場合は、フォームをCLOSEして、以降の処理はしない
                     Exit Sub

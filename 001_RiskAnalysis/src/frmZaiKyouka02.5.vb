@@ -281,7 +281,7 @@ Partial Public Class frmZaiKyouka02
 
             With vdtDspData(i)
                 '適用年
-                intBackColNo = Common.penmSetGridStyle.Insert
+                intBackColNo = Common.penmSetGridStyle.Enabled
                 ' This grid tests for "2", while DspSetRiekiSuii tests for "1". A classification
                 ' other than "1" or "2" therefore takes the summary name here but still stores the
                 ' unique code in column 11.
@@ -289,7 +289,7 @@ Partial Public Class frmZaiKyouka02
                     strTargetYears = SelUniqueKmkNml(.ZaiUniqueKmkCd)
                     If Not .ZaiUniqueKmkCd.Equals("999") Then
                         intBackColNo = Common.penmSetGridStyle.Lock
-                        ' The name cell is styled only when the row is locked, so Insert rows keep
+                        ' The name cell is styled only when the row is locked, so Enabled rows keep
                         ' whatever style column 0 already had.
                         Common.SetGridColorStyle(grdResSimulation, intRows, 0, intBackColNo)
                     End If

@@ -1,4 +1,4 @@
-Public Class rptHyosi
+Partial Public Class rptHyosi
     Private _mstrKomonsakiNm As String = String.Empty
     Public WriteOnly Property KomonsakiNm() As String
         Set(ByVal Value As String)

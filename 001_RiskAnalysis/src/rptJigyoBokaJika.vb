@@ -2,7 +2,7 @@
 ''' One-page layout: the detail section has zero height, so all content sits in the page header and
 ''' footer, and the data fields are bound from this report's own data source.
 ''' </summary>
-Public Class rptJigyoBokaJika
+Partial Public Class rptJigyoBokaJika
 
     ' メンバー変数
     Private _SubDataTableSisan As System.Data.DataTable

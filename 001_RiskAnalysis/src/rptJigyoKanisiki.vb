@@ -1,7 +1,7 @@
 Imports DataDynamics.ActiveReports
 Imports DataDynamics.ActiveReports.Document
 
-Public Class rptJigyoKanisiki
+Partial Public Class rptJigyoKanisiki
 
     Private _SubDataTableYakuin As Data.DataTable
     Private _mintPageTotal As Integer

@@ -1,4 +1,4 @@
-Public Class rptJigyoKanisiki02
+Partial Public Class rptJigyoKanisiki02
 
     Private _mintPageTotal As Integer
     Public WriteOnly Property PageTotal() As Integer

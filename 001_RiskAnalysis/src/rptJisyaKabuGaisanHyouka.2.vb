@@ -64,14 +64,6 @@ Partial Public Class rptJisyaKabuGaisanHyouka
     Private WithEvents txtHukumieki2 As DataDynamics.ActiveReports.TextBox
     Private WithEvents lblIdFooter As DataDynamics.ActiveReports.Label
 
-    Private Property lblSakuseibi As DataDynamics.ActiveReports.Label
-    Private Property txtTotiJika As DataDynamics.ActiveReports.TextBox
-    Private Property txtEtcJika As DataDynamics.ActiveReports.TextBox
-    Private Property txtTotiBoka As DataDynamics.ActiveReports.TextBox
-    Private Property txtEtcBoka As DataDynamics.ActiveReports.TextBox
-    Private Property txtHakkouKabusiki As DataDynamics.ActiveReports.TextBox
-    Private Property txtHoyuKabusiki As DataDynamics.ActiveReports.TextBox
-
     ''' <summary>
     ''' Set this before the report is run, because the footer reads it when each page is formatted.
     ''' </summary>

@@ -1,4 +1,4 @@
-Public Class rptKamokuSub
+Partial Public Class rptKamokuSub
 #Region " Const "
     ''' <summary>
     ''' These codes are compared with the KmkCd field text in Detail_Format.

@@ -1,4 +1,4 @@
-Public Class rptTaishokuKousekiSub
+Partial Public Class rptTaishokuKousekiSub
 
   Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
 

@@ -1,4 +1,4 @@
-Public Class rptYakuinSubBkJk
+Partial Public Class rptYakuinSubBkJk
 
     Dim intUnderLine As Integer = 0
 

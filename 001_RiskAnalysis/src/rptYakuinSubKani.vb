@@ -1,4 +1,4 @@
-Public Class rptYakuinSubKani
+Partial Public Class rptYakuinSubKani
     ''' <summary>
     ''' 罫線の行数
     ''' </summary>

@@ -2,7 +2,7 @@
 ''' Every value below reaches the report only through its write-only setter, so set them all before
 ''' running.
 ''' </summary>
-Public Class rptZaimuKyokaSimuKako
+Partial Public Class rptZaimuKyokaSimuKako
 
 
     Public WriteOnly Property PageTotal() As Integer

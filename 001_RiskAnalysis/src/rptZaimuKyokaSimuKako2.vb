@@ -1,4 +1,4 @@
-Public Class rptZaimuKyokaSimuKako2
+Partial Public Class rptZaimuKyokaSimuKako2
 
 #Region " プロパティ定義 "
 

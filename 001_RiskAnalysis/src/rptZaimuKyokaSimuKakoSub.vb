@@ -1,4 +1,4 @@
-Public Class rptZaimuKyokaSimuKakoSub
+Partial Public Class rptZaimuKyokaSimuKakoSub
 
     ''' <summary>タイトルテキストの配列</summary>
     ''' <History>

@@ -1,4 +1,4 @@
-Public Class rptZaimuKyoukaSenryaku
+Partial Public Class rptZaimuKyoukaSenryaku
 
     ''' <summary>総ページ数</summary>
     Private _mintPageTotal As Integer

@@ -1,4 +1,4 @@
-Public Class rptZaimuShihyoMain
+Partial Public Class rptZaimuShihyoMain
     '内部変数
     Dim intLineColor As Integer = 0
     '共通変数

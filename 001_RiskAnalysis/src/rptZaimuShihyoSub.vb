@@ -1,4 +1,4 @@
-Public Class rptZaimuShihyoSub
+Partial Public Class rptZaimuShihyoSub
     Private Const cstrDai As String = "第"
     Private Const cstrKi As String = "期"
 

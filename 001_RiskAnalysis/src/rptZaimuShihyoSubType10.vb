@@ -1,4 +1,4 @@
-Public Class rptZaimuShihyoSubType10
+Partial Public Class rptZaimuShihyoSubType10
 
     ' 財務指標名表示内のデータフィールド格納用定数定義
     Private Const cstrDai As String = "第"

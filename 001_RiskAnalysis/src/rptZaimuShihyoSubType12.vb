@@ -1,4 +1,4 @@
-Public Class rptZaimuShihyoSubType12
+Partial Public Class rptZaimuShihyoSubType12
 
 #Region "定数定義"
 

@@ -2,7 +2,7 @@
 ''' Fills the row captions at format time. Page numbering and the disclaimer come from the caller
 ''' through the write-only properties, not from the report engine.
 ''' </summary>
-Public Class rptZaimukyokaSimuKani
+Partial Public Class rptZaimukyokaSimuKani
 
     Private _mintPageTotal As Integer
     Private _mintPageCnt As Integer

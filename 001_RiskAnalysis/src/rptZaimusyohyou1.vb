@@ -6,7 +6,7 @@ Imports DataDynamics.ActiveReports.Document
 ''' All content sits in the page header, because Detail has zero height. The caller supplies the
 ''' data and the page numbering.
 ''' </summary>
-Public Class rptZaimusyohyou1
+Partial Public Class rptZaimusyohyou1
 
 #Region "変数定義"
 

@@ -1,4 +1,4 @@
-Public Class rptZaimusyohyou2
+Partial Public Class rptZaimusyohyou2
     '2016.12.01　出力しない画面考慮対応　追加  START
     Private _dtZaimuData As dstRptZaimusyohyou.ZAIMUSYOHYOU2DataTable
     ''' <summary>

@@ -1,7 +1,7 @@
 Imports DataDynamics.ActiveReports
 Imports DataDynamics.ActiveReports.Document
 
-Public Class rptZaimusyohyou2Sub
+Partial Public Class rptZaimusyohyou2Sub
 
     '==============================================================================
     '  äOŹüŚīź«đ čŹĆĹ

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' All content sits in the page header; the detail section has zero height.
 ''' </summary>
-Public Class rptZenteiMain
+Partial Public Class rptZenteiMain
 
     Private _dtZenteiSub As dstRptZenteiMain.ZENTEI_SUBDataTable
     ''' <summary>

@@ -1,0 +1,85 @@
+' Stand-in for GrapeCity PlusPak GcTabControl and GcTabPage (GrapeCity.Win.Containers): a
+' Windows Forms tab control that paints its tabs itself in the colours of TabStyle and, for
+' the selected tab, SelectedStyle, at the tab size TabStyle gives. Its other appearance
+' options are designer settings kept as plain properties.
+
+Imports GrapeCity.Win.Common
+
+Namespace GrapeCity.Win.Containers
+
+    Public Enum TabAppearance
+        Normal
+        Button
+    End Enum
+
+    Public Enum HotTrackEffect
+        None
+        Color
+    End Enum
+
+    Public Class TabStyle
+        Public Property BackColor As Color
+        Public Property ForeColor As Color
+        Friend ReadOnly TabSize As Size
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal backColor As Color, ByVal foreColor As Color, ByVal font As Font, ByVal effect As TextEffect,
+                       ByVal hAlign As TextHAlign, ByVal vAlign As TextVAlign, ByVal imageAlign As ImageAlign,
+                       ByVal wrapMode As TextWrapMode, ByVal ellipsis As EllipsisMode, ByVal pattern As PatternEffect,
+                       ByVal gradient As GradientEffect, ByVal margins As Margins, ByVal tabSize As Size)
+            Me.BackColor = backColor
+            Me.ForeColor = foreColor
+            Me.TabSize = tabSize
+        End Sub
+    End Class
+
+    Public Class GcTabControl
+        Inherits TabControl
+
+        Private mTabStyle As New TabStyle
+
+        Public Sub New()
+            DrawMode = TabDrawMode.OwnerDrawFixed
+        End Sub
+
+        Public ReadOnly Property SelectedStyle As New TabStyle
+        ' Designer options with no effect here.
+        Public Shadows Property Appearance As TabAppearance
+        Public Property HotTrackEffect As HotTrackEffect
+        Public Property TabIndentation As Integer
+        Public Property TabSpace As Integer
+        Public Property TransparentBackground As Boolean
+
+        Public Property TabStyle As TabStyle
+            Get
+                Return mTabStyle
+            End Get
+            Set(ByVal value As TabStyle)
+                mTabStyle = value
+                If Not value.TabSize.IsEmpty Then
+                    SizeMode = TabSizeMode.Fixed
+                    ItemSize = value.TabSize
+                End If
+            End Set
+        End Property
+
+        Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
+            Dim style As TabStyle = If(e.Index = SelectedIndex, SelectedStyle, mTabStyle)
+            Dim back As Color = If(style.BackColor.IsEmpty, SystemColors.Control, style.BackColor)
+            Dim fore As Color = If(style.ForeColor.IsEmpty, SystemColors.ControlText, style.ForeColor)
+            Using brush As New SolidBrush(back)
+                e.Graphics.FillRectangle(brush, e.Bounds)
+            End Using
+            TextRenderer.DrawText(e.Graphics, TabPages(e.Index).Text, Font, e.Bounds, fore,
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            MyBase.OnDrawItem(e)
+        End Sub
+    End Class
+
+    Public Class GcTabPage
+        Inherits TabPage
+    End Class
+
+End Namespace
