@@ -200,11 +200,11 @@ Partial Public Class dstSystemLogin
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property LoginPassword() As String
             Get
-                Try 
+                If Me.IsNull(Me.tableTMKIHON.LoginPasswordColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableTMKIHON.LoginPasswordColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TMKIHON' にある列 'LoginPassword' の値は DBNull です。", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableTMKIHON.LoginPasswordColumn) = value

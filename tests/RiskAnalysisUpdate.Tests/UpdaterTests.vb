@@ -31,6 +31,8 @@ Public Class UpdaterTests
         tmr.Start()
         Dim frmUpdate As New RiskAnalysisUpdate.FrmRiskAnalysisUpdate
         frmUpdate.Show()
+        ' Takes the quit message that the updater's Application.Exit leaves for the next test.
+        Application.DoEvents()
         tmr.Stop()
         frmUpdate.Dispose()
         Return strCaption
