@@ -1017,10 +1017,10 @@ Module Common
             ' Only "1" selects the tooltip file; any other value selects the disclaimer file.
             If vstrType.Equals("1") Then
                 strRootNode = pcstrXMLRootNodeToolTip
-                strXmlName = Application.StartupPath & "\" & pcstrXMLFileNameToolTip
+                strXmlName = IO.Path.Combine(Application.StartupPath, pcstrXMLFileNameToolTip)
             Else
                 strRootNode = pcstrXMLRootNodeDisClaimer
-                strXmlName = Application.StartupPath & "\" & pcstrXMLFileNameDisClaimer
+                strXmlName = IO.Path.Combine(Application.StartupPath, pcstrXMLFileNameDisClaimer)
             End If
 
             strXmlFilePath = strRootNode & "." & vstrKey
