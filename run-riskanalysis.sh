@@ -22,4 +22,8 @@ fi
 cd "$home"
 export MONO_IOMAP=all
 exe="$repo/001_RiskAnalysis/src/bin/Debug/net48/RiskAnalysis.exe"
-if [ -n "${DISPLAY:-}" ]; then exec mono "$exe" "$@"; else exec xvfb-run -a mono "$exe" "$@"; fi
+# The process is named after the binary that runs it: run mono under the name RiskAnalysis, as the
+# updater looks for a process of that name.
+m=$(readlink -f "$(command -v mono)"); mkdir -p "$home/bin"
+ln -f "$m" "$home/bin/RiskAnalysis" 2>/dev/null || cp -f "$m" "$home/bin/RiskAnalysis"
+if [ -n "${DISPLAY:-}" ]; then exec "$home/bin/RiskAnalysis" "$exe" "$@"; else exec xvfb-run -a "$home/bin/RiskAnalysis" "$exe" "$@"; fi

@@ -83,7 +83,7 @@ Module Common
     ''' <summary>
     ''' The ANSI entry point is used, so strings are passed in the system code page.
     ''' </summary>
-    Public Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
+    Public Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpString As String, ByVal lpFileName As String) As Integer
 #End Region
 
 #Region "メソッド"
@@ -1017,10 +1017,10 @@ Module Common
             ' Only "1" selects the tooltip file; any other value selects the disclaimer file.
             If vstrType.Equals("1") Then
                 strRootNode = pcstrXMLRootNodeToolTip
-                strXmlName = IO.Path.Combine(Application.StartupPath, pcstrXMLFileNameToolTip)
+                strXmlName = Application.StartupPath & "\" & pcstrXMLFileNameToolTip
             Else
                 strRootNode = pcstrXMLRootNodeDisClaimer
-                strXmlName = IO.Path.Combine(Application.StartupPath, pcstrXMLFileNameDisClaimer)
+                strXmlName = Application.StartupPath & "\" & pcstrXMLFileNameDisClaimer
             End If
 
             strXmlFilePath = strRootNode & "." & vstrKey

@@ -1039,11 +1039,11 @@ Module ExternalDataLink
     End Function
 
     ''' <summary>
-    ''' Reads one period's accounts written by the interface. The file is Shift-JIS and
-    ''' comma-separated; the first two rows are headers. Columns by position: account code, name,
-    ''' SeiZanKbn, BsPlKbn, KamokuBunsekiCd, YosanKbn, opening balance, then the 12 monthly
-    ''' amounts. Every row's Kino is the period index vintYearLoopCnt, and the array holds exactly
-    ''' rintKaikeiDataCnt entries.
+    ''' Reads one period's accounts written by the interface for the period index vintYearLoopCnt.
+    ''' The file is Shift-JIS and comma-separated; the first two rows are headers. Columns map by
+    ''' position in the order of ptypKaikeiKamokuKinGakuData: period number, account code, name,
+    ''' SeiZanKbn, BsPlKbn, KamokuBunsekiCd, opening balance, the 12 monthly amounts, YosanKbn.
+    ''' The array holds exactly rintKaikeiDataCnt entries, each with 12 monthly amounts.
     ''' </summary>
     Private Function GetCsvApiKaikeiData(ByVal vintYearLoopCnt As Integer, ByVal vstrTrgFileName As String, ByRef rudtKaikeiData() As ptypKaikeiKamokuKinGakuData, ByRef rintKaikeiDataCnt As Integer) As Boolean
         Try
@@ -1065,7 +1065,6 @@ Module ExternalDataLink
                         rintKaikeiDataCnt = rintKaikeiDataCnt + 1
                         ReDim Preserve rudtKaikeiData(rintKaikeiDataCnt - 1)
                         With rudtKaikeiData(rintKaikeiDataCnt - 1)
-                            .Kino = vintYearLoopCnt
                             ReDim .MonthKinGaku(11)
                             intFldCnt = -1
                             Dim currentField As String
@@ -1073,21 +1072,23 @@ Module ExternalDataLink
                                 intFldCnt = intFldCnt + 1
                                 Select Case intFldCnt
                                     Case 0
-                                        .KamokuCd = currentField
+                                        .Kino = CInt(currentField)
                                     Case 1
-                                        .KamokuNm = currentField
+                                        .KamokuCd = currentField
                                     Case 2
-                                        .SeiZanKbn = CInt(currentField)
+                                        .KamokuNm = currentField
                                     Case 3
-                                        .BsPlKbn = CInt(currentField)
+                                        .SeiZanKbn = CInt(currentField)
                                     Case 4
-                                        .KamokuBunsekiCd = CInt(currentField)
+                                        .BsPlKbn = CInt(currentField)
                                     Case 5
-                                        .YosanKbn = CInt(currentField)
+                                        .KamokuBunsekiCd = CInt(currentField)
                                     Case 6
                                         .KisyuZandaka = CDec(currentField)
                                     Case 7 To 18
                                         .MonthKinGaku(intFldCnt - 7) = CDec(currentField)
+                                    Case 19
+                                        .YosanKbn = CInt(currentField)
                                 End Select
                             Next
                         End With

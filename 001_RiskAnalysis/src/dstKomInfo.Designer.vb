@@ -4299,7 +4299,7 @@ Partial Public Class dstKomInfo
     Partial Public Class TMHOUJINSELKBNDataTable
         Inherits Global.System.Data.TypedTableBase(Of TMHOUJINSELKBNRow)
         
-        Private columnHoujinSelKbnCd As Global.System.Data.DataColumn
+        Private columnObjCd As Global.System.Data.DataColumn
         
         Private columnObjNml As Global.System.Data.DataColumn
         
@@ -4315,9 +4315,9 @@ Partial Public Class dstKomInfo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property HoujinSelKbnCdColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property ObjCdColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnHoujinSelKbnCd
+                Return Me.columnObjCd
             End Get
         End Property
         
@@ -4363,15 +4363,15 @@ Partial Public Class dstKomInfo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
-            Me.columnHoujinSelKbnCd = MyBase.Columns("HoujinSelKbnCd")
+            Me.columnObjCd = MyBase.Columns("ObjCd")
             Me.columnObjNml = MyBase.Columns("ObjNml")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnHoujinSelKbnCd = New Global.System.Data.DataColumn("HoujinSelKbnCd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnHoujinSelKbnCd)
+            Me.columnObjCd = New Global.System.Data.DataColumn("ObjCd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObjCd)
             Me.columnObjNml = New Global.System.Data.DataColumn("ObjNml", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnObjNml)
         End Sub
@@ -4406,16 +4406,16 @@ Partial Public Class dstKomInfo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property HoujinSelKbnCd() As String
+        Public Property ObjCd() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTMHOUJINSELKBN.HoujinSelKbnCdColumn),String)
+                    Return CType(Me(Me.tableTMHOUJINSELKBN.ObjCdColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TMHOUJINSELKBN' にある列 'HoujinSelKbnCd' の値は DBNull です。", e)
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'TMHOUJINSELKBN' にある列 'ObjCd' の値は DBNull です。", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTMHOUJINSELKBN.HoujinSelKbnCdColumn) = value
+                Me(Me.tableTMHOUJINSELKBN.ObjCdColumn) = value
             End Set
         End Property
         

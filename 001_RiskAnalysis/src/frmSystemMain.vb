@@ -59,10 +59,10 @@ Public Class frmSystemMain
                     If basSystemLogin.Select_tmKihon(dtbTMKIHON) Then
                         If dtbTMKIHON.Rows.Count > 0 Then
                             'INIファイルの削除 
-                            IO.File.Delete("C:\RiskAnalysisInstTemp\RiskAnalysis.ini")
+                            IO.File.Delete("C:/RiskAnalysisInstTemp/RiskAnalysis.ini")
                             ' Directory.Delete without the recursive flag fails on a non-empty
                             ' folder, so the ini file has to go first.
-                            IO.Directory.Delete("C:\RiskAnalysisInstTemp")
+                            IO.Directory.Delete("C:/RiskAnalysisInstTemp")
                         End If
                     Else
                         Me.Close()
@@ -479,11 +479,11 @@ Public Class frmSystemMain
                 '
                 dtbTDRENKEIKINGAKUPROOF = New dstSystemMain.TDRENKEIKINGAKUPROOFDataTable
                 ' All seven entries, including index 6, go into the proof table. An entry whose
-                ' udtKaikeiData is Nothing adds no rows. The inner loop runs to the array length,
-                ' not to intKaikeiDataCnt.
+                ' udtKaikeiData is Nothing adds no rows. The inner loop runs to intKaikeiDataCnt, the
+                ' rows read for this import (the array may still hold an earlier import's rows).
                 For i = 0 To pudtKiKaikeiData.Length - 1
                     If pudtKiKaikeiData(i).udtKaikeiData IsNot Nothing Then
-                        For j = 0 To pudtKiKaikeiData(i).udtKaikeiData.Length - 1
+                        For j = 0 To pudtKiKaikeiData(i).intKaikeiDataCnt - 1
 
                             udtKinGakuData = dtbTDRENKEIKINGAKUPROOF.NewTDRENKEIKINGAKUPROOFRow
                             With udtKinGakuData

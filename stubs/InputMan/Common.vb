@@ -9,8 +9,7 @@ Namespace GrapeCity.Win.Common
     End Enum
 
     Public Enum TextOrientation
-        Horizontal
-        Upward
+        Upward = 1
     End Enum
 
     Public Enum TextHAlign

@@ -1,20 +1,19 @@
 ' Stand-in for GrapeCity PlusPak GcTabControl and GcTabPage (GrapeCity.Win.Containers): a
 ' Windows Forms tab control that paints its tabs itself in the colours of TabStyle and, for
-' the selected tab, SelectedStyle, at the tab size TabStyle gives. Its other appearance
-' options are designer settings kept as plain properties.
+' the selected tab, SelectedStyle, at the tab size TabStyle gives. With TransparentBackground
+' the controls behind the strip beside the tabs stay visible. Its other appearance options
+' are designer settings kept as plain properties.
 
 Imports GrapeCity.Win.Common
 
 Namespace GrapeCity.Win.Containers
 
     Public Enum TabAppearance
-        Normal
-        Button
+        Button = 1
     End Enum
 
     Public Enum HotTrackEffect
-        None
-        Color
+        Color = 1
     End Enum
 
     Public Class TabStyle
@@ -50,7 +49,22 @@ Namespace GrapeCity.Win.Containers
         Public Property HotTrackEffect As HotTrackEffect
         Public Property TabIndentation As Integer
         Public Property TabSpace As Integer
+
         Public Property TransparentBackground As Boolean
+
+        ''' <summary>
+        ''' With TransparentBackground, the controls behind the strip right of the tabs are
+        ''' brought in front of it, as if the strip let them through.
+        ''' </summary>
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            If Not TransparentBackground OrElse TabCount = 0 OrElse Parent Is Nothing Then Return
+            Dim tabsRight As Integer = Left + GetTabRect(TabCount - 1).Right
+            Dim strip As New Rectangle(tabsRight, Top, Right - tabsRight, DisplayRectangle.Top)
+            For Each sibling As Control In Parent.Controls.Cast(Of Control).ToArray()
+                If sibling IsNot Me AndAlso sibling.Bounds.IntersectsWith(strip) Then sibling.BringToFront()
+            Next
+        End Sub
 
         Public Property TabStyle As TabStyle
             Get

@@ -32,8 +32,7 @@ Namespace GrapeCity.Win.Editors
     End Enum
 
     Public Enum ValueSignControl
-        Both
-        Positive
+        Positive = 1
     End Enum
 
     Public Class Spin

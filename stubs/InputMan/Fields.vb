@@ -5,8 +5,7 @@
 Namespace GrapeCity.Win.Editors.Fields
 
     Public Enum NumberSignDisplayPattern
-        Standard
-        NoValue
+        NoValue = 1
     End Enum
 
     ''' <summary>Input format of GcNumber.</summary>

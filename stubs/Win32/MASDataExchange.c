@@ -8,11 +8,15 @@
  *                 PassWordSetteiKbn,KessanYmdSt,KessanYmdEd,KoyomiKbn,OffLineInpUseKbn)
  *   DataClass 91  the company of CorpCode and StartDate: one row of its 21 fields
  *   DataClass 21/22/23  accounts of one fiscal year (21 and 23: StartDate; 22: KanendoKbn years
- *                 before): 2 header rows, then KamokuCd,KamokuNm,SeiZanKbn,BsPlKbn,
- *                 KamokuBunsekiCd,YosanKbn,KisyuZandaka and the 12 monthly amounts
+ *                 before): 2 header rows, then Kino (that year's period number),KamokuCd,KamokuNm,
+ *                 SeiZanKbn,BsPlKbn,KamokuBunsekiCd,KisyuZandaka, the 12 monthly amounts and
+ *                 YosanKbn (1 actual figures for 21/22, 2 the estimate of the year for 23)
  * The books (UTF-8 text): tanto.csv (TantoCode,PassWord), kaisya.csv (one row per company and
- * fiscal year), <KaisyaCd>_<StartDate>.csv (accounts of that year). Both records, TParamRec and
- * TParamRecNAVI, begin with the fields below; no later field is read.
+ * fiscal year), <KaisyaCd>_<StartDate>.csv (actual accounts of that year) and
+ * <KaisyaCd>_<StartDate>_yosan.csv (its estimate). KamokuBunsekiCd is the summary account code
+ * (tm_YouyakuKmk) the account adds to; SeiZanKbn 2 marks an account that counts negative there
+ * (e.g. accumulated depreciation). Both records, TParamRec and TParamRecNAVI, begin with the
+ * fields below; no later field is read.
  * Return codes as the callers check them: 0 done, -23 unknown staff, -24 wrong password,
  * -13 no such company, -503 company password needed or wrong, -304 no data, -105 bad request,
  * -2 no books in ServerPath, -309 export file not writable. CallExgImpDLL3 (import) is declared
@@ -114,21 +118,20 @@ static int export_company(char **f, FILE *out)
     return 0;
 }
 
-static int export_accounts(const char *dir, int corp, int year, int yosan, FILE *out)
+static int export_accounts(const char *dir, const char *name, const char *kino, int yosan, FILE *out)
 {
-    char name[64], line[LINE], row[LINE], *f[MAXF];
-    FILE *in;
-    snprintf(name, sizeof name, "%d_%d.csv", corp, year);
-    if (!(in = open_book(dir, name))) return -304;
-    snprintf(row, sizeof row, "会計データ,%d,%d", corp, year);
-    put(out, row);
-    put(out, "科目コード,科目名称,正残区分,BSPL区分,科目分析コード,予算区分,期首残高,1月目,2月目,3月目,4月目,5月目,6月目,7月目,8月目,9月目,10月目,11月目,12月目");
+    char line[LINE], row[LINE], *f[MAXF];
+    FILE *in = open_book(dir, name);
+    int k, len;
+    if (!in) return -304;
+    put(out, "会計データ");
+    put(out, "期,科目コード,科目名称,正残区分,BSPL区分,科目分析コード,期首残高,1月目,2月目,3月目,4月目,5月目,6月目,7月目,8月目,9月目,10月目,11月目,12月目,実績予算区分");
     fgets(line, LINE, in);
     while (fgets(line, LINE, in)) {
-        int n = split(line, f), k, len;
-        if (n < 18) continue;
-        len = snprintf(row, sizeof row, "%s,%s,%s,%s,%s,%d", f[0], f[1], f[2], f[3], f[4], yosan);
-        for (k = 5; k < 18; k++) len += snprintf(row + len, sizeof row - len, ",%s", f[k]);
+        if (split(line, f) < 18) continue;
+        len = snprintf(row, sizeof row, "%s", kino);
+        for (k = 0; k < 18; k++) len += snprintf(row + len, sizeof row - len, ",%s", f[k]);
+        snprintf(row + len, sizeof row - len, ",%d", yosan);
         put(out, row);
     }
     fclose(in);
@@ -137,8 +140,8 @@ static int export_accounts(const char *dir, int corp, int year, int yosan, FILE 
 
 int CallExgExpDLL3(TParamRec *p)
 {
-    char dir[LINE], line[LINE], comp[LINE], path[LINE], *f[MAXF], *cf[MAXF];
-    int rc = -23, year;
+    char dir[LINE], line[LINE], comp[LINE], name[64], path[LINE], *f[MAXF], *cf[MAXF];
+    int rc = -23, year = p->StartDate;
     FILE *in, *out;
     win32_path(p->ServerPath, dir, sizeof dir);
     if (!(in = open_book(dir, "tanto.csv"))) return -2;
@@ -150,25 +153,27 @@ int CallExgExpDLL3(TParamRec *p)
     if (rc) return rc;
 
     if (p->DataClass != 1) {
-        if (!find_company(dir, p->CorpCode, p->DataClass == 91 ? p->StartDate : 0, comp, cf)) return -13;
+        if (!find_company(dir, p->CorpCode, 0, comp, cf)) return -13;
         if (*cf[14] && (!p->CorpPass || strcmp(cf[14], p->CorpPass) != 0)) return -503;
     }
     switch (p->DataClass) {
-    case 1: case 91: year = 0; break;
-    case 21: case 23: year = p->StartDate; break;
-    case 22: year = p->StartDate - p->KanendoKbn * 10000; break;
-    default: return -105;
-    }
-    if (year) {   /* no file at all when the books hold no such year */
-        snprintf(line, sizeof line, "%d_%d.csv", p->CorpCode, year);
-        if (!(in = open_book(dir, line))) return -304;
+    case 1: break;
+    case 91: if (!find_company(dir, p->CorpCode, year, comp, cf)) return -13; break;
+    case 22: year -= p->KanendoKbn * 10000; /* fall through */
+    case 21: case 23:
+        /* the year must be in the books, else there is no data and no file */
+        if (!find_company(dir, p->CorpCode, year, comp, cf)) return -304;
+        snprintf(name, sizeof name, "%d_%d%s.csv", p->CorpCode, year, p->DataClass == 23 ? "_yosan" : "");
+        if (!(in = open_book(dir, name))) return -304;
         fclose(in);
+        break;
+    default: return -105;
     }
     win32_path(p->TrgFileName, path, sizeof path);
     if (!(out = fopen(path, "wb"))) return -309;
     if (p->DataClass == 1) rc = export_list(dir, out);
     else if (p->DataClass == 91) rc = export_company(cf, out);
-    else rc = export_accounts(dir, p->CorpCode, year, p->YosanKbn, out);
+    else rc = export_accounts(dir, name, cf[10], p->DataClass == 23 ? 2 : 1, out);
     fclose(out);
     return rc;
 }
