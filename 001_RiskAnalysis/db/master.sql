@@ -170,7 +170,7 @@ INSERT INTO tm_Siyouti (ObjCd, ObjNml, ObjNmsl) VALUES
 -- 役職設定 (功績倍率, 功労加算率 %); basOmakaseReport takes the second row (code "2") as the representative
 INSERT INTO tm_YakushokuSettei (YakushokuCd, YakuSyokuNml, KousekiRate, KoroKasanRate) VALUES
  ('1', '会長', 3.00, 30), ('2', '社長', 3.00, 30), ('3', '副社長', 2.50, 30), ('4', '専務取締役', 2.40, 30),
- ('5', '常務取締役', 2.20, 30), ('6', '取締役', 1.80, 30), ('7', '監査役', 1.60, 30);
+ ('5', '常務取締役', 2.20, 30), ('6', '取締役', 1.80, 30), ('7', '監査役', 1.60, 30), ('8', '相談役', 1.50, 30);
 
 -- デフォルト値 (おまかせ提案書: 最終報酬月額 in yen, 功績倍率)
 INSERT INTO tm_DefaultValue (LastHoshuTsukigaku, KousekiRate) VALUES (1000000, 3.00);

@@ -250,7 +250,8 @@ Module basSettings03
 
             File.WriteAllLines(strTmpDirFullPath & "\" & cstrBackupFile, strArray, sjisEnc)
 
-            If blnExistFlg = True Then
+            ' Windows ACLs exist only on Windows, as in frmSettings03.
+            If blnExistFlg = True AndAlso Environment.OSVersion.Platform = PlatformID.Win32NT Then
                 Dim fileinfo As New System.IO.FileInfo(strTmpDirFullPath & "\" & cstrBackupFile)
                 Dim fsec As System.Security.AccessControl.FileSecurity = fileinfo.GetAccessControl()
                 Dim FSAccessRule As System.Security.AccessControl.FileSystemAccessRule = New FileSystemAccessRule("Everyone", FileSystemRights.FullControl, AccessControlType.Allow)

@@ -587,7 +587,7 @@ Partial Public Class dstJigHoshou03
             MyBase.Columns.Add(Me.columnBoka)
             Me.columnJika = New Global.System.Data.DataColumn("Jika", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJika)
-            Me.columnHyoukaWariai = New Global.System.Data.DataColumn("HyoukaWariai", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHyoukaWariai = New Global.System.Data.DataColumn("HyoukaWariai", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyoukaWariai)
         End Sub
         
@@ -717,10 +717,10 @@ Partial Public Class dstJigHoshou03
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property HyoukaWariai() As Decimal
+        Public Property HyoukaWariai() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTDJIGYOSHOBKJKMEI.HyoukaWariaiColumn),Decimal)
+                    Return CType(Me(Me.tableTDJIGYOSHOBKJKMEI.HyoukaWariaiColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'TDJIGYOSHOBKJKMEI' にある列 'HyoukaWariai' の値は DBNull です。", e)
                 End Try

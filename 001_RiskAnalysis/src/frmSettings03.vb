@@ -126,6 +126,8 @@ Public Class frmSettings03
                 System.IO.Directory.CreateDirectory(strBkupDir)
             End If
 
+            ' Windows ACLs exist only on Windows (Mono elsewhere throws PlatformNotSupportedException).
+            If Environment.OSVersion.Platform = PlatformID.Win32NT Then
             Dim dirinfo As New System.IO.DirectoryInfo(strBkupDir)
             Dim ds As System.Security.AccessControl.DirectorySecurity = dirinfo.GetAccessControl()
             Dim fs As New System.Security.AccessControl.FileSystemAccessRule("Everyone", _
@@ -135,6 +137,7 @@ Public Class frmSettings03
                 System.Security.AccessControl.AccessControlType.Allow)
             ds.AddAccessRule(fs)
             dirinfo.SetAccessControl(ds)
+            End If
 
             Dim OpenFileDialog As New SaveFileDialog
 

@@ -36,6 +36,10 @@ Public Class frmSettingsMain
 
         Try
             Me.lblBtnBackColor.BackColor = SetInpAreaBackColor()
+            ' Mono stacks the backing label over the buttons; bring them up as designed.
+            For Each btn As Control In New Control() {Me.cmdRiyosha, Me.cmdZentei, Me.cmdFenraNor, Me.cmdClose, Me.cmdHelp}
+                btn.BringToFront()
+            Next
 
             'ボタン画像設定
             SetButtonImage()

@@ -22,6 +22,7 @@ Namespace DataDynamics.ActiveReports
         Private mintPageNo As Integer
         Private mpgCurrent As Document.Page
         Private mdecPageUsed As Single
+        Private mintColumn As Integer
         Private mblnSub As Boolean
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -99,9 +100,9 @@ Namespace DataDynamics.ActiveReports
         Private Sub NewPage(ByVal row As Object)
             mintPageNo += 1
             mpgCurrent = New Document.Page
-            mdecPageUsed = 0
             PrintSections(Of PageHeader)(row)
             mdecPageUsed = 0
+            mintColumn = 0
         End Sub
 
         Private Sub EndPage()
@@ -121,7 +122,10 @@ Namespace DataDynamics.ActiveReports
 
         Private Sub PrintSection(ByVal s As Section, ByVal row As Object)
             Dim isBody As Boolean = Not (TypeOf s Is PageHeader OrElse TypeOf s Is PageFooter)
-            If isBody AndAlso Not mblnSub AndAlso mdecPageUsed > 0 AndAlso mdecPageUsed + s.Height > BodyHeight() Then
+            ' Details with ColumnCount > 1 share one band height per ColumnCount records.
+            Dim columns As Integer = If(TypeOf s Is Detail, Math.Max(1, DirectCast(s, Detail).ColumnCount), 1)
+            Dim newBand As Boolean = isBody AndAlso (columns = 1 OrElse mintColumn Mod columns = 0)
+            If newBand AndAlso Not mblnSub AndAlso mdecPageUsed > 0 AndAlso mdecPageUsed + s.Height > BodyHeight() Then
                 EndPage()
                 NewPage(row)
             End If
@@ -134,7 +138,8 @@ Namespace DataDynamics.ActiveReports
             Next
             s.OnFormat()
             mpgCurrent.Lines.AddRange(s.Render())
-            If isBody Then mdecPageUsed += s.Height
+            If newBand Then mdecPageUsed += s.Height
+            mintColumn = If(TypeOf s Is Detail, mintColumn + 1, 0)
         End Sub
 
         Private Sub Bind(ByVal s As Section, ByVal row As Object)

@@ -850,12 +850,14 @@ Namespace C1.Win.C1FlexGrid
             ed.Focus()
             HookKeys(ed, True)
             AddHandler ed.Leave, AddressOf Editor_Leave
+            ' A typed character replaces the editor's text as if typed into it, so editors that
+            ' parse their text as it changes see it arrive the same way.
             Dim tb As TextBoxBase = TryCast(ed, TextBoxBase)
-            If typed.HasValue Then
+            If tb IsNot Nothing Then tb.SelectAll()
+            If typed.HasValue AndAlso tb IsNot Nothing Then
+                tb.SelectedText = typed.Value
+            ElseIf typed.HasValue Then
                 ed.Text = typed.Value
-                If tb IsNot Nothing Then tb.SelectionStart = tb.TextLength
-            ElseIf tb IsNot Nothing Then
-                tb.SelectAll()
             End If
             Return True
         End Function

@@ -68,15 +68,31 @@ Namespace GrapeCity.Win.Editors
             End Set
         End Property
 
+        Private mSelectOnMouseUp As Boolean
+
         Protected Overrides Sub OnEnter(ByVal e As EventArgs)
             MyBase.OnEnter(e)
             If SelectsAllOnEnter Then SelectAll()
+            ' A click that gives the focus moves the caret after this; the first mouse-up before
+            ' any key selects again.
+            mSelectOnMouseUp = SelectsAllOnEnter
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+            mSelectOnMouseUp = False
+            MyBase.OnKeyDown(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            If mSelectOnMouseUp Then SelectAll()
+            mSelectOnMouseUp = False
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
     End Class

@@ -1,7 +1,7 @@
 ' Stand-in for GrapeCity InputMan GcDate: a text box holding a Date? Value, shown in the format
 ' of its DisplayFields and, while it has the focus, of its Fields (year, month, day and literal
 ' fields). Typed text with a year, a month and a day in that order becomes the Value
-' (ValueChanged) when it is a date within MinDate..MaxDate.
+' (ValueChanged) when it is a date within MinDate..MaxDate. The value starts at today.
 
 Imports System.ComponentModel
 Imports System.Text.RegularExpressions
@@ -12,7 +12,7 @@ Namespace GrapeCity.Win.Editors
     Public Class GcDate
         Inherits EditBase
 
-        Private mValue As Date?
+        Private mValue As Date? = Date.Today
         Private mShowing As Boolean
         Private mEditing As Boolean
 
@@ -23,6 +23,11 @@ Namespace GrapeCity.Win.Editors
 
         Public Sub New(ByVal container As IContainer)
             container.Add(Me)
+        End Sub
+
+        ''' <summary>The designer has set the fields: show the value in their format.</summary>
+        Public Overrides Sub EndInit()
+            SetValue(mValue, True)
         End Sub
 
         Public ReadOnly Property Fields As New List(Of DateField)

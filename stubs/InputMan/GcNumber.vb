@@ -1,7 +1,8 @@
 ' Stand-in for GrapeCity InputMan GcNumber: a text box holding a Decimal? Value. It shows the
 ' value in the format of its DisplayFields and, while it has the focus, in the format of its
 ' Fields; typed text is parsed into Value (ValueChanged) within MinValue..MaxValue and the
-' digit counts of Fields. Values set from code are brought into MinValue..MaxValue.
+' digit counts of Fields. Values set from code are brought into MinValue..MaxValue. The value
+' starts at 0.
 
 Imports System.ComponentModel
 Imports System.Globalization
@@ -12,7 +13,7 @@ Namespace GrapeCity.Win.Editors
     Public Class GcNumber
         Inherits EditBase
 
-        Private mValue As Decimal?
+        Private mValue As Decimal? = 0D
         Private mShowing As Boolean
         Private mEditing As Boolean
         Private mEdited As Boolean
@@ -20,10 +21,17 @@ Namespace GrapeCity.Win.Editors
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            ShowValue()
         End Sub
 
         Public Sub New(ByVal container As IContainer)
+            Me.New()
             container.Add(Me)
+        End Sub
+
+        ''' <summary>The designer has set the fields: show the value in their format.</summary>
+        Public Overrides Sub EndInit()
+            ShowValue()
         End Sub
 
         Public ReadOnly Property Fields As New NumberFields

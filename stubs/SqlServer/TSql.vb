@@ -10,16 +10,26 @@ Namespace SqlServerStandIn
 
     Public Module TSql
 
-        ''' <summary>Splits a batch at top-level semicolons, skipping quotes, brackets and comments.</summary>
+        ''' <summary>Splits a batch at top-level semicolons, and before a top-level INSERT, DELETE or UPDATE
+        ''' that follows other text (T-SQL needs no separator), skipping quotes, brackets and comments.</summary>
         Public Function SplitStatements(ByVal vstrSql As String) As List(Of String)
             Dim result As New List(Of String)
             Dim start As Integer = 0
             Dim i As Integer = 0
+            Dim depth As Integer = 0
             While i < vstrSql.Length
                 i = SkipLiteral(vstrSql, i)
                 If i < vstrSql.Length AndAlso vstrSql(i) = ";"c Then
                     result.Add(vstrSql.Substring(start, i - start))
                     start = i + 1
+                ElseIf i < vstrSql.Length AndAlso vstrSql(i) = "("c Then
+                    depth += 1
+                ElseIf i < vstrSql.Length AndAlso vstrSql(i) = ")"c Then
+                    depth -= 1
+                ElseIf depth = 0 AndAlso i > start AndAlso Char.IsWhiteSpace(vstrSql(i - 1)) AndAlso vstrSql.Substring(start, i - start).Trim() <> "" _
+                       AndAlso Regex.IsMatch(vstrSql.Substring(i), "^(INSERT|DELETE|UPDATE)\b", RegexOptions.IgnoreCase) Then
+                    result.Add(vstrSql.Substring(start, i - start))
+                    start = i
                 End If
                 i += 1
             End While

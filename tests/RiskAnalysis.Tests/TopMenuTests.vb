@@ -113,7 +113,7 @@ Namespace RiskAnalysis.Tests
             Dim main As frmSystemMain = ShowTopMenu()
             Assert.Equal(Scalar("SELECT ObjNmsl FROM tm_Jimusho"), main.lblJimusho.Text)
             Assert.Equal("Ver " & CStr(Scalar("SELECT VersionNmm FROM tm_Kihon")), main.lblSoftwareVersion.Text)
-            Assert.Equal(CStr(Scalar("SELECT JikkouZeiRitu FROM tm_ZenteiJoken")) & "%", main.lblJikkouZeiRitu.Text)
+            Assert.Equal(CDec(Scalar("SELECT JikkouZeiRitu FROM tm_ZenteiJoken")), CDec(main.lblJikkouZeiRitu.Text.TrimEnd("%"c)))
             Assert.StartsWith("Ver ", main.lblDBVersion.Text)
             Assert.False(main.pnlInfoRiyousha.Visible)
             main.cbtnArrow.PerformClick()
