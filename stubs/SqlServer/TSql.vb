@@ -27,7 +27,8 @@ Namespace SqlServerStandIn
                 ElseIf i < vstrSql.Length AndAlso vstrSql(i) = ")"c Then
                     depth -= 1
                 ElseIf depth = 0 AndAlso i > start AndAlso Char.IsWhiteSpace(vstrSql(i - 1)) AndAlso vstrSql.Substring(start, i - start).Trim() <> "" _
-                       AndAlso Regex.IsMatch(vstrSql.Substring(i), "^(INSERT|DELETE|UPDATE)\b", RegexOptions.IgnoreCase) Then
+                       AndAlso Regex.IsMatch(vstrSql.Substring(i), "^(INSERT|DELETE|UPDATE)\b", RegexOptions.IgnoreCase) _
+                       AndAlso Not Regex.IsMatch(StripComments(vstrSql.Substring(start, i - start)), "^\s*WITH\b", RegexOptions.IgnoreCase) Then
                     result.Add(vstrSql.Substring(start, i - start))
                     start = i
                 End If
