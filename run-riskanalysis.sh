@@ -20,6 +20,8 @@ if ! (exec 3<>/dev/tcp/127.0.0.1/$port) 2>/dev/null; then
   for i in $(seq 1 100); do grep -q ready "$home/sqlserver.log" 2>/dev/null && break; sleep 0.2; done
 fi
 cd "$home"
+# The help file App.config names is relative to the working folder.
+ln -sfn "$repo/001_RiskAnalysis/src/bin/Debug/net48/Help" "$home/Help"
 export MONO_IOMAP=all
 exe="$repo/001_RiskAnalysis/src/bin/Debug/net48/RiskAnalysis.exe"
 # The process is named after the binary that runs it: run mono under the name RiskAnalysis, as the

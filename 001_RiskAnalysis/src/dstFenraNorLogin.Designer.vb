@@ -163,11 +163,11 @@ Partial Public Class dstFenraNorLogin
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NxRenkeiDir() As String
             Get
-                Try 
+                If Me.IsNull(Me.tableTMFENRANORKANKYO.NxRenkeiDirColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableTMFENRANORKANKYO.NxRenkeiDirColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TMFENRANORKANKYO' にある列 'NxRenkeiDir' の値は DBNull です。", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableTMFENRANORKANKYO.NxRenkeiDirColumn) = value
@@ -178,11 +178,11 @@ Partial Public Class dstFenraNorLogin
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NaviRenkeiDir() As String
             Get
-                Try 
+                If Me.IsNull(Me.tableTMFENRANORKANKYO.NaviRenkeiDirColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableTMFENRANORKANKYO.NaviRenkeiDirColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TMFENRANORKANKYO' にある列 'NaviRenkeiDir' の値は DBNull です。", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableTMFENRANORKANKYO.NaviRenkeiDirColumn) = value

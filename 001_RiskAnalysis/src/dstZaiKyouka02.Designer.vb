@@ -2769,11 +2769,8 @@ Partial Public Class dstZaiKyouka02
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property YouyakuKmkCd() As String
             Get
-                Try 
-                    Return CType(Me(Me.tableTDZAIKYOUKACALCRIEKI.YouyakuKmkCdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TDZAIKYOUKACALCRIEKI' にある列 'YouyakuKmkCd' の値は DBNull です。", e)
-                End Try
+                If Me.IsNull(Me.tableTDZAIKYOUKACALCRIEKI.YouyakuKmkCdColumn) Then Return String.Empty
+                Return CType(Me(Me.tableTDZAIKYOUKACALCRIEKI.YouyakuKmkCdColumn),String)
             End Get
             Set
                 Me(Me.tableTDZAIKYOUKACALCRIEKI.YouyakuKmkCdColumn) = value
@@ -2784,11 +2781,8 @@ Partial Public Class dstZaiKyouka02
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ZaiUniqueKmkCd() As String
             Get
-                Try 
-                    Return CType(Me(Me.tableTDZAIKYOUKACALCRIEKI.ZaiUniqueKmkCdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TDZAIKYOUKACALCRIEKI' にある列 'ZaiUniqueKmkCd' の値は DBNull です。", e)
-                End Try
+                If Me.IsNull(Me.tableTDZAIKYOUKACALCRIEKI.ZaiUniqueKmkCdColumn) Then Return String.Empty
+                Return CType(Me(Me.tableTDZAIKYOUKACALCRIEKI.ZaiUniqueKmkCdColumn),String)
             End Get
             Set
                 Me(Me.tableTDZAIKYOUKACALCRIEKI.ZaiUniqueKmkCdColumn) = value
@@ -3863,11 +3857,8 @@ Partial Public Class dstZaiKyouka02
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property YouyakuKmkCd() As String
             Get
-                Try 
-                    Return CType(Me(Me.tableTDZAIKYOUKACALCSIMULATION.YouyakuKmkCdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TDZAIKYOUKACALCSIMULATION' にある列 'YouyakuKmkCd' の値は DBNull です。", e)
-                End Try
+                If Me.IsNull(Me.tableTDZAIKYOUKACALCSIMULATION.YouyakuKmkCdColumn) Then Return String.Empty
+                Return CType(Me(Me.tableTDZAIKYOUKACALCSIMULATION.YouyakuKmkCdColumn),String)
             End Get
             Set
                 Me(Me.tableTDZAIKYOUKACALCSIMULATION.YouyakuKmkCdColumn) = value
@@ -3878,11 +3869,8 @@ Partial Public Class dstZaiKyouka02
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ZaiUniqueKmkCd() As String
             Get
-                Try 
-                    Return CType(Me(Me.tableTDZAIKYOUKACALCSIMULATION.ZaiUniqueKmkCdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TDZAIKYOUKACALCSIMULATION' にある列 'ZaiUniqueKmkCd' の値は DBNull です。", e)
-                End Try
+                If Me.IsNull(Me.tableTDZAIKYOUKACALCSIMULATION.ZaiUniqueKmkCdColumn) Then Return String.Empty
+                Return CType(Me(Me.tableTDZAIKYOUKACALCSIMULATION.ZaiUniqueKmkCdColumn),String)
             End Get
             Set
                 Me(Me.tableTDZAIKYOUKACALCSIMULATION.ZaiUniqueKmkCdColumn) = value
@@ -4403,11 +4391,8 @@ Partial Public Class dstZaiKyouka02
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ZaiUniqueKmkCd() As String
             Get
-                Try 
-                    Return CType(Me(Me.tableTDZAIKYOUKACALCHENREIGAKU.ZaiUniqueKmkCdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TDZAIKYOUKACALCHENREIGAKU' にある列 'ZaiUniqueKmkCd' の値は DBNull です。", e)
-                End Try
+                If Me.IsNull(Me.tableTDZAIKYOUKACALCHENREIGAKU.ZaiUniqueKmkCdColumn) Then Return String.Empty
+                Return CType(Me(Me.tableTDZAIKYOUKACALCHENREIGAKU.ZaiUniqueKmkCdColumn),String)
             End Get
             Set
                 Me(Me.tableTDZAIKYOUKACALCHENREIGAKU.ZaiUniqueKmkCdColumn) = value
@@ -4916,11 +4901,8 @@ Partial Public Class dstZaiKyouka02
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ZaiUniqueKmkCd() As String
             Get
-                Try 
-                    Return CType(Me(Me.tableTDZAIKYOUKACALCSAGAKU.ZaiUniqueKmkCdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TDZAIKYOUKACALCSAGAKU' にある列 'ZaiUniqueKmkCd' の値は DBNull です。", e)
-                End Try
+                If Me.IsNull(Me.tableTDZAIKYOUKACALCSAGAKU.ZaiUniqueKmkCdColumn) Then Return String.Empty
+                Return CType(Me(Me.tableTDZAIKYOUKACALCSAGAKU.ZaiUniqueKmkCdColumn),String)
             End Get
             Set
                 Me(Me.tableTDZAIKYOUKACALCSAGAKU.ZaiUniqueKmkCdColumn) = value
@@ -5470,11 +5452,8 @@ Partial Public Class dstZaiKyouka02
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property YouyakuKmkCd() As String
             Get
-                Try 
-                    Return CType(Me(Me.tableTDZAIKYOUKACALCKAIYAKU.YouyakuKmkCdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TDZAIKYOUKACALCKAIYAKU' にある列 'YouyakuKmkCd' の値は DBNull です。", e)
-                End Try
+                If Me.IsNull(Me.tableTDZAIKYOUKACALCKAIYAKU.YouyakuKmkCdColumn) Then Return String.Empty
+                Return CType(Me(Me.tableTDZAIKYOUKACALCKAIYAKU.YouyakuKmkCdColumn),String)
             End Get
             Set
                 Me(Me.tableTDZAIKYOUKACALCKAIYAKU.YouyakuKmkCdColumn) = value
@@ -5485,11 +5464,8 @@ Partial Public Class dstZaiKyouka02
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ZaiUniqueKmkCd() As String
             Get
-                Try 
-                    Return CType(Me(Me.tableTDZAIKYOUKACALCKAIYAKU.ZaiUniqueKmkCdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'TDZAIKYOUKACALCKAIYAKU' にある列 'ZaiUniqueKmkCd' の値は DBNull です。", e)
-                End Try
+                If Me.IsNull(Me.tableTDZAIKYOUKACALCKAIYAKU.ZaiUniqueKmkCdColumn) Then Return String.Empty
+                Return CType(Me(Me.tableTDZAIKYOUKACALCKAIYAKU.ZaiUniqueKmkCdColumn),String)
             End Get
             Set
                 Me(Me.tableTDZAIKYOUKACALCKAIYAKU.ZaiUniqueKmkCdColumn) = value

@@ -41,6 +41,12 @@ Partial Class frmAnalysisMain
         Me.M2Item2_1_2 = New System.Windows.Forms.ToolStripMenuItem
         Me.M2Item2_2 = New System.Windows.Forms.ToolStripMenuItem
         Me.M2Item2_2_1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.M2Item2_1_3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.M2Item2_1_4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.M2Item2_3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.M2Item2_3_1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.M2Item2_3_2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.M2Item2_3_3 = New System.Windows.Forms.ToolStripMenuItem
         Me.M2Item3 = New System.Windows.Forms.ToolStripMenuItem
         Me.M2Item3_1 = New System.Windows.Forms.ToolStripMenuItem
         Me.M2Item3_2 = New System.Windows.Forms.ToolStripMenuItem
@@ -144,7 +150,7 @@ Partial Class frmAnalysisMain
         'M2Item2
         '
         Me.M2Item2.BackColor = System.Drawing.SystemColors.Control
-        Me.M2Item2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.M2Item2_1, Me.M2Item2_2})
+        Me.M2Item2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.M2Item2_1, Me.M2Item2_2, Me.M2Item2_3})
         Me.M2Item2.ForeColor = System.Drawing.Color.Black
         Me.M2Item2.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.M2Item2.Name = "M2Item2"
@@ -153,7 +159,7 @@ Partial Class frmAnalysisMain
         '
         'M2Item2_1
         '
-        Me.M2Item2_1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.M2Item2_1_1, Me.M2Item2_1_2})
+        Me.M2Item2_1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.M2Item2_1_1, Me.M2Item2_1_2, Me.M2Item2_1_3, Me.M2Item2_1_4})
         Me.M2Item2_1.Name = "M2Item2_1"
         Me.M2Item2_1.Size = New System.Drawing.Size(170, 22)
         Me.M2Item2_1.Text = "事業継続保障対策"
@@ -182,6 +188,43 @@ Partial Class frmAnalysisMain
         Me.M2Item2_2_1.Name = "M2Item2_2_1"
         Me.M2Item2_2_1.Size = New System.Drawing.Size(134, 22)
         Me.M2Item2_2_1.Text = "功績倍率法"
+        '
+        'M2Item2_1_3
+        '
+        Me.M2Item2_1_3.Name = "M2Item2_1_3"
+        Me.M2Item2_1_3.Size = New System.Drawing.Size(134, 22)
+        Me.M2Item2_1_3.Text = "簡易式"
+        '
+        'M2Item2_1_4
+        '
+        Me.M2Item2_1_4.Name = "M2Item2_1_4"
+        Me.M2Item2_1_4.Size = New System.Drawing.Size(134, 22)
+        Me.M2Item2_1_4.Text = "役員ごとの必要保障額"
+        '
+        'M2Item2_3
+        '
+        Me.M2Item2_3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.M2Item2_3_1, Me.M2Item2_3_2, Me.M2Item2_3_3})
+        Me.M2Item2_3.Name = "M2Item2_3"
+        Me.M2Item2_3.Size = New System.Drawing.Size(170, 22)
+        Me.M2Item2_3.Text = "財務強化対策"
+        '
+        'M2Item2_3_1
+        '
+        Me.M2Item2_3_1.Name = "M2Item2_3_1"
+        Me.M2Item2_3_1.Size = New System.Drawing.Size(134, 22)
+        Me.M2Item2_3_1.Text = "簡易式"
+        '
+        'M2Item2_3_2
+        '
+        Me.M2Item2_3_2.Name = "M2Item2_3_2"
+        Me.M2Item2_3_2.Size = New System.Drawing.Size(134, 22)
+        Me.M2Item2_3_2.Text = "保険加入シミュレーション"
+        '
+        'M2Item2_3_3
+        '
+        Me.M2Item2_3_3.Name = "M2Item2_3_3"
+        Me.M2Item2_3_3.Size = New System.Drawing.Size(134, 22)
+        Me.M2Item2_3_3.Text = "戦略資金の算定"
         '
         'M2Item3
         '
@@ -390,6 +433,12 @@ Partial Class frmAnalysisMain
     Friend WithEvents M2Item2_1_2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents M2Item2_2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents M2Item2_2_1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M2Item2_1_3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M2Item2_1_4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M2Item2_3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M2Item2_3_1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M2Item2_3_2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M2Item2_3_3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmdMenu2 As GrapeCity.Win.Buttons.GcDropDownButton
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents M1Item2 As System.Windows.Forms.ToolStripMenuItem

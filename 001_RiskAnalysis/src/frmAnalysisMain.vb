@@ -30,6 +30,7 @@ Public Class frmAnalysisMain
     Private Const mcstrFrmNameZaiKyouka01 As String = "frmZaiKyouka01"
     Private Const mcstrFrmNameZaiKyouka02 As String = "frmZaiKyouka02"
     Private Const mcstrFrmNameZaiKyouka03 As String = "frmZaiKyouka03"
+    Private Const mcstrFrmNameYakuinHoshou As String = "frmYakuinHoshou"
     Private Const mcstrFrmNameJisyakabuGaisan As String = "frmKabuGaisan"
     Private Const mcstrFrmNameTeianReport As String = "frmTeianReport"
 
@@ -697,6 +698,116 @@ Public Class frmAnalysisMain
 
             Common.pstrDspOperation = "役員退職金対策 ＞ "
             Call LoadForm(mobjDspForm, enDspFormType.PnlMain, mcstrFrmNameTaishoku01, fpParams)
+            If mstrSimulationStartKbnCd.Equals("2") Then
+                Call SimulationTopSetEnabled(True)
+            End If
+
+        Catch exp As Exception
+
+            Common.ShowExErrorMsg(exp)
+
+        End Try
+
+    End Sub
+
+    '   機能      : 「対策」> 「事業継続保障対策」> 「簡易式」選択時処理
+    '   返り値    : なし
+    '   機能説明  :
+    '   備考      : 
+    Public Sub M2Item2_1_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M2Item2_1_3.Click
+
+        Try
+
+            Common.pstrDspOperation = mcstrProcNameJigHosho & " ＞ "
+            Call LoadForm(mobjDspForm, enDspFormType.PnlMain, mcstrFrmNameJigHoshou01, fpParams)
+            If mstrSimulationStartKbnCd.Equals("2") Then
+                Call SimulationTopSetEnabled(True)
+            End If
+
+        Catch exp As Exception
+
+            Common.ShowExErrorMsg(exp)
+
+        End Try
+
+    End Sub
+
+    '   機能      : 「対策」> 「事業継続保障対策」> 「役員ごとの必要保障額」選択時処理
+    '   返り値    : なし
+    '   機能説明  :
+    '   備考      : 
+    Public Sub M2Item2_1_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M2Item2_1_4.Click
+
+        Try
+
+            Common.pstrDspOperation = mcstrProcNameJigHosho & " ＞ "
+            Call LoadForm(mobjDspForm, enDspFormType.PnlMain, mcstrFrmNameYakuinHoshou, fpParams)
+            If mstrSimulationStartKbnCd.Equals("2") Then
+                Call SimulationTopSetEnabled(True)
+            End If
+
+        Catch exp As Exception
+
+            Common.ShowExErrorMsg(exp)
+
+        End Try
+
+    End Sub
+
+    '   機能      : 「対策」> 「財務強化対策」> 「簡易式」選択時処理
+    '   返り値    : なし
+    '   機能説明  :
+    '   備考      : 
+    Public Sub M2Item2_3_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M2Item2_3_1.Click
+
+        Try
+
+            Common.pstrDspOperation = mcstrProcNameZaiKyouka & " ＞ "
+            Call LoadForm(mobjDspForm, enDspFormType.PnlMain, mcstrFrmNameZaiKyouka01, fpParams)
+            If mstrSimulationStartKbnCd.Equals("2") Then
+                Call SimulationTopSetEnabled(True)
+            End If
+
+        Catch exp As Exception
+
+            Common.ShowExErrorMsg(exp)
+
+        End Try
+
+    End Sub
+
+    '   機能      : 「対策」> 「財務強化対策」> 「保険加入シミュレーション」選択時処理
+    '   返り値    : なし
+    '   機能説明  :
+    '   備考      : 
+    Public Sub M2Item2_3_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M2Item2_3_2.Click
+
+        Try
+
+            Common.pstrDspOperation = mcstrProcNameZaiKyouka & " ＞ "
+            Call LoadForm(mobjDspForm, enDspFormType.PnlMain, mcstrFrmNameZaiKyouka02, fpParams)
+            If mstrSimulationStartKbnCd.Equals("2") Then
+                Call SimulationTopSetEnabled(True)
+            End If
+
+        Catch exp As Exception
+
+            Common.ShowExErrorMsg(exp)
+
+        End Try
+
+    End Sub
+
+    '   機能      : 「対策」> 「財務強化対策」> 「戦略資金の算定」選択時処理
+    '   返り値    : なし
+    '   機能説明  :
+    '   備考      : 
+    Public Sub M2Item2_3_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M2Item2_3_3.Click
+
+        Try
+
+            Common.pstrDspOperation = mcstrProcNameZaiKyouka & " ＞ "
+            Call LoadForm(mobjDspForm, enDspFormType.PnlMain, mcstrFrmNameZaiKyouka03, fpParams)
             If mstrSimulationStartKbnCd.Equals("2") Then
                 Call SimulationTopSetEnabled(True)
             End If

@@ -52,7 +52,7 @@ Partial Class frmInputCorpPass
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmInputCorpPass"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "リスク分析シミュレーション"
         Me.ResumeLayout(False)
         Me.PerformLayout()

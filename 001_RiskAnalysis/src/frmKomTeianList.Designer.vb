@@ -89,7 +89,7 @@ Partial Class frmKomTeianList
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmKomTeianList"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -68,6 +68,8 @@ Namespace GrapeCity.Win.Editors
                     item.SubItems.AddRange(row.ItemArray.Select(Function(v) New SubItem With {.Value = v}).ToArray())
                     Items.Add(item)
                 Next
+                ' A bound list selects its first row, as a bound ComboBox does.
+                If Items.Count > 0 Then SelectedIndex = 0
             End Set
         End Property
 

@@ -59,16 +59,26 @@ Namespace RiskAnalysis.Tests
         End Function
 
         ' Runs vRun; each modal window that comes up meanwhile is handed, in turn, to the next step.
+        ' A window beyond the steps, or a step that throws, is cancelled and fails the test.
         Private Shared Sub Answer(ByVal vRun As Action, ByVal ParamArray vSteps() As Action(Of Form))
             Dim seen As New List(Of Form)
+            Dim failure As String = Nothing
             Dim idle As EventHandler = Sub(s, e)
-                                           If seen.Count >= vSteps.Length Then Return
                                            For Each f As Form In Application.OpenForms
                                                If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) Then
                                                    Dim fm As Form = f
-                                                   Dim stp As Action(Of Form) = vSteps(seen.Count)
+                                                   Dim stp As Action(Of Form) = If(seen.Count < vSteps.Length, vSteps(seen.Count), Nothing)
                                                    seen.Add(f)
-                                                   f.BeginInvoke(Sub() stp(fm))
+                                                   f.BeginInvoke(Sub()
+                                                                     Try
+                                                                         If stp Is Nothing Then Throw New Exception("unexpected window")
+                                                                         stp(fm)
+                                                                     Catch ex As Exception
+                                                                         failure = If(failure, fm.GetType().Name & " " & fm.Text & " " & _
+                                                                             CStr(fm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(fm)) & ": " & ex.Message)
+                                                                         fm.DialogResult = DialogResult.Cancel
+                                                                     End Try
+                                                                 End Sub)
                                                    Return
                                                End If
                                            Next
@@ -79,6 +89,7 @@ Namespace RiskAnalysis.Tests
             Finally
                 RemoveHandler Application.Idle, idle
             End Try
+            Assert.Null(failure)
             Assert.Equal(vSteps.Length, seen.Count)
         End Sub
 
@@ -141,6 +152,50 @@ Namespace RiskAnalysis.Tests
             Assert.Equal(12L, CLng(Scalar("SELECT RenKeiMonthTouKi FROM td_RenkeiKiMonth" & where)))
         End Sub
 
+        Private Shared ReadOnly mstrBooks As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/Win32/books"))
+
+        Private Shared Function Login(ByVal vstrPassword As String) As Action(Of Form)
+            Return Sub(f)
+                       Dim l As frmFenraNorLogin = DirectCast(f, frmFenraNorLogin)
+                       l.chkSaveLoginCd.Checked = False
+                       l.txtLoginUserId.Text = "1001"
+                       l.txtPassword.Text = vstrPassword
+                       l.cmdOk.PerformClick()
+                   End Sub
+        End Function
+
+        <Fact>
+        Public Sub NewFileFromFenraNorImportsTheChosenClientsBooks()
+            SetFenraNor(mstrBooks)
+            Dim main As frmSystemMain = ShowTopMenu()
+            Answer(Sub() main.cmdNewFile.PerformClick(), _
+                   Login("pass1001"), _
+                   Sub(f) DirectCast(f, frmFenraNorKomList).cmdOK.PerformClick(), _
+                   Sub(f)
+                       DirectCast(f, frmTeianName).txtTeianName.Text = "J3連携"
+                       DirectCast(f, frmTeianName).cmdOk.PerformClick()
+                   End Sub)
+            Dim p As FormParams = OpenAnalysis().fpParams
+            Assert.Equal("101", p.strKomonsakiCd)
+            Assert.Equal("株式会社サンプル商事", p.strKomonsakiNm)
+            Dim where As String = " WHERE LicenseNo = '" & p.strLicenseNo & "' AND BunsekiRenban = " & p.decBunsekiRenban
+            Assert.Equal("0", Scalar("SELECT FenraNorKbnCd FROM td_BunsekiH" & where))
+            Assert.Equal(13L, CLng(Scalar("SELECT RenKeiKiNoTouKi FROM td_RenkeiKiMonth" & where)))
+            Assert.Equal(6L, CLng(Scalar("SELECT COUNT(DISTINCT KiSuu) FROM td_RenkeiKingakuProof" & where)))
+            Assert.True(CInt(Scalar("SELECT COUNT(*) FROM td_RenkeiKingaku" & where)) > 0)
+        End Sub
+
+        <Fact>
+        Public Sub FenraNorLoginRefusesAWrongPassword()
+            SetFenraNor(mstrBooks)
+            Dim f As New frmFenraNorLogin
+            f.Show()
+            Common.pblnFenraNorLoginRes = False
+            Answer(Sub() Login("wrong")(f), Reply(DialogResult.OK))
+            Assert.False(Common.pblnFenraNorLoginRes)
+            Assert.True(f.Visible)
+        End Sub
+
         ' Picks the analysis p in frmKomTeianList (client found by its name), then OK.
         Private Shared Function Pick(ByVal p As FormParams) As Action(Of Form)
             Return Sub(f)
@@ -174,6 +229,31 @@ Namespace RiskAnalysis.Tests
                 Dim sql As String = "SELECT COUNT(*) FROM " & t & " WHERE LicenseNo = '" & p.strLicenseNo & "' AND BunsekiRenban = "
                 Assert.Equal(CInt(Scalar(sql & org.decBunsekiRenban)), CInt(Scalar(sql & p.decBunsekiRenban)))
             Next
+        End Sub
+
+        <Fact>
+        Public Sub CopyThatFailsHalfwayLeavesNoNewAnalysis()
+            Dim org As FormParams = TestData.NewManualAnalysis("J5失敗元" & Now.Ticks)
+            TestData.RegisterClient(org, "J5失敗" & Now.Ticks)
+            Dim main As frmSystemMain = ShowTopMenu()
+            ' a stray month row under the number the copy will get makes its td_RenkeiKiMonth insert fail
+            Dim nextNo As Long = CLng(Scalar("SELECT MAX(BunsekiRenban) FROM td_BunsekiH WHERE LicenseNo = '" & org.strLicenseNo & "'")) + 1
+            Dim where As String = " WHERE LicenseNo = '" & org.strLicenseNo & "' AND BunsekiRenban = " & nextNo
+            Exec("INSERT INTO td_RenkeiKiMonth (LicenseNo, BunsekiRenban) VALUES ('" & org.strLicenseNo & "', " & nextNo & ")")
+            Try
+                Answer(Sub() main.cmdCopyFile.PerformClick(), _
+                       Pick(org), _
+                       Sub(f)
+                           DirectCast(f, frmTeianName).txtTeianNameNew.Text = "J5失敗複写"
+                           DirectCast(f, frmTeianName).cmdOk.PerformClick()
+                       End Sub, _
+                       Reply(DialogResult.OK))
+            Finally
+                Exec("DELETE FROM td_RenkeiKiMonth" & where)
+            End Try
+            Assert.Null(OpenAnalysis())
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM td_BunsekiH" & where)))
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM td_RenkeiKomonSaki" & where)))
         End Sub
 
         <Fact>
@@ -213,11 +293,11 @@ Namespace RiskAnalysis.Tests
         End Sub
 
         <Fact>
-        Public Sub ClientSearchListsRegisteredClientsOnlyAndFiltersByNameOrCode()
+        Public Sub ClientSearchListsRegisteredClientsOnlyAndFiltersByName()
             Dim name As String = "K検索" & Now.Ticks
             Dim reg As FormParams = TestData.NewManualAnalysis("登録済")
             TestData.RegisterClient(reg, name)
-            Dim bare As FormParams = TestData.NewManualAnalysis("未登録")
+            TestData.NewManualAnalysis("未登録")
             Dim dt As dstKomSearch.KOMONSAKIDataTable = Nothing
             Assert.True(basKomSearch.Select_Komonsaki(TestData.LicenseNo, name.Substring(1), dt))
             Assert.Equal(1, dt.Count)
