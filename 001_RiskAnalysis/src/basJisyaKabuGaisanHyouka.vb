@@ -22,6 +22,14 @@ Friend Module basJisyaKabuGaisanHyouka
         '列名で帳票用テーブルへ移す
         dtRtn.Load(dtJisyaKabu.CreateDataReader())
 
+        '金額は円で保存されているため、他の帳票と同じく千円単位（単位項目コード "2" 固定）に換算する
+        For Each dr As DataRow In dtRtn.Rows
+            For Each strCol As String In {"Sisan", "Husai", "Sihon", "TotiBoka", "TotiJika", "EtcBoka", "EtcJika", "Hukumieki1", "Hukumieki2", "Houjinzei2", _
+                                          "ResultHukumieki", "ResultHoujinzeiHukumieki", "ResultJikaGaisan1", "ResultJikaGaisan2", "ResultKabuHyouka1", "ResultKabuHyouka2"}
+                If Not IsDBNull(dr(strCol)) Then dr(strCol) = Common.ChgTaniKingaku(CDec(dr(strCol)), "2")
+            Next
+        Next
+
         Return dtRtn
 
     End Function

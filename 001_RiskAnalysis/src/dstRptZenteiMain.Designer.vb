@@ -1027,6 +1027,7 @@ Partial Public Class dstRptZenteiMain
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property SeturituYmd() As String
             Get
+                If Me.IsNull(Me.tableTDRENKEIHOUJIN.SeturituYmdColumn) Then Return String.Empty
                 Return CType(Me(Me.tableTDRENKEIHOUJIN.SeturituYmdColumn),String)
             End Get
             Set

@@ -38,6 +38,13 @@ Partial Public Class rptKamokuSub
     End Property
 #End Region
 
+#Region "ReportHeader"
+    Private Sub ReportHeader1_Format(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportHeader1.Format
+        Me.txtTitle.Text = _TitleText(0)
+        Me.txtTitle.BackColor = _TitleColor
+    End Sub
+#End Region
+
 #Region "Detail"
     Private Sub Detail_Format(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Detail.Format
         ' Matches the hidden KmkCd text exactly as a string, so a code written as "07" or " 7"

@@ -1,6 +1,6 @@
 ' Stand-in for SQL Server's T-SQL dialect: rewrites the T-SQL forms that RiskAnalysis's SQL uses
 ' (ISNULL, CONVERT, CAST AS DATETIME/VARCHAR, GETDATE, SERVERPROPERTY, dbo.f_ChgTaniKingaku,
-' string +, DELETE without FROM, SELECT alias = expr, COLLATE) into SQLite, and gives SQLite the helper functions for them.
+' string +, DELETE without FROM, SELECT alias = expr, COLLATE, varchar < number) into SQLite, and gives SQLite the helper functions for them.
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -72,6 +72,8 @@ Namespace SqlServerStandIn
             s = Regex.Replace(s, "\+(\s*" & strOperand & ")", "||$1")
             ' DELETE table WHERE … (T-SQL allows leaving out FROM)
             s = Regex.Replace(s, "^(\s*DELETE)\s+(?!FROM\b)", "$1 FROM ", RegexOptions.IgnoreCase)
+            ' a column ordered against a number compares as a number (T-SQL converts the varchar side)
+            s = Regex.Replace(s, "(?<![@\w.])([A-Za-z_][\w.]*)\s*(<=|>=|<(?![>=])|>(?!=))\s*(\d+)(?![\w.])", "CAST($1 AS NUMERIC) $2 $3")
             ' COLLATE Japanese_…: case-insensitive ones as NOCASE, the others as BINARY
             s = Regex.Replace(s, "\bCOLLATE\s+Japanese_CI\w*", "COLLATE NOCASE", RegexOptions.IgnoreCase)
             s = Regex.Replace(s, "\bCOLLATE\s+Japanese_\w+", "COLLATE BINARY", RegexOptions.IgnoreCase)

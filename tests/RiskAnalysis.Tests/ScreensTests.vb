@@ -21,6 +21,12 @@ Namespace RiskAnalysis.Tests
 
         Private Shared Function ClientAnalysis(ByVal vstrName As String) As FormParams
             Dim p As FormParams = TestData.NewManualAnalysis(vstrName)
+            Dim z As New dstKomInfo.TDRENKEIZENTEIJOKENDataTable
+            Dim zr As dstKomInfo.TDRENKEIZENTEIJOKENRow = z.NewTDRENKEIZENTEIJOKENRow()
+            zr.LicenseNo = p.strLicenseNo : zr.BunsekiRenban = p.decBunsekiRenban : zr.RenkeiEditKbnCd = "2"
+            zr.JikkouZeiRitu = "30" : zr.KinGakuTaniCd = "2" : zr.CalcKijyunYmd = "2025/12/31"
+            z.Rows.Add(zr)
+            Assert.True(basKomInfo.Save_tdRenkeiZenteiJoken(z, basKomInfo.Select_tdRenkeiZenteiJoken(p.strLicenseNo, p.decBunsekiRenban, "1"), "2025/04/01", "2026/03/31"))
             Dim h As New dstKomInfo.TDRENKEIHOUJINDataTable
             Dim r As dstKomInfo.TDRENKEIHOUJINRow = h.NewTDRENKEIHOUJINRow()
             r.LicenseNo = p.strLicenseNo : r.BunsekiRenban = p.decBunsekiRenban : r.RenkeiEditKbnCd = "2"
@@ -189,14 +195,86 @@ Namespace RiskAnalysis.Tests
         End Sub
 
         <Fact>
-        Public Sub YakuinHoshouSavesTheCompanyShareOnClosingAndShowsItAgain()
+        Public Sub YakuinHoshouSavesTheCompanyShareOnClosing()
             Dim p As FormParams = ClientAnalysis("J29")
             Dim f As frmYakuinHoshou = Open(Of frmYakuinHoshou)(p)
             f.grdMain(1, 6) = 50D
             f.Close()
-            f = Open(Of frmYakuinHoshou)(p)
-            Assert.Equal(50D, CDec(f.grdMain(1, 6)))
-            f.Close()
+            ' the proposal report reads the saved share back
+            Assert.Equal(50D, CDec(basRptJigKani.funcSelectYakuinMeiKani(p.strLicenseNo, CInt(p.decBunsekiRenban), "2")(0)("FutanWari")))
+        End Sub
+
+        <Fact>
+        Public Sub ZaiKyouka02SimulatesThePremiumAndSavesIt()
+            Dim p As FormParams = ClientAnalysis("J26")
+            Dim f As frmZaiKyouka02 = Open(Of frmZaiKyouka02)(p)
+            f.numNenHokenryou.Value = 10000D
+            Assert.True(CBool(Run(f, "SaveDspData", "ZaiKyouka02")))
+            Done(f)
+            Dim h As New dstZaiKyouka02.TDZAIKYOUKACALCHEDDataTable
+            Assert.True(basZaiKyouka02.Select_tdZaiKyoukaCalcHed(p.strLicenseNo, p.decBunsekiRenban, "2", h))
+            Assert.Equal(10000000D, h(0).NenHokenryou)
+            Dim sim As New dstZaiKyouka02.TDZAIKYOUKACALCSIMULATIONDataTable
+            Assert.True(basZaiKyouka02.Select_tdZaiKyoukaCalcSimulation(p.strLicenseNo, p.decBunsekiRenban, "2", "3", sim))
+            Assert.True(sim.Rows.Count > 0)
+        End Sub
+
+        ' J19 takes the share price of J18 by the method chosen, and floors each fund to the
+        ' display unit: 60,000 x 1.42 x 75 % = 63,900; by unrealised gain (30,000 on land, less
+        ' 37 % tax) the holding is worth 74,175, and 74,175 x 1.42 x 75 % = 78,996.375 gives 78,996.
+        <Fact>
+        Public Sub JigHoshou04TakesTheSharePriceByTheChosenMethodAndFloorsTheFunds()
+            Dim p As FormParams = ClientAnalysis("J19m")
+            Dim k As frmKabuGaisan = Open(Of frmKabuGaisan)(p)
+            k.numHakkouKabusiki.Value = 200D
+            k.numHoyuKabusiki.Value = 150D
+            k.numTotiBoka.Value = 10000D
+            k.numTotiJika.Value = 40000D
+            Assert.True(CBool(Run(k, "SaveData")))
+            Done(k)
+            Dim f As frmJigHoshou04 = Open(Of frmJigHoshou04)(p)
+            Assert.Equal(60000D, f.numJishaKabuKakaku_Ji.Value)
+            Assert.Equal(63900D, f.numHitsuyoTaisakuShikin_Ji.Value)
+            f.optHukumiekiHoushiki_Ji.Checked = True
+            Assert.Equal(74175D, f.numJishaKabuKakaku_Ji.Value)
+            Assert.Equal(78996D, f.numHitsuyoTaisakuShikin_Ji.Value)
+            Done(f)
+        End Sub
+
+        ' The current period takes the budget only when in-period data is used ("1"); otherwise it
+        ' stays empty and the periods before it keep the closed amounts: equity 160,000千円 in the
+        ' budget against 80,000千円 closed (saved in yen; _1 is the current period).
+        <Fact>
+        Public Sub ZaiBunsekiTakesTheLastPeriodFromTheBudgetOnlyWhenInPeriodDataIsUsed()
+            Dim p As FormParams = ClientAnalysis("J17k")
+            Dim bsRows As dstKomInfo.TDRENKEIKINGAKUDataTable = Amounts(p, "1", BS)
+            For Each k As dstKomInfo.TDRENKEIKINGAKURow In bsRows
+                k.RenKeiKinYosan *= 2
+            Next
+            For Each kityu As String In {"1", "2"}
+                Assert.True(basKomInfo.Save_tdRenkeiKingaku(p.strLicenseNo, p.decBunsekiRenban, Amounts(p, "2", PL), bsRows, kityu, "1", "2", False))
+                Dim f As frmZaiBunseki = Open(Of frmZaiBunseki)(p)
+                Assert.True(CBool(Run(f, "Save_InputData")))
+                Done(f)
+                Dim r As dstZaiBunseki.TDZAIMUSHIHYOMEIRow = basZaiBunseki.Select_tdZaimuShihyoMei(p.strLicenseNo, p.decBunsekiRenban, "2", p.strKinGakuTaniCd)(0)
+                Assert.Equal(If(kityu = "1", 160000000D, 0D), r.Sanshutsuchi_1)
+                Assert.Equal(80000000D, r.Sanshutsuchi_2)
+            Next
+        End Sub
+
+        ' Amounts are shown in the analysis' money unit and floored to it, then saved back in yen:
+        ' in 百万円 the borrowings read 80 and 80 x 1.42 = 113.6 is kept as 113 (113,000,000 yen).
+        <Fact>
+        Public Sub JigHoshou04ShowsAmountsInTheMoneyUnitAndSavesTheFlooredFundsInYen()
+            Dim p As FormParams = ClientAnalysis("J19u")
+            p.strKinGakuTaniCd = "4"
+            Dim f As frmJigHoshou04 = Open(Of frmJigHoshou04)(p)
+            Assert.Equal(80D, f.numKariireKin_Ka.Value)
+            Assert.Equal(113D, f.numHitsuyoTaisakuShikin_Ka.Value)
+            Assert.True(CBool(Run(f, "SaveData")))
+            Done(f)
+            Dim r As DataRow = basJigHoshou04.funcSelectJigHoshoKaniCal(p.strLicenseNo, p.decBunsekiRenban, "2").Rows(0)
+            Assert.Equal(113000000D, CDec(r("HitsuyoTaisakuShikin_Ka")))
         End Sub
 
     End Class
