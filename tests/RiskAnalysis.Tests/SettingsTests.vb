@@ -92,7 +92,11 @@ Namespace RiskAnalysis.Tests
         End Function
 
         ' A fresh database is installed first from the install file sample, as the first start does.
+        Private ReadOnly mstrTaxRate As String = Nothing
+
         Public Sub New()
+            ' The premises every later analysis copies are put back after each test.
+            mstrTaxRate = CStr(Scalar("SELECT JikkouZeiRitu FROM tm_ZenteiJoken"))
             If CInt(Scalar("SELECT COUNT(*) FROM tm_Kihon")) > 0 Then Return
             Directory.CreateDirectory("C:/RiskAnalysisInstTemp")
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../001_RiskAnalysis/setup/RiskAnalysis.ini"), _
@@ -102,6 +106,8 @@ Namespace RiskAnalysis.Tests
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
+            Dim db As New DBAccess(DBAccess.SQLTimeOutParameter.ShortTime)
+            db.DbConnect() : db.DbUpdate("UPDATE tm_ZenteiJoken SET JikkouZeiRitu = " & DBConvert.SetSQLNum(mstrTaxRate)) : db.DbDispose()
             Common.ptypParam = Nothing
             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                 f.Dispose()
