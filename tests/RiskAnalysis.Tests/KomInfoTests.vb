@@ -52,16 +52,6 @@ Namespace RiskAnalysis.Tests
             Common.ptypParam = Nothing
         End Sub
 
-        Private Shared Function Scalar(ByVal vstrSql As String) As Object
-            Dim db As New DBAccess(DBAccess.SQLTimeOutParameter.ShortTime)
-            Try
-                db.DbConnect()
-                Return db.DbSelect(vstrSql).Rows(0)(0)
-            Finally
-                db.DbDispose()
-            End Try
-        End Function
-
         Private Shared Function Where(ByVal p As FormParams) As String
             Return " WHERE LicenseNo = '" & p.strLicenseNo & "' AND BunsekiRenban = " & p.decBunsekiRenban
         End Function

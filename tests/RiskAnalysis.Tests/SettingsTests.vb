@@ -9,40 +9,6 @@ Namespace RiskAnalysis.Tests
     Public Class SettingsTests
         Implements IDisposable
 
-        Private Shared Function Scalar(ByVal vstrSql As String) As Object
-            Dim db As New DBAccess(DBAccess.SQLTimeOutParameter.ShortTime)
-            Try
-                db.DbConnect()
-                Dim dt As DataTable = db.DbSelect(vstrSql)
-                Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
-            Finally
-                db.DbDispose()
-            End Try
-        End Function
-
-        ' Runs vRun; each modal window that comes up meanwhile is handed, in turn, to the next step.
-        Private Shared Sub Answer(ByVal vRun As Action, ByVal ParamArray vSteps() As Action(Of Form))
-            Dim seen As New List(Of Form)
-            Dim idle As EventHandler = Sub(s, e)
-                                           If seen.Count >= vSteps.Length Then Return
-                                           For Each f As Form In Application.OpenForms
-                                               If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) Then
-                                                   Dim fm As Form = f, stp As Action(Of Form) = vSteps(seen.Count)
-                                                   seen.Add(f)
-                                                   f.BeginInvoke(Sub() stp(fm))
-                                                   Return
-                                               End If
-                                           Next
-                                       End Sub
-            AddHandler Application.Idle, idle
-            Try
-                vRun()
-            Finally
-                RemoveHandler Application.Idle, idle
-            End Try
-            Assert.Equal(vSteps.Length, seen.Count)
-        End Sub
-
         Private Shared ReadOnly OK As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
 
         ' The top menu as the program starts it, with its registration panel opened.

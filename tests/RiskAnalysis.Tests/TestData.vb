@@ -1,10 +1,12 @@
+Imports System.Windows.Forms
 Imports RiskAnalysis
 
 Namespace RiskAnalysis.Tests
 
     ' Shared test data: a fresh manual (demo) analysis, made by the program's own basSystemMain
     ' functions in the order frmSystemMain.NewFileDemoMode calls them, and its client registered
-    ' (rows '2') through basKomInfo as frmKomInfo saves them.
+    ' (rows '2') through basKomInfo as frmKomInfo saves them; a value read from the database; and
+    ' the answering of the modal windows a job shows.
     Public Module TestData
 
         ' the licence number of the install file sample (001_RiskAnalysis/setup/RiskAnalysis.ini)
@@ -60,6 +62,52 @@ Namespace RiskAnalysis.Tests
             z2(0).RenkeiEditKbnCd = "2"
             Assert.True(basKomInfo.Save_tdRenkeiZenteiJoken(z2, z, "", ""))
             p.strKomonsakiNm = vstrName
+        End Sub
+
+        Public Function Scalar(ByVal vstrSql As String) As Object
+            Dim db As New DBAccess(DBAccess.SQLTimeOutParameter.ShortTime)
+            Try
+                db.DbConnect()
+                Dim dt As DataTable = db.DbSelect(vstrSql)
+                Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
+            Finally
+                db.DbDispose()
+            End Try
+        End Function
+
+        ' Runs vRun; each modal window that comes up meanwhile is handed, in turn, to the next step.
+        ' A window beyond the steps, or a step that throws, is cancelled and fails the test.
+        Public Sub Answer(ByVal vRun As Action, ByVal ParamArray vSteps() As Action(Of Form))
+            Dim seen As New List(Of Form)
+            Dim failure As String = Nothing
+            Dim idle As EventHandler = Sub(s, e)
+                                           For Each f As Form In Application.OpenForms
+                                               If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) Then
+                                                   Dim fm As Form = f
+                                                   Dim stp As Action(Of Form) = If(seen.Count < vSteps.Length, vSteps(seen.Count), Nothing)
+                                                   seen.Add(f)
+                                                   f.BeginInvoke(Sub()
+                                                                     Try
+                                                                         If stp Is Nothing Then Throw New Exception("unexpected window")
+                                                                         stp(fm)
+                                                                     Catch ex As Exception
+                                                                         failure = If(failure, fm.GetType().Name & " " & fm.Text & " " & _
+                                                                             CStr(fm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(fm)) & ": " & ex.Message)
+                                                                         fm.DialogResult = DialogResult.Cancel
+                                                                     End Try
+                                                                 End Sub)
+                                                   Return
+                                               End If
+                                           Next
+                                       End Sub
+            AddHandler Application.Idle, idle
+            Try
+                vRun()
+            Finally
+                RemoveHandler Application.Idle, idle
+            End Try
+            Assert.Null(failure)
+            Assert.Equal(vSteps.Length, seen.Count)
         End Sub
 
     End Module

@@ -11,17 +11,6 @@ Namespace RiskAnalysis.Tests
 
         Private Const mcstInstDir As String = "C:/RiskAnalysisInstTemp"
 
-        Private Shared Function Scalar(ByVal vstrSql As String) As Object
-            Dim db As New DBAccess(DBAccess.SQLTimeOutParameter.ShortTime)
-            Try
-                db.DbConnect()
-                Dim dt As DataTable = db.DbSelect(vstrSql)
-                Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
-            Finally
-                db.DbDispose()
-            End Try
-        End Function
-
         Private Shared Sub Exec(ByVal vstrSql As String)
             Dim db As New DBAccess(DBAccess.SQLTimeOutParameter.ShortTime)
             Try
@@ -57,41 +46,6 @@ Namespace RiskAnalysis.Tests
             Application.DoEvents()
             Return f
         End Function
-
-        ' Runs vRun; each modal window that comes up meanwhile is handed, in turn, to the next step.
-        ' A window beyond the steps, or a step that throws, is cancelled and fails the test.
-        Private Shared Sub Answer(ByVal vRun As Action, ByVal ParamArray vSteps() As Action(Of Form))
-            Dim seen As New List(Of Form)
-            Dim failure As String = Nothing
-            Dim idle As EventHandler = Sub(s, e)
-                                           For Each f As Form In Application.OpenForms
-                                               If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) Then
-                                                   Dim fm As Form = f
-                                                   Dim stp As Action(Of Form) = If(seen.Count < vSteps.Length, vSteps(seen.Count), Nothing)
-                                                   seen.Add(f)
-                                                   f.BeginInvoke(Sub()
-                                                                     Try
-                                                                         If stp Is Nothing Then Throw New Exception("unexpected window")
-                                                                         stp(fm)
-                                                                     Catch ex As Exception
-                                                                         failure = If(failure, fm.GetType().Name & " " & fm.Text & " " & _
-                                                                             CStr(fm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(fm)) & ": " & ex.Message)
-                                                                         fm.DialogResult = DialogResult.Cancel
-                                                                     End Try
-                                                                 End Sub)
-                                                   Return
-                                               End If
-                                           Next
-                                       End Sub
-            AddHandler Application.Idle, idle
-            Try
-                vRun()
-            Finally
-                RemoveHandler Application.Idle, idle
-            End Try
-            Assert.Null(failure)
-            Assert.Equal(vSteps.Length, seen.Count)
-        End Sub
 
         Private Shared Function Reply(ByVal vResult As DialogResult) As Action(Of Form)
             Return Sub(f) f.DialogResult = vResult
