@@ -35,8 +35,10 @@ Module basSystemLogin
             Return True
         Catch myEx As SqlException
             ' These error numbers are treated as the database being unreachable and raised as an
-            ' exception carrying the number; the caller must handle it.
+            ' exception carrying the number; the caller must handle it. Mono's SqlClient reports a
+            ' server it cannot reach with number 0.
             If myEx.Number = -1 _
+               Or myEx.Number = 0 _
                Or myEx.Number = 2 _
                Or myEx.Number = 4060 _
                Or myEx.Number = 10061 _
