@@ -47,8 +47,12 @@ Namespace GrapeCity.Win.Containers
         ' Designer options with no effect here.
         Public Shadows Property Appearance As TabAppearance
         Public Property HotTrackEffect As HotTrackEffect
-        Public Property TabIndentation As Integer
         Public Property TabSpace As Integer
+
+        ' Distance of the first tab from the left edge. A TabControl always starts its tabs at the
+        ' edge, so with an indentation each tab gets a header in front of the parent at that place,
+        ' which selects the tab when clicked.
+        Public Property TabIndentation As Integer
 
         Public Property TransparentBackground As Boolean
 
@@ -58,6 +62,20 @@ Namespace GrapeCity.Win.Containers
         ''' </summary>
         Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
             MyBase.OnHandleCreated(e)
+            If TabIndentation > 0 AndAlso Parent IsNot Nothing Then
+                Dim x As Integer = Left + TabIndentation
+                For i As Integer = 0 To TabCount - 1
+                    Dim index As Integer = i
+                    Dim size As Size = TextRenderer.MeasureText(TabPages(i).Text, Font) + New Size(12, 10)
+                    Dim head As New Label With {.Text = TabPages(i).Text, .Font = Font, .BorderStyle = BorderStyle.FixedSingle,
+                                                .TextAlign = ContentAlignment.MiddleCenter, .BackColor = SystemColors.Control,
+                                                .Bounds = New Rectangle(New Point(x, Top), size)}
+                    AddHandler head.Click, Sub() SelectedIndex = index
+                    Parent.Controls.Add(head)
+                    head.BringToFront()
+                    x += size.Width + TabSpace
+                Next
+            End If
             If Not TransparentBackground OrElse TabCount = 0 OrElse Parent Is Nothing Then Return
             Dim tabsRight As Integer = Left + GetTabRect(TabCount - 1).Right
             Dim strip As New Rectangle(tabsRight, Top, Right - tabsRight, DisplayRectangle.Top)
