@@ -98,9 +98,10 @@ Namespace RiskAnalysis.Tests
         Public Sub GetProfileStringReadsTheKeyOfItsSectionOnly()
             Dim strFile As String = Path.GetTempFileName()
             Try
-                File.WriteAllText(strFile, "[Kihon]" & vbCrLf & "LicenceNo = L-001" & vbCrLf & "[Jimusho]" & vbCrLf & "JimushoName=山田事務所" & vbCrLf,
+                File.WriteAllText(strFile, "[Kihon]" & vbCrLf & "LicenceNo = L-001" & vbCrLf & "Pass=AQIDBA==" & vbCrLf & "[Jimusho]" & vbCrLf & "JimushoName=山田事務所" & vbCrLf,
                                   System.Text.Encoding.GetEncoding(932))
                 Assert.Equal("L-001", CStr(Global.RiskAnalysis.Common.GetProfileString("Kihon", "LicenceNo", strFile)))
+                Assert.Equal("AQIDBA==", CStr(Global.RiskAnalysis.Common.GetProfileString("Kihon", "Pass", strFile)))
                 Assert.Equal("山田事務所", CStr(Global.RiskAnalysis.Common.GetProfileString("Jimusho", "JimushoName", strFile)))
                 Assert.Equal("", CStr(Global.RiskAnalysis.Common.GetProfileString("Kihon", "JimushoName", strFile)))
             Finally
