@@ -82,8 +82,14 @@ Friend Module basKomSearch
 
             cParam.SetBindParameter("@LicenseNo", vstrLicenseNo)
             cParam.SetBindParameter("@KomonsakiCd", vstrKomonsakiCd)
-            rdtData = cDB.DbSelect(" SELECT BunsekiRenban, TeianSyoMei, HenkoYmd FROM td_BunsekiH" & _
+            cParam.SetBindParameter("@RenkeiEditKbnCd", "2")
+            ' Only analyses whose client information was saved (rows '2'), as the open path reads them.
+            rdtData = cDB.DbSelect(" SELECT BunsekiRenban, TeianSyoMei, HenkoYmd FROM td_BunsekiH BH" & _
                                    "  WHERE LicenseNo = @LicenseNo AND KomonsakiCd = @KomonsakiCd" & _
+                                   "    AND EXISTS (SELECT 1 FROM td_RenkeiKomonSaki KS WHERE KS.LicenseNo = BH.LicenseNo" & _
+                                   "                   AND KS.BunsekiRenban = BH.BunsekiRenban AND KS.RenkeiEditKbnCd = @RenkeiEditKbnCd)" & _
+                                   "    AND EXISTS (SELECT 1 FROM td_RenkeiZenteiJoken ZJ WHERE ZJ.LicenseNo = BH.LicenseNo" & _
+                                   "                   AND ZJ.BunsekiRenban = BH.BunsekiRenban AND ZJ.RenkeiEditKbnCd = @RenkeiEditKbnCd)" & _
                                    "  ORDER BY BunsekiRenban", New DataTable, cParam)
 
         Catch ex As Exception

@@ -150,13 +150,15 @@ Namespace RiskAnalysis.Tests
             Assert.True(f.Visible)
         End Sub
 
-        ' Picks the analysis p in frmKomTeianList (client found by its name), then OK.
-        Private Shared Function Pick(ByVal p As FormParams) As Action(Of Form)
+        ' Picks the analysis p in frmKomTeianList (client found by its name), then OK; the analysis
+        ' named vstrUnlisted, if given, must not be offered.
+        Private Shared Function Pick(ByVal p As FormParams, Optional ByVal vstrUnlisted As String = Nothing) As Action(Of Form)
             Return Sub(f)
                        Dim lst As frmKomTeianList = DirectCast(f, frmKomTeianList)
                        lst.txtSearch.Text = p.strKomonsakiNm
                        lst.cmdSearch.PerformClick()
                        lst.lstKomonsaki.SelectedIndex = 0
+                       If vstrUnlisted IsNot Nothing Then Assert.DoesNotContain(lst.lstTeiansho.Items.Cast(Of String)(), Function(s) s.StartsWith(vstrUnlisted & "  ("))
                        For i As Integer = 0 To lst.lstTeiansho.Items.Count - 1
                            If CStr(lst.lstTeiansho.Items(i)).StartsWith(p.strTeianshoNm & "  (") Then lst.lstTeiansho.SelectedIndex = i
                        Next
@@ -214,8 +216,10 @@ Namespace RiskAnalysis.Tests
         Public Sub EditOpensTheChosenAnalysisWithItsClient()
             Dim org As FormParams = TestData.NewManualAnalysis("J6編集" & Now.Ticks)
             TestData.RegisterClient(org, "J6顧問先" & Now.Ticks)
+            ' same client, closed before its client information was registered
+            Dim closed As FormParams = TestData.NewManualAnalysis("J6未登録" & Now.Ticks)
             Dim main As frmSystemMain = ShowTopMenu()
-            Answer(Sub() main.cmdEditFile.PerformClick(), Pick(org))
+            Answer(Sub() main.cmdEditFile.PerformClick(), Pick(org, closed.strTeianshoNm))
             Dim p As FormParams = OpenAnalysis().fpParams
             Assert.Equal(org.decBunsekiRenban, p.decBunsekiRenban)
             Assert.Equal(1, p.intTeianshoMode)
