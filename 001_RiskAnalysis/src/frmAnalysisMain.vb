@@ -741,7 +741,7 @@ Public Class frmAnalysisMain
         Try
 
             Common.pstrDspOperation = mcstrProcNameJigHosho & " ＞ "
-            Call LoadForm(mobjDspForm, enDspFormType.PnlMain, mcstrFrmNameYakuinHoshou, fpParams)
+            Call LoadForm(mobjDspForm, enDspFormType.Dialog, mcstrFrmNameYakuinHoshou, fpParams)
             If mstrSimulationStartKbnCd.Equals("2") Then
                 Call SimulationTopSetEnabled(True)
             End If
