@@ -62,9 +62,9 @@ Module CalcKmkKingaku
             Dim drOutData As dstCalcKmkKingaku.TDCALCKMKKINGAKURow
 
             For Row As Integer = 0 To tblRenkeiKingaku.Rows.Count - 1
-                ' Maximum restarts at zero for each item, so it is never below zero; minimum
-                ' restarts at Decimal.MaxValue so the first amount always replaces it.
-                p_decMaxvalue = Decimal.Zero
+                ' Maximum restarts at Decimal.MinValue for each item and minimum
+                ' restarts at Decimal.MaxValue so the first amount always replaces both.
+                p_decMaxvalue = Decimal.MinValue
                 p_decAvevalue = Decimal.Zero
                 p_decminMaxvalue = Decimal.MaxValue
                 p_decLastvalue = Decimal.Zero

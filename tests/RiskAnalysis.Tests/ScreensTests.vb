@@ -154,6 +154,16 @@ Namespace RiskAnalysis.Tests
             Done(f)
             Dim r As DataRow = basJigHoshou03.funcSelectJigBokaJikaHed(p.strLicenseNo, p.decBunsekiRenban, "2").Rows(0)
             Assert.Equal(56800000D, CDec(r("HitsuyoHoshoGaku")))
+            ' a translation difference (row 11, code 24) of -5,000 in every year: its maximum ("1")
+            ' of the years is -5,000
+            Dim bsMinus As New Dictionary(Of String, Decimal)(BS)
+            bsMinus("24") = -5000000D
+            Assert.True(basKomInfo.Save_tdRenkeiKingaku(p.strLicenseNo, p.decBunsekiRenban, Amounts(p, "2", PL), Amounts(p, "1", bsMinus), "1", "1", "2", False))
+            f = Open(Of frmJigHoshou03)(p)
+            f.cboUseValue.SelectedValue = "1"
+            Run(f, "SetRenkeiKingakuData")
+            Assert.Equal(-5000D, CDec(f.grdBokaJika2(11, 1)))
+            Done(f)
         End Sub
 
         <Fact>
