@@ -655,7 +655,7 @@ Module Common
             Dim strHelpFileName As String = String.Empty
 
             Dim psiStartInfo As New ProcessStartInfo()
-            Dim objProcess As New System.Diagnostics.Process()
+            Using objProcess As New System.Diagnostics.Process()
 
             'ヘルプファイルに切り替え 新エクセル対応 20150106
             strHelpFileName = strSec.Item(0)
@@ -678,6 +678,7 @@ Module Common
                 ' The help window is moved to the top-left corner and sized to 1024 by 716.
                 Call MoveWindow(objProcess.MainWindowHandle, 0, 0, 1024, 716, 1)
             End If
+            End Using
         Catch ex As Exception
 
         End Try
@@ -974,7 +975,7 @@ Module Common
                     ' counts as fitting. Text that fits gets no tooltip.
                     intStrWidth += rcsStyle.Margins.Left + rcsStyle.Margins.Right + rcsStyle.Border.Width
                     ' 文字列の幅がセル幅以下の場合、ToolTipテキストはNothing
-                    If intStrWidth < rctCell.Width Then
+                    If intStrWidth <= rctCell.Width Then
                         strCellText = Nothing
                     End If
                 Finally
@@ -1177,9 +1178,11 @@ Module Common
 
             ' Lines are split on CR LF only, so a file with bare LF endings is read as one line
             ' and no entry is found.
-            aryRead = Split(objReadFile.ReadAll, vbCrLf)
-
-            objReadFile.Close()
+            Try
+                aryRead = Split(objReadFile.ReadAll, vbCrLf)
+            Finally
+                objReadFile.Close()
+            End Try
 
             ' The result stays an empty string when the section or key is not present.
             res = String.Empty
