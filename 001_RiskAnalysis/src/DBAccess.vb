@@ -106,6 +106,8 @@ Public Class DBAccess
             ' ClearAllPools drops pooled connections for every connection string in the process,
             ' not only the one cleared above.
             SqlConnection.ClearAllPools()
+            clsConnect.Close()
+            clsConnect.Dispose()
             clsConnect = Nothing
             clsConnectMaster.ConnectionString = MasterDbConnectionString
             clsConnectMaster.Open()
@@ -124,6 +126,8 @@ Public Class DBAccess
                 clsConnect.Close()
                 clsConnect.Dispose()
             End If
+            clsConnectMaster.Close()
+            clsConnectMaster.Dispose()
         Catch ex As Exception
             Throw ex
         End Try
