@@ -128,6 +128,10 @@ Public Class DBConvert
             Return ""
         End If
 
+        If TypeOf vobjValue Is Date Then
+            Return CDate(vobjValue).ToString("yyyyMMddHHmmss", System.Globalization.CultureInfo.InvariantCulture)
+        End If
+
         ' Offsets 0, 5, 8, 11, 14 and 17 assume a four-digit year and two-digit fields, each
         ' followed by one separator; a shorter CStr result throws ArgumentOutOfRangeException.
         strDateTime = CStr(vobjValue)
