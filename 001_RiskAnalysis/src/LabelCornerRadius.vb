@@ -10,7 +10,7 @@ Public Class LabelCornerRadius
 
     Private _BackColor As Color
     Private _BorderStyle As BorderStyle
-    Private _BorderWidth As Integer
+    Private _BorderWidth As Integer = 1
 
     Private _RadiusTopLeftBorder As Integer
     Private _RadiusTopRightBorder As Integer
@@ -152,7 +152,7 @@ Public Class LabelCornerRadius
             End If
 
             If canRound Then
-                e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+                e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.Default
             End If
         End Using
 
