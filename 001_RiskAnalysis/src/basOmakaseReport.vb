@@ -170,19 +170,27 @@ Module basOmakaseReport
             CreateRiyouShomeiData(vprmFormParams, dtRiyouSyomei)
 
             '表紙
-            CreateHyoshiData(dtHyoshi)
+            If CreateHyoshiData(dtHyoshi) = False Then
+                Return False
+            End If
 
             '前提条件
-            CreateZenteiJokenData(vprmFormParams, dtZenteiMain)
+            If CreateZenteiJokenData(vprmFormParams, dtZenteiMain) = False Then
+                Return False
+            End If
 
             '財務情報
-            CreateZaimuYoushiData(vprmFormParams, dsZaimuYoushi)
+            If CreateZaimuYoushiData(vprmFormParams, dsZaimuYoushi) = False Then
+                Return False
+            End If
 
             '財務指標
             CreateZaimuShihyoData(vprmFormParams, dtZaimuShihyo, dtZaimuShihyoSub)
 
             ''事業継続保障対策(概算版)
-            CreateJigyoKaniCalData(vprmFormParams, dsJigKani02)
+            If CreateJigyoKaniCalData(vprmFormParams, dsJigKani02) = False Then
+                Return False
+            End If
 
             '役員退職金対策(概算版)
             If CreateTaishokuKousekiData(vprmFormParams, dTaishokuKouseki) = False Then

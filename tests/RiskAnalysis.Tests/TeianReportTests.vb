@@ -158,6 +158,22 @@ Namespace RiskAnalysis.Tests
 
             Assert.Empty(others)
             Assert.Equal(8, pages.Count)
+            ' Without the office that the cover names, the run stops at its message and previews nothing.
+            Const Cols As String = "TaniKaiCd, ObjNmsl, PostCdNms, Addr1Memo, Addr2Memo, TelNoNmm, FaxNoNmm, DairitenNo, DairitenNmsl"
+            Dim office As DataTable = Exec("SELECT " & Cols & " FROM tm_Jimusho")
+            Exec("DELETE FROM tm_Jimusho")
+            AddHandler Application.Idle, idle
+            Try
+                Assert.False(basOmakaseReport.funcOmakaseReport(p))
+            Finally
+                RemoveHandler Application.Idle, idle
+                For Each r As DataRow In office.Rows
+                    Exec("INSERT INTO tm_Jimusho (" & Cols & ") VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)", r.ItemArray)
+                Next
+            End Try
+            Assert.Equal(8, pages.Count)
+            Assert.Equal(1, others.Count)
+
             Assert.Contains("おまかせ商事", pages(0))
             Assert.Contains("借入金  0  0  0  0  36,000", pages(2))
             Assert.Contains("36,000  ×  1.42  51,120  千円", pages(7))      ' 36,000 × floor(1 / (1 - 30%), 2)
