@@ -142,11 +142,11 @@ Friend Module basRptZenteiMain
 
                 rowSub = dstRtn.ZENTEI_SUB.NewZENTEI_SUBRow
 
-                ' YakuinRenBan is the 1-based position in the query order, but the label text uses
-                ' the stored YakuinRenBan. The two match only when the stored numbers run 1, 2, 3
-                ' without gaps.
+                ' YakuinRenBan is the 1-based position in the query order, and the label text uses
+                ' the same position, so the labels run 1, 2, 3 even when the stored numbers have
+                ' gaps.
                 rowSub.YakuinRenBan = intYakuinCnt + 1
-                rowSub.YakuinRenBanNm = "役員" & dtRenkeiYakuin(intYakuinCnt).YakuinRenBan.ToString
+                rowSub.YakuinRenBanNm = "役員" & (intYakuinCnt + 1).ToString
                 rowSub.YakuinNml = dtRenkeiYakuin(intYakuinCnt).YakuinNml
                 rowSub.YakuinKana = dtRenkeiYakuin(intYakuinCnt).YakuinKana
                 rowSub.SeibetuNml = dtRenkeiYakuin(intYakuinCnt).SeibetuNml
