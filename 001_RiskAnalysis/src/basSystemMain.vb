@@ -595,6 +595,7 @@ Module basSystemMain
 
         Catch ex As Exception
             Call db.DbRollback()
+            Throw ex
         Finally
             Call db.DbDispose()
         End Try
