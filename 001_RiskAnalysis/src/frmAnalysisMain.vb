@@ -155,8 +155,8 @@ Public Class frmAnalysisMain
             If mblnFormClosed Then
 
                 '開いているフォームがある場合は、クローズする
-                mobjDspForm.Close()
-                If mobjDspForm.IsDisposed = False Then
+                If mobjDspForm IsNot Nothing Then mobjDspForm.Close()
+                If mobjDspForm IsNot Nothing AndAlso mobjDspForm.IsDisposed = False Then
 
                     e.Cancel = True
 
