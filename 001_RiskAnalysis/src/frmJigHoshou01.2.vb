@@ -142,8 +142,8 @@ Partial Public Class frmJigHoshou01
 
         Catch ex As Exception
             Common.ShowExErrorMsg(ex)
-            ' mblnIsLoadError is not set here, so FormClosing still runs the save check for
-            ' whatever was changed before the error.
+            ' Setting the error flag before Close makes FormClosing skip the save check.
+            mblnIsLoadError = True
             Me.Close()
         End Try
 
@@ -169,17 +169,22 @@ Partial Public Class frmJigHoshou01
                                , MessageBoxIcon.Question _
                                , MessageBoxDefaultButton.Button1 _
                                ) = Windows.Forms.DialogResult.Yes Then
-                    SaveData()
+                    ' A failed save keeps the form open, as does an exception (Catch below).
+                    If SaveData() = False Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
                 End If
             End If
 
-            ' Cleared after the prompt, whatever the answer, so the change state does not carry
-            ' past this close.
+            ' Cleared after No or a successful save, so the change state does not carry past
+            ' this close.
             fpParams.blnChangedValue = False
             mblnFormClose = True
 
         Catch ex As Exception
             Common.ShowExErrorMsg(ex)
+            e.Cancel = True
         End Try
 
     End Sub
