@@ -392,6 +392,12 @@ Partial Public Class frmJigHoshou01
         .SetToolTip(numSiki2_03, Common.GetToolTipText("JigHoshou01.Txt03", "1").Trim)
         .SetToolTip(numSiki2_04, Common.GetToolTipText("JigHoshou01.Txt03", "1").Trim)
         .SetToolTip(numSiki2_05, Common.GetToolTipText("JigHoshou01.Txt03", "1").Trim)
+        '計算３
+        .SetToolTip(numSiki3_01, Common.GetToolTipText("JigHoshou01.Txt04", "1").Trim)
+        .SetToolTip(numSiki3_02, Common.GetToolTipText("JigHoshou01.Txt04", "1").Trim)
+        .SetToolTip(numSiki3_03, Common.GetToolTipText("JigHoshou01.Txt04", "1").Trim)
+        .SetToolTip(numSiki3_04, Common.GetToolTipText("JigHoshou01.Txt04", "1").Trim)
+        .SetToolTip(numSiki3_05, Common.GetToolTipText("JigHoshou01.Txt04", "1").Trim)
         '計算４
         .SetToolTip(numSiki4_01, Common.GetToolTipText("JigHoshou01.Txt04", "1").Trim)
         .SetToolTip(numSiki4_02, Common.GetToolTipText("JigHoshou01.Txt04", "1").Trim)
