@@ -245,6 +245,7 @@ Public Class frmJigHoshou03
 
 		Catch ex As Exception
 			Call Common.ShowExErrorMsg(ex)
+			mblnIsLoadError = True
 			Close()
 			Exit Sub
 		Finally
@@ -270,6 +271,7 @@ Public Class frmJigHoshou03
 			Dim p As Pen = New Pen(Color.Black, 1)
 			Dim i As Integer = CInt(e.Bounds.Bottom - p.Width)
 			e.Graphics.DrawLine(p, e.Bounds.Left, i, e.Bounds.Right, i)
+			p.Dispose()
 		End If
 
 		e.Handled = True
@@ -292,9 +294,12 @@ Public Class frmJigHoshou03
 				  MessageBoxIcon.Question, _
 				  MessageBoxDefaultButton.Button1)
 				If intRet = DialogResult.Yes Then
-					' The close goes ahead whatever SaveData returns. An exception from it is
-					' shown by the Catch below.
-					SaveData()
+					' A failed save keeps the form open. An exception from it is
+					' shown by the Catch below, which also keeps the form open.
+					If Not SaveData() Then
+						e.Cancel = True
+						Exit Sub
+					End If
 				End If
 			End If
 
@@ -303,6 +308,7 @@ Public Class frmJigHoshou03
 			mblnFormClose = True
 		Catch ex As Exception
 			Call Common.ShowExErrorMsg(ex)
+			e.Cancel = True
 		End Try
 
 	End Sub
@@ -1855,6 +1861,9 @@ Public Class frmJigHoshou03
 
 		Try
 
+			If mttipToolTip IsNot Nothing Then
+				mttipToolTip.Dispose()
+			End If
 			mttipToolTip = New ToolTip
 			mttipToolTip.IsBalloon = True
 			mttipToolTip.InitialDelay = 100
