@@ -151,6 +151,7 @@ Partial Public Class frmJigHoshou04
             fpParams.blnChangedValue = False
         Catch ex As Exception
             ShowExErrorMsg(ex)
+            mblnIsLoadError = True
             Me.Close()
         End Try
     End Sub
@@ -180,19 +181,23 @@ Partial Public Class frmJigHoshou04
                                     MessageBoxDefaultButton.Button1)
                     Case Windows.Forms.DialogResult.Yes
                         '保存処理
-                        SaveData()
+                        If SaveData() = False Then
+                            e.Cancel = True
+                            Exit Sub
+                        End If
                     Case Windows.Forms.DialogResult.No
                         'なにもしない
                 End Select
             End If
-            ' The flag is cleared whichever answer is given, so the prompt cannot appear twice.
+            ' The flag is cleared after No or a successful save, so the prompt cannot appear twice.
             fpParams.blnChangedValue = False
             'フォームクローズ
             mblnFormClose = True
         Catch ex As Exception
-            ' An exception from SaveData is shown, but the close goes on without setting
+            ' An exception from SaveData is shown, and the close is cancelled without setting
             ' mblnFormClose.
             ShowExErrorMsg(ex)
+            e.Cancel = True
         End Try
     End Sub
 
