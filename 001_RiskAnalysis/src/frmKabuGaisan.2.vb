@@ -125,7 +125,7 @@ Partial Public Class frmKabuGaisan
                 End If
 
                 ' 自社株保有データなし・・・再計算区分＝1にする
-                If dtJisyakabuGaisan.Rows.Count = 0 Then
+                If dtJisyakabuGaisan Is Nothing OrElse dtJisyakabuGaisan.Rows.Count = 0 Then
                     strReCalcKbnCd = "1"
                 End If
 
@@ -246,6 +246,7 @@ Partial Public Class frmKabuGaisan
             tabGaisan.Focus()
         Catch ex As Exception
             ShowExErrorMsg(ex)
+            mblnIsLoadError = True
             Me.Close()
             Exit Sub
         End Try
@@ -467,12 +468,14 @@ Partial Public Class frmKabuGaisan
                 If MessageBox.Show("内容を保存しますか？", "リスク分析シミュレーション", _
                     MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) _
                 = Windows.Forms.DialogResult.Yes Then
-                    ' The result of SaveData is not checked here, so the form closes even if
-                    ' saving fails.
-                    SaveData()
+                    ' If saving fails, closing is cancelled and the changed flag is kept.
+                    If SaveData() = False Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
                 End If
             End If
-            ' The flag is cleared whether the user answered No or the save failed, so closing
+            ' The flag is cleared when the user answered No or the save succeeded, so closing
             ' never asks twice.
             fpParams.blnChangedValue = False
 
@@ -480,6 +483,7 @@ Partial Public Class frmKabuGaisan
 
         Catch ex As Exception
             ShowExErrorMsg(ex)
+            e.Cancel = True
         End Try
     End Sub
 
