@@ -247,10 +247,15 @@ Partial Public Class frmKabuGaisan
     End Sub
 
     ''' <summary>
-    ''' A manual gain entry runs exclusive handling but does not set the changed flag.
+    ''' A manual gain entry runs exclusive handling and sets the changed flag.
     ''' </summary>
     Private Sub numHukumieki2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numHukumieki2.ValueChanged
         SetExclusive()
+
+        If mblnInitialize Or mblnFormClose Then
+            Exit Sub
+        End If
+        fpParams.blnChangedValue = True
 
     End Sub
 

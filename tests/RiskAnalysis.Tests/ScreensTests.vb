@@ -82,6 +82,9 @@ Namespace RiskAnalysis.Tests
             Dim p As FormParams = ClientAnalysis("J18")
             Dim f As frmKabuGaisan = Open(Of frmKabuGaisan)(p)
             Assert.Equal(200000D, f.numSisan.Value)
+            ' an edit of the manual gain alone is an unsaved change
+            f.numHukumieki2.Value = 1000D
+            Assert.True(p.blnChangedValue)
             f.numHakkouKabusiki.Value = 200D
             f.numHoyuKabusiki.Value = 150D
             Assert.True(CBool(Run(f, "SaveData")))
