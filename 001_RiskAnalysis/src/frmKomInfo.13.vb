@@ -514,9 +514,9 @@ Partial Public Class frmKomInfo
             Else
                 ' The end date is the start plus one year minus one day. A start on the 1st of any
                 ' month gives the last day of the previous month one year later. A start on
-                ' February 29 first becomes February 28, so the label shows February 27.
+                ' February 29 gives February 28 of the next year.
                 Dim termEnd As DateTime = CType(datKessanKaishi.Value, DateTime)
-                termEnd = termEnd.AddYears(1)
+                termEnd = New DateTime(termEnd.Year + 1, termEnd.Month, 1).AddDays(termEnd.Day - 1)
                 lblKessanShuryou.Text = termEnd.AddDays(-1).ToString("yyyy年MM月dd日")
             End If
         Catch ex As Exception

@@ -169,6 +169,8 @@ Namespace RiskAnalysis.Tests
             k = Hosted(Of frmKomInfo)(main)
             Assert.Equal(66000D, Cell(k.grdPL, 10, 5))
             Assert.Equal(49000D, Cell(k.grdBS, 23, 5))
+            k.datKessanKaishi.Value = #2/29/2024#
+            Assert.Equal("2025年02月28日", k.lblKessanShuryou.Text)
         End Sub
 
         <Fact>
