@@ -463,18 +463,20 @@ Partial Public Class frmKomInfo
             Dim CR As CellRange
 
             'DEL
-            If e.KeyCode = Keys.Delete Then
+            If e.KeyCode = Keys.Delete And Not e.Shift Then
 
                 'セルを空欄にする
-                CR = grdYakuin.GetCellRange _
-                (grdYakuin.Selection.r1, grdYakuin.Selection.c1, _
-                 grdYakuin.Selection.r2, grdYakuin.Selection.c2)
-                ' Delete clears the whole selected range with DBNull, while cut clears only the
-                ' current cell with an empty string. Readers of this grid therefore meet both
-                ' forms of an empty cell.
-                grdYakuin.SetData(CR, DBNull.Value, False)
+                If grdYakuin.Row > 1 Then
+                    CR = grdYakuin.GetCellRange _
+                    (grdYakuin.Selection.r1, grdYakuin.Selection.c1, _
+                     grdYakuin.Selection.r2, grdYakuin.Selection.c2)
+                    ' Delete clears the whole selected range with DBNull, while cut clears only the
+                    ' current cell with an empty string. Readers of this grid therefore meet both
+                    ' forms of an empty cell.
+                    grdYakuin.SetData(CR, DBNull.Value, False)
 
-                fpParams.blnChangedValue = True
+                    fpParams.blnChangedValue = True
+                End If
 
                 'BackSpace
             ElseIf e.KeyCode = Keys.Back Then
@@ -595,9 +597,9 @@ Partial Public Class frmKomInfo
 
                             If String.IsNullOrEmpty(strKey) Then
                                 '先頭文字としてカラムマップに存在するか調べる
-                                For Each val As String In grdYakuin.Cols(3).DataMap.Values
-                                    If val.Equals(strPasteText) Then
-                                        strKey = val
+                                For Each key As Object In grdYakuin.Cols(3).DataMap.Keys
+                                    If String.Equals(CStr(grdYakuin.Cols(3).DataMap(key)), strPasteText) Then
+                                        strKey = CStr(key)
                                         Exit For
                                     End If
                                 Next

@@ -217,6 +217,30 @@ Namespace RiskAnalysis.Tests
         End Sub
 
         <Fact>
+        Public Sub OfficerGridDeleteSparesTheRepresentativeAndCutKeepsTheText()
+            Dim main As frmAnalysisMain = Open(TestData.NewManualAnalysis("J16切取"))
+            Press(Hosted(Of frmSimulationTop01)(main).cmdFunction11)
+            Dim k As frmKomInfo = Hosted(Of frmKomInfo)(main)
+            Press(k.btnNext)
+            k.txtKomonsakiNml.Text = "切取商事"
+            Press(k.btnNext)
+            k.txtDHDaihyosyaNml.Text = "切取 一郎"
+            Press(k.btnNext)
+            Edit(k.grdYakuin, 2, 1, "切取 二郎")
+            Dim key As Action(Of Integer, Integer, Keys) = _
+                Sub(r, c, vKey)
+                    k.grdYakuin.Select(r, c, True)
+                    Answer(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                                     .Invoke(k.grdYakuin, New Object() {New KeyEventArgs(vKey)}))
+                End Sub
+            key(1, 1, Keys.Delete)                         ' the representative's row stays
+            Assert.Equal("切取 一郎", k.grdYakuin.GetDataDisplay(1, 1))
+            key(2, 1, Keys.Shift Or Keys.Delete)           ' cut
+            Assert.Equal("切取 二郎", Clipboard.GetText())
+            Assert.Equal("", k.grdYakuin.GetData(2, 1))
+        End Sub
+
+        <Fact>
         Public Sub LeavingAPageWithUnsavedChangesAsksAndSavesOnlyOnYes()
             Dim p As FormParams = TestData.NewManualAnalysis("J16離脱")
             TestData.RegisterClient(p, "離脱前")
