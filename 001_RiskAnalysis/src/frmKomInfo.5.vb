@@ -18,11 +18,12 @@ Partial Public Class frmKomInfo
         txtDHYakuSyokuNml.Clear()
         datDHBirthYmd.Clear()
         cboDHSeibetu.Clear()
-        ' Keeps the header row and two data rows. Only row 1's cells are emptied below, and column
+        ' Keeps the header row and two data rows. The cells of rows 1 and 2 are emptied below, and column
         ' 0 titles are written back afterwards because the loop wipes them.
         grdYakuin.Rows.Count = 3
         For c As Integer = 0 To grdYakuin.Cols.Count - 1
             grdYakuin.SetData(1, c, DBNull.Value, False)
+            grdYakuin.SetData(2, c, DBNull.Value, False)
         Next
         grdYakuin.SetData(1, 0, Me.mstrGridYkTitle(1), False)
         grdYakuin.SetData(2, 0, Me.mstrGridYkTitle(2), False)
