@@ -442,7 +442,7 @@ Partial Public Class frmKomInfo
 
 		'財務情報に変更があった場合の処理
 		If Check_InputData_ZaimuReCalc() = True Then
-			' Answering No puts the radio buttons and the budget column back to the stored values,
+			' Answering No puts the radio buttons, the amount columns and the budget column back to the stored values,
 			' so the grid matches the data again.
 			If MessageBox.Show("財務情報に変更があります。" & vbCrLf & vbCrLf & "変更内容を反映すると、今まで登録した全シミュレーションを再登録する必要があります。" & vbCrLf & vbCrLf & "変更内容を反映しますか？", "リスク分析シミュレーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then
 				'ラジオボタンチェック復元
@@ -459,18 +459,30 @@ Partial Public Class frmKomInfo
 					mblnIsYosokuYosanChecked = False
 					Me.optYosokuHirei.Checked = True
 				End If
-				'連系財務情報グリッド入力値復元（予算／比例配分値）
+				'連系財務情報グリッド入力値復元（金額／予算／比例配分値）
 				For i As Integer = 1 To mdtRkKinPL.Rows.Count
 					Dim drTmp As dstKomInfo.TDRENKEIKINGAKURow
 					drTmp = mdtRkKinPL(i - 1)
 					' Redisplays the amount in the current unit with thousands separators, for
 					' example 1234567 shows as "1,234,567".
+					grdPL.SetData(i, 1, Common.ChgTaniKingaku(drTmp.RenKeiKinBf5, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
+					grdPL.SetData(i, 2, Common.ChgTaniKingaku(drTmp.RenKeiKinBf4, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
+					grdPL.SetData(i, 3, Common.ChgTaniKingaku(drTmp.RenKeiKinBf3, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
+					grdPL.SetData(i, 4, Common.ChgTaniKingaku(drTmp.RenKeiKinBf2, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
+					grdPL.SetData(i, 5, Common.ChgTaniKingaku(drTmp.RenKeiKinBf1, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
+					grdPL.SetData(i, 6, Common.ChgTaniKingaku(drTmp.RenKeiKinKityu, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
 					grdPL.SetData(i, 7, Common.ChgTaniKingaku(drTmp.RenKeiKinYosan, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
 					drTmp = Nothing
 				Next
 				For i As Integer = 1 To mdtRkKinBS.Rows.Count
 					Dim drTmp As dstKomInfo.TDRENKEIKINGAKURow
 					drTmp = mdtRkKinBS(i - 1)
+					grdBS.SetData(i, 1, Common.ChgTaniKingaku(drTmp.RenKeiKinBf5, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
+					grdBS.SetData(i, 2, Common.ChgTaniKingaku(drTmp.RenKeiKinBf4, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
+					grdBS.SetData(i, 3, Common.ChgTaniKingaku(drTmp.RenKeiKinBf3, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
+					grdBS.SetData(i, 4, Common.ChgTaniKingaku(drTmp.RenKeiKinBf2, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
+					grdBS.SetData(i, 5, Common.ChgTaniKingaku(drTmp.RenKeiKinBf1, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
+					grdBS.SetData(i, 6, Common.ChgTaniKingaku(drTmp.RenKeiKinKityu, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
 					grdBS.SetData(i, 7, Common.ChgTaniKingaku(drTmp.RenKeiKinYosan, fpParams.strKinGakuTaniCd).ToString("#,0"), False)
 					drTmp = Nothing
 				Next

@@ -169,6 +169,9 @@ Namespace RiskAnalysis.Tests
             k = Hosted(Of frmKomInfo)(main)
             Assert.Equal(66000D, Cell(k.grdPL, 10, 5))
             Assert.Equal(49000D, Cell(k.grdBS, 23, 5))
+            Edit(k.grdPL, 1, 5, "1")
+            Answer(Sub() Press(k.btnSave), DialogResult.No)     ' not applied: the stored amount comes back
+            Assert.Equal(150000D, Cell(k.grdPL, 1, 5))
             k.datKessanKaishi.Value = #2/29/2024#
             Assert.Equal("2025年02月28日", k.lblKessanShuryou.Text)
         End Sub
