@@ -103,8 +103,8 @@ Public Class frmSettings01
             ' 情報
             Dim dtInfo As dstSettings01.TDJIMUSHODataTable = basSettings01.Select_Jimusho
             If dtInfo Is Nothing Then
-                ' Leaving here keeps the form open with mblnIsFormClosed still False, so edits
-                ' never set the change flag and closing never prompts.
+                ' Nothing closes the form with no message shown here.
+                Close()
                 Exit Sub
             End If
             ' An empty office table gets one blank row so that Item(0) below always exists. The
@@ -172,12 +172,16 @@ Public Class frmSettings01
                         Exit Sub
                     End If
                     ' データの保存処理
-                    SaveData()
+                    If Not SaveData() Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
                 End If
             End If
 
         Catch ex As Exception
             Common.ShowExErrorMsg(ex)
+            e.Cancel = True
         End Try
     End Sub
 #End Region
