@@ -182,12 +182,16 @@ Public Class frmSettings02
                     End If
 
                     '保存
-                    Call SaveData()
+                    If Not SaveData() Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
                 End If
             End If
 
         Catch ex As Exception
             Common.ShowExErrorMsg(ex)
+            e.Cancel = True
         End Try
 
     End Sub
