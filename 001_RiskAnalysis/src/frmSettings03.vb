@@ -163,6 +163,10 @@ Public Class frmSettings03
 
                 If Not funcCreateBackup(strOutFilNm, mstrDBName) Then Exit Sub
 
+                If Not strOutFilNm.Equals(strFileName + "\" + strSelectedFileName, StringComparison.OrdinalIgnoreCase) AndAlso _
+                    System.IO.File.Exists(strFileName + "\" + strSelectedFileName) Then
+                    System.IO.File.Delete(strFileName + "\" + strSelectedFileName)
+                End If
                 System.IO.File.Move(strOutFilNm, strFileName + "\" + strSelectedFileName)
 
                 With dtbBackupFile

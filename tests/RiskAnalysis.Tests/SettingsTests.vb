@@ -137,6 +137,21 @@ Namespace RiskAnalysis.Tests
             Assert.True(File.Exists(last.BackUpFileDir & "/" & last.BackUpFileName))
             Assert.Equal(Scalar("SELECT VersionNmm FROM tm_Kihon"), last.VersionNmm)
             Assert.Equal(rows + 1, f.grdIniBkup.Rows.Count)
+            ' a file that exists in another folder, replaced when the user confirms
+            Dim old As String = Path.Combine(Path.GetTempPath(), "settings" & Now.Ticks & ".bak")
+            File.WriteAllText(old, "")
+            Threading.Thread.Sleep(1000)                                    ' list lines are keyed by the second
+            Answer(Sub() f.cmdIniBkup1.PerformClick(), _
+                   Sub(d)
+                       Dim box As Control = d
+                       Do Until box.Text.EndsWith("_Risk.bak")           ' the file name box holds the proposed name
+                           box = d.GetNextControl(box, True)
+                       Loop
+                       box.Text = old
+                       DirectCast(d.AcceptButton, Button).PerformClick()
+                   End Sub, Sub(m) m.DialogResult = DialogResult.Yes, OK)
+            Assert.Equal(Path.GetFileName(old), basSettings03.readBackupFile().Last().BackUpFileName)
+            Assert.True(New FileInfo(old).Length > 0)
         End Sub
 
         <Fact>
