@@ -114,12 +114,16 @@ Public Class frmSettings04
                     End If
 
                     '保存処理
-                    SaveData()
+                    If Not SaveData() Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
                 End If
             End If
 
         Catch ex As Exception
             ShowExErrorMsg(ex)
+            e.Cancel = True
 
         End Try
     End Sub
