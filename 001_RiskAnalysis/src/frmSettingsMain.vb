@@ -87,7 +87,7 @@ Public Class frmSettingsMain
         Try
             ' True for normal closes only. The child page is closed first, and if it is still
             ' undisposed (its own close was cancelled), this form's close is cancelled too.
-            If Me.mblnFormClosed = True Then
+            If Me.mblnFormClosed = True AndAlso Me.mobjDspForm IsNot Nothing Then
                 Me.mobjDspForm.Close()
                 If Me.mobjDspForm.IsDisposed = False Then
                     e.Cancel = True
