@@ -107,8 +107,11 @@ Public Class frmTaishoku01
                             e.Cancel = True
                             Exit Sub
                         End If
-                        ' The form closes whatever Save_InputData returns.
-                        Save_InputData()  'データ保存
+                        ' The form stays open when Save_InputData returns False or throws.
+                        If Save_InputData() = False Then  'データ保存
+                            e.Cancel = True
+                            Exit Sub
+                        End If
                     End If
                 End If
             End If
@@ -117,6 +120,7 @@ Public Class frmTaishoku01
             fpParams.blnChangedValue = False
         Catch ex As Exception
             ShowExErrorMsg(ex)
+            e.Cancel = True
         End Try
     End Sub
 
@@ -796,7 +800,7 @@ Public Class frmTaishoku01
                         ' 999.
                         Case GridClmnMain.Nenrei To GridClmnMain.TaishokuYoteiAge
                             numNenrei.Value = CType(grdFlex.Item(e.Row, e.Col), Decimal)
-                        Case GridClmnMain.TaishokuKin To GridClmnMain.GoukeiC
+                        Case GridClmnMain.LastHoshuTsukigaku, GridClmnMain.TaishokuKin To GridClmnMain.GoukeiC
                             numKingaku.Value = CType(grdFlex.Item(e.Row, e.Col), Decimal)
                     End Select
                 ElseIf grdFlex.Name.Equals(grdSetupVlues.Name) Then
