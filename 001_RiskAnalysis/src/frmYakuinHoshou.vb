@@ -70,7 +70,7 @@ Public Class frmYakuinHoshou
       Dim introw2 As Integer
 
       '取得した役員データの行数分ループ
-      If mdttGetYakuin.Rows.Count <= 0 Then
+      If mblnIsLoadError OrElse mdttGetYakuin Is Nothing OrElse mdttGetYakuin.Rows.Count <= 0 Then
         Exit Sub
       End If
 
@@ -218,6 +218,7 @@ Public Class frmYakuinHoshou
 
     Catch ex As Exception
       Call Common.ShowExErrorMsg(ex)
+      mblnIsLoadError = True
       Me.Close()
     End Try
 
@@ -370,7 +371,7 @@ Public Class frmYakuinHoshou
       End If
 
       ' An empty result throws instead of returning False, so the Shown catch shows the message
-      ' and closes the form without setting mblnIsLoadError.
+      ' and closes the form.
       If mdttGetYakuin.Rows.Count = 0 Then
         Throw New Exception("役員データが存在しません。")
       Else
