@@ -6,8 +6,8 @@ Partial Public Class frmZaiBunseki
     Inherits Global.RiskAnalysis.frmBaseForm
 
     ''' <summary>
-    ''' Runs on every close, whether by user or code. e.Cancel is never set, so the form always
-    ''' closes, even after an error or a No answer.
+    ''' Runs on every close, whether by user or code. e.Cancel is set only when saving fails, so
+    ''' the form still closes after a No answer.
     ''' </summary>
     Private Sub frmZaiBunseki_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
@@ -22,7 +22,10 @@ Partial Public Class frmZaiBunseki
                 ' here. Button1 (Yes) is the default, so pressing Enter saves.
                 Dim ret As DialogResult = MessageBox.Show(msg, caption, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
                 If ret = DialogResult.Yes Then
-                    Call Save_InputData()
+                    If Not Save_InputData() Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
                 End If
             End If
             ' Cleared whether the user chose Yes or No, so a No answer discards the edits without
@@ -30,9 +33,9 @@ Partial Public Class frmZaiBunseki
             ' True.
             fpParams.blnChangedValue = False
         Catch ex As Exception
-            ' The error is shown, but the close still goes ahead because the exception is
-            ' swallowed here.
+            ' The error is shown and the close is cancelled so the unsaved edits are kept.
             ShowExErrorMsg(ex)
+            e.Cancel = True
         End Try
     End Sub
 
