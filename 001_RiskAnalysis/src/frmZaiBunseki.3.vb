@@ -338,9 +338,9 @@ Partial Public Class frmZaiBunseki
                 '業種コード、規模コードを連携法人データから取得する
                 strRenkGyousyuCd = dtDtRenk(0).GyoushuCd.Trim
                 strRenkJuugyoinsuCd = dtDtRenk(0).JuugyouinsuCd.Trim
-                ' In this branch dtChB must have at least one row. Otherwise the index throws and
-                ' the form closes, even though the empty case above only clears the combo.
-                strChuBunruiCd = dtChB(0).ObjCd
+                ' With no middle-classification rows the code is left empty, matching the empty
+                ' case above, which only clears the combo.
+                strChuBunruiCd = If(dtChB.Rows.Count > 0, dtChB(0).ObjCd, String.Empty)
                 ' Defaults to the industry/size basis when no header is saved.
                 strJugyoinChuBunruiKbn = "1"
             Else
