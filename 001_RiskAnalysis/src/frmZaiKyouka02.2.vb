@@ -148,8 +148,7 @@ Partial Public Class frmZaiKyouka02
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub frmZaiKyouka02_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Nothing here sets e.Cancel, so the form closes even if the user answers No or saving
-        ' fails.
+        ' e.Cancel is set only when saving fails, so the form still closes after a No answer.
         Try
 
             '初期データのロードエラーの場合、処理なし
@@ -163,7 +162,10 @@ Partial Public Class frmZaiKyouka02
                                          MessageBoxButtons.YesNo, MessageBoxIcon.Question, _
                                          MessageBoxDefaultButton.Button1)
                 If intRtn = DialogResult.Yes Then
-                    Call SaveDspData(mcstrFunctionID)
+                    If Not SaveDspData(mcstrFunctionID) Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
                 End If
             End If
             ' Cleared whether the user saved or not, so a later FormClosing does not ask again. On
@@ -172,6 +174,7 @@ Partial Public Class frmZaiKyouka02
 
         Catch ex As Exception
             Common.ShowExErrorMsg(ex)
+            e.Cancel = True
         End Try
     End Sub
     ''' <summary>
@@ -324,11 +327,17 @@ Partial Public Class frmZaiKyouka02
                 objGrid = CType(sender, C1FlexGrid)
                 objCellRange = objGrid.GetCellRange(objGrid.Selection.r1, objGrid.Selection.c1, objGrid.Selection.r2, objGrid.Selection.c2)
                 ' Delete writes 0 over the whole selection instead of clearing it. This bypasses
-                ' AfterEdit's handling, so neither the config colour nor the recalculation is
-                ' applied. Only the change flag is set.
+                ' AfterEdit's handling, so the config colour is not applied. The change flag is
+                ' set and the results are recalculated below.
                 objGrid.SetData(objCellRange, CObj(0), False)
 
                 fpParams.blnChangedValue = True
+
+                'シミュレーション推移の再計算処理
+                Call CalcSimulationSuii(mdecJikkouZeiRitu)
+
+                '解約返戻金・損失の再計算処理
+                Call CalcKaiyakuSonsitu(mdecJikkouZeiRitu)
                 Exit Sub
             End If
 

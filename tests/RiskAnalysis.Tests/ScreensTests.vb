@@ -223,6 +223,10 @@ Namespace RiskAnalysis.Tests
             Dim f As frmZaiKyouka02 = Open(Of frmZaiKyouka02)(p)
             f.numNenHokenryou.Value = 10000D
             Assert.True(CBool(Run(f, "SaveDspData", "ZaiKyouka02")))
+            ' Delete sets the year-5 refund rate to 0, and the refund is worked out again at once
+            f.grdHenreiRitu.Select(1, 4)
+            Run(f, "grdHenreiRitu_KeyDown", f.grdHenreiRitu, New System.Windows.Forms.KeyEventArgs(System.Windows.Forms.Keys.Delete))
+            Assert.Equal(0D, f.numHenreiGaku.Value)
             Done(f)
             Dim h As New dstZaiKyouka02.TDZAIKYOUKACALCHEDDataTable
             Assert.True(basZaiKyouka02.Select_tdZaiKyoukaCalcHed(p.strLicenseNo, p.decBunsekiRenban, "2", h))
