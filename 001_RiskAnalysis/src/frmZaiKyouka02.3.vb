@@ -453,9 +453,9 @@ Partial Public Class frmZaiKyouka02
             ' scroll bar can differ from a fractional value by up to one half.
             intNumValue = CType(numSonkinRitu.Value, Integer)
 
-            ' Only values from 1 to 100 move the scroll bar, and 0 leaves it where it was. The
+            ' Only values from 0 to 100 move the scroll bar. The
             ' recalculation below runs either way.
-            If intNumValue <= 100 And intNumValue > 0 Then
+            If intNumValue <= 100 And intNumValue >= 0 Then
                 scrSonkinRitu.Value = intNumValue
             End If
             Call CalcSimulationSuii(mdecJikkouZeiRitu)
@@ -533,8 +533,8 @@ Partial Public Class frmZaiKyouka02
     ''' <remarks></remarks>
     Private Sub cmdDsp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDsp.Click
         Try
-            ' Item(0) needs at least one linked header row. When SetDspData found none, this
-            ' throws and the Catch shows the error, so nothing is recalculated.
+            ' Item(0) is always there: edit mode loads at least one linked header row, and new-data
+            ' mode adds one in SetDspDataNewMode (GetDspHead).
             If mdtCALCHEDRenkei.Item(0).ShiyouNensuCd <> cboShiyouNensu.SelectedValue Then
                 fpParams.blnChangedValue = True
             End If
