@@ -201,9 +201,9 @@ Partial Public Class frmZaiKyouka02
             '返戻金額
             decTmp = 0
 
-            ' This uses a strict less-than, so the cancellation year itself and every year after
-            ' it show a refund of zero.
-            If intLoop < numKaiyakunen.Value Then
+            ' This includes the cancellation year itself, and every year after it shows a refund
+            ' of zero.
+            If intLoop <= numKaiyakunen.Value Then
                 decTmp = Math.Truncate(arrList.Item(intLoop - 1) * (decHenreiRitu / 100))
 
                 '減額円単位復元処理追加

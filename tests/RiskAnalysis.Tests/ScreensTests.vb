@@ -222,6 +222,8 @@ Namespace RiskAnalysis.Tests
             Dim p As FormParams = ClientAnalysis("J26")
             Dim f As frmZaiKyouka02 = Open(Of frmZaiKyouka02)(p)
             f.numNenHokenryou.Value = 10000D
+            ' the refund shows in the cancellation year (5) too: 5 x 10,000 x 50 %
+            Assert.Equal(25000D, CDec(f.grdHenreiKingaku(0, 5)))
             Assert.True(CBool(Run(f, "SaveDspData", "ZaiKyouka02")))
             ' Delete sets the year-5 refund rate to 0, and the refund is worked out again at once
             f.grdHenreiRitu.Select(1, 4)
