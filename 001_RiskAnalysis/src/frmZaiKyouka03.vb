@@ -124,12 +124,13 @@ Public Class frmZaiKyouka03
                 If dtSenrayku Is Nothing Then
                     strRecalcKbn = "1"
                 End If
-                If dtSenrayku.Rows.Count = 0 Then
+                If dtSenrayku IsNot Nothing AndAlso dtSenrayku.Rows.Count = 0 Then
                     strRecalcKbn = "1"
                 End If
             End If
             '増減額の取得
             SetZougengaku()
+            If mblnIsLoadError Then Return
 
             ' The Tag values used below are filled by SetZougengaku above. That call must stay
             ' before this block.
@@ -244,6 +245,7 @@ Public Class frmZaiKyouka03
 
         Catch ex As Exception
             Common.ShowExErrorMsg(ex)
+            mblnIsLoadError = True
             Me.Close()
 
         End Try
@@ -391,7 +393,10 @@ Public Class frmZaiKyouka03
                 '確認メッセージ表示
                 If MessageBox.Show("内容を保存しますか？", "リスク分析シミュレーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                     '保存処理
-                    SaveData()
+                    If SaveData() = False Then
+                        e.Cancel = True
+                        Return
+                    End If
                 End If
             End If
             fpParams.blnChangedValue = False
