@@ -95,13 +95,14 @@ Partial Public Class rptZaimuKyokaSimuKako
         ' both tables.
         Dim set1 As String() = {"", "", "", "", "", "", "", "", "", "", ""}
         set1(0) = ""
+        Dim touki As Integer = _SubDataTouki
         For Each i As Integer In Enumerable.Range(1, 10)
-            ' _SubDataTouki is advanced in place, so it must hold the period just before the first
-            ' projected one. Each rerun of this event continues from where the last stopped. For
+            ' A local copy of _SubDataTouki is advanced, so it must hold the period just before the first
+            ' projected one. Each rerun of this event starts again from _SubDataTouki. For
             ' example, 5 gives headings 第06期 to 第15期.
-            _SubDataTouki += 1
+            touki += 1
             ' Pads to two digits only, so period 100 prints as 第100期.
-            set1(i) = "第" + _SubDataTouki.ToString.PadLeft(2, "0"c) + "期"
+            set1(i) = "第" + touki.ToString.PadLeft(2, "0"c) + "期"
         Next
 
         '表題行の色を指定
