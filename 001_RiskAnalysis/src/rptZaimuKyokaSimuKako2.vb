@@ -88,16 +88,17 @@ Partial Public Class rptZaimuKyokaSimuKako2
 
         Dim txtTitle(10) As String
         Dim i As Integer
+        Dim touki As Integer = _SubDataTouki
 
         txtTitle(0) = ""
 
-        ' Title slot 0 stays blank and slots 1 to 10 hold the period headings. _SubDataTouki is
-        ' advanced in place, so SubDataTouki = 5 gives 第06期 to 第15期, and each later header format
-        ' continues from the last period shown.
+        ' Title slot 0 stays blank and slots 1 to 10 hold the period headings. Periods count on
+        ' from _SubDataTouki, so SubDataTouki = 5 gives 第06期 to 第15期, and every header format
+        ' shows the same periods.
         For i = 1 To 10
-            _SubDataTouki += 1
+            touki += 1
             ' PadLeft only pads to two digits, so 7 becomes 07 and 123 stays 123.
-            txtTitle(i) = "第" + _SubDataTouki.ToString.PadLeft(2, "0"c) + "期"
+            txtTitle(i) = "第" + touki.ToString.PadLeft(2, "0"c) + "期"
         Next
 
         subFutanHokenRitsu.TitleText = txtTitle
