@@ -777,7 +777,7 @@ Partial Public Class rptZaimuShihyoSubType10
         '
         'lblSikiSub
         '
-        Me.lblSikiSub.DataField = "Siki"
+        Me.lblSikiSub.DataField = ""
         Me.lblSikiSub.Height = 0.1248031!
         Me.lblSikiSub.HyperLink = Nothing
         Me.lblSikiSub.Left = 0.05393701!

@@ -178,6 +178,7 @@ Namespace RiskAnalysis.Tests
             Assert.Contains("借入金  0  0  0  0  36,000", pages(2))
             Assert.Contains("36,000  ×  1.42  51,120  千円", pages(7))      ' 36,000 × floor(1 / (1 - 30%), 2)
             Assert.Contains("130,000  ×", pages(7))
+            Assert.Contains("当期減価償却額" & Environment.NewLine & "＋" & Environment.NewLine & "営業利益", pages(5))    ' 何年で返せる？ keeps the plus of its formula
         End Sub
 
     End Class
