@@ -55,8 +55,8 @@ Partial Public Class rptZaimuShihyoSubType12
             ' Text that does not parse as a number is left as it is.
             If Double.TryParse(ctlTextBox.Text, db) Then
                 If db < 0 Then
-                    ' The whole text becomes the mark alone, so a value such as -1.5 shows only ▲.
-                    ctlTextBox.Text = "▲"
+                    ' The leading minus sign is replaced by the mark, so a value such as -1.5 shows as ▲1.5.
+                    ctlTextBox.Text = "▲" + ctlTextBox.Text.Trim.Substring(1)
                 End If
             End If
         End If

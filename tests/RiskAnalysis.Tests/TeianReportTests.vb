@@ -106,6 +106,19 @@ Namespace RiskAnalysis.Tests
         End Sub
 
         <Fact>
+        Public Sub IndicatorBoxesPrintANegativeValueAfterTheLossMark()
+            For Each rpt As DataDynamics.ActiveReports.ActiveReport In {New rptZaimuShihyoSubType12()}
+                Dim dt As New dstRptZaimuShihyo.TDZAIMUSHIHYOMEIDataTable
+                Dim r As dstRptZaimuShihyo.TDZAIMUSHIHYOMEIRow = dt.NewTDZAIMUSHIHYOMEIRow()
+                r.Sanshutsuchi_5 = -1.5D
+                dt.Rows.Add(r)
+                rpt.DataSource = dt
+                rpt.Run(False)
+                Assert.Contains("▲1.5", PageText(rpt))
+            Next
+        End Sub
+
+        <Fact>
         Public Sub AutomaticProposalPreviewsEightPagesComputedFromTheStoredBooks()
             Dim p As FormParams = NewClient("おまかせ商事")
             Dim dtD As New dstKomInfo.TDRENKEIDAIHYOSYADataTable
