@@ -100,7 +100,7 @@ Public Class rptZenteiSub
         '
         Me.txtYakuinNml.DataField = "YakuinNml"
         Me.txtYakuinNml.Height = 0.1968504!
-        Me.txtYakuinNml.Left = 0.522!
+        Me.txtYakuinNml.Left = 0.5118111!
         Me.txtYakuinNml.MultiLine = False
         Me.txtYakuinNml.Name = "txtYakuinNml"
         Me.txtYakuinNml.Style = "font-size: 8.25pt; text-justify: auto; vertical-align: middle; ddo-font-vertical: " & _
