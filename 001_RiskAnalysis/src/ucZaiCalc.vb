@@ -40,9 +40,11 @@ Public Class ucZaiCalc
     End Property
     Public Property lblRowHed3_Text() As String
         Get
-            ' Only （％） is removed, so after a kind "8" set this returns the text still ending in
-            ' （回）. Replace removes every （％）, including one inside the value that was set.
-            Return _lblRowHed3.Text.Replace("（％）", "")
+            ' A trailing （回） from a kind "8" set is removed. Otherwise Replace removes every
+            ' （％）, including one inside the value that was set.
+            Dim strText As String = _lblRowHed3.Text
+            If strText.EndsWith("（回）", StringComparison.Ordinal) Then Return strText.Substring(0, strText.Length - "（回）".Length)
+            Return strText.Replace("（％）", "")
         End Get
         Set(ByVal value As String)
             ' zaimuShihyoKbn must be set before this; while it is Nothing the Equals call throws
@@ -57,8 +59,10 @@ Public Class ucZaiCalc
     End Property
     Public Property lblRowHed4_Text() As String
         Get
-            ' As with row 3, only （％） is removed and a （回） suffix stays in the result.
-            Return _lblRowHed4.Text.Replace("（％）", "")
+            ' As with row 3, a trailing （回） is removed; otherwise every （％） is removed.
+            Dim strText As String = _lblRowHed4.Text
+            If strText.EndsWith("（回）", StringComparison.Ordinal) Then Return strText.Substring(0, strText.Length - "（回）".Length)
+            Return strText.Replace("（％）", "")
         End Get
         Set(ByVal value As String)
             ' Same rule as row 3: set zaimuShihyoKbn first, or this throws while it is Nothing.
