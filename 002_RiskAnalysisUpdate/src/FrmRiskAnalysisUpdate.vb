@@ -37,8 +37,10 @@ Public Class FrmRiskAnalysisUpdate
         file_record = GetPrivateProfileSection("FILE", lpString, lpString.Length, ini_path)
         ' Entries arrive as null-separated key=value pairs ending in a double null. The text
         ' before that marker is the whole list.
-        target_bat_str = lpString.Substring(0, lpString.IndexOf(ChrW(0) + ChrW(0)))
-        temp_execbat = target_bat_str.Split(ChrW(0))
+        Dim list_end As Integer = lpString.IndexOf(ChrW(0) + ChrW(0))
+        If list_end < 0 Then list_end = 0
+        target_bat_str = lpString.Substring(0, list_end)
+        temp_execbat = target_bat_str.Split(New Char() {ChrW(0)}, System.StringSplitOptions.RemoveEmptyEntries)
 
         bat_count = 0
         pr_ary = System.Diagnostics.Process.GetProcesses
@@ -93,6 +95,7 @@ Public Class FrmRiskAnalysisUpdate
         ' Waiting keeps the batch files strictly sequential and makes the exit code readable.
         pr.WaitForExit()
         ExecBat = pr.ExitCode
+        pr.Dispose()
     End Function
 
 End Class

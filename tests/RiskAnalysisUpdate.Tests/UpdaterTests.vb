@@ -16,8 +16,8 @@ Public Class UpdaterTests
     End Sub
 
     ''' <summary>Runs the updater and returns the caption of the message box it showed.</summary>
-    Private Function RunUpdater() As String
-        File.WriteAllText(Path.Combine(mstrDir, "target.ini"), "[FILE]" & vbCrLf & "BAT1=test1.bat" & vbCrLf & "BAT2=test2.bat" & vbCrLf)
+    Private Function RunUpdater(Optional ByVal vstrFileSection As String = "BAT1=test1.bat" & vbCrLf & "BAT2=test2.bat" & vbCrLf) As String
+        File.WriteAllText(Path.Combine(mstrDir, "target.ini"), "[FILE]" & vbCrLf & vstrFileSection)
         Dim strCaption As String = Nothing
         Dim tmr As New Timer With {.Interval = 200}
         AddHandler tmr.Tick, Sub()
@@ -60,6 +60,11 @@ Public Class UpdaterTests
         Assert.Equal("異常終了", RunUpdater())
         Assert.Equal(New String() {"test1.bat"}, LogLines())
         Assert.Equal(3, Environment.ExitCode)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyFileSectionRunsNothing()
+        Assert.Equal("正常終了", RunUpdater(""))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
