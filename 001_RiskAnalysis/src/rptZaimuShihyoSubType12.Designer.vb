@@ -781,7 +781,7 @@ Partial Class rptZaimuShihyoSubType12
         '
         'lblSikiSub
         '
-        Me.lblSikiSub.DataField = "Siki"
+        Me.lblSikiSub.DataField = ""
         Me.lblSikiSub.Height = 0.1248031!
         Me.lblSikiSub.HyperLink = Nothing
         Me.lblSikiSub.Left = 0.05393701!

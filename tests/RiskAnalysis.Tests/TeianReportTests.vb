@@ -192,6 +192,7 @@ Namespace RiskAnalysis.Tests
             Assert.Contains("36,000  ×  1.42  51,120  千円", pages(7))      ' 36,000 × floor(1 / (1 - 30%), 2)
             Assert.Contains("130,000  ×", pages(7))
             Assert.Contains("当期減価償却額" & Environment.NewLine & "＋" & Environment.NewLine & "営業利益", pages(5))    ' 何年で返せる？ keeps the plus of its formula
+            Assert.Contains("営業利益" & Environment.NewLine & "＋" & Environment.NewLine & "受取利息・配当金", pages(5))    ' and so does the interest coverage ratio
         End Sub
 
     End Class
