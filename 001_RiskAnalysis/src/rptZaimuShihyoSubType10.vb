@@ -67,13 +67,13 @@ Partial Public Class rptZaimuShihyoSubType10
 
                 Dim dblZaimuShihyo As Double
 
-                ' Text that does not parse as a number is left as it is. A negative value is
-                ' replaced whole by "▲", so its digits are not shown.
+                ' Text that does not parse as a number is left as it is. A negative value has its
+                ' minus sign replaced by "▲", so -1.5 shows as ▲1.5.
                 If Double.TryParse(ctlTextBox.Text, dblZaimuShihyo) Then
 
                     If dblZaimuShihyo < 0 Then
 
-                        ctlTextBox.Text = "▲"
+                        ctlTextBox.Text = "▲" & ctlTextBox.Text.Trim.TrimStart("-"c)
 
                     End If
                 End If

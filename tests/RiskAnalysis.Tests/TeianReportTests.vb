@@ -107,7 +107,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub IndicatorBoxesPrintANegativeValueAfterTheLossMark()
-            For Each rpt As DataDynamics.ActiveReports.ActiveReport In {New rptZaimuShihyoSubType12()}
+            For Each rpt As DataDynamics.ActiveReports.ActiveReport In {New rptZaimuShihyoSubType10(), New rptZaimuShihyoSubType12()}
                 Dim dt As New dstRptZaimuShihyo.TDZAIMUSHIHYOMEIDataTable
                 Dim r As dstRptZaimuShihyo.TDZAIMUSHIHYOMEIRow = dt.NewTDZAIMUSHIHYOMEIRow()
                 r.Sanshutsuchi_5 = -1.5D
