@@ -770,8 +770,11 @@ Public Class frmZaiKyouka01
 
             If fpParams.blnChangedValue = True Then
                 If MessageBox.Show("内容を保存しますか？", "リスク分析シミュレーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
-                    ' The close is never cancelled here, whatever SaveData returns.
-                    Call SaveData()
+                    ' A failed save cancels the close, so the edits are kept.
+                    If SaveData() = False Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
                 Else
                     'Ｎｏを選択時、後続処理を行う(FormClosing処理)
                 End If
@@ -783,6 +786,7 @@ Public Class frmZaiKyouka01
             mblnFormClose = True
         Catch ex As Exception
             Call Common.ShowExErrorMsg(ex)
+            e.Cancel = True
         End Try
     End Sub
 #End Region
