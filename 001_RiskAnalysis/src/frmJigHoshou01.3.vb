@@ -98,7 +98,7 @@ Partial Public Class frmJigHoshou01
     ''' <remarks>
     ''' </remarks>
     ''' <history>
-    ''' 　2014.01.29 Redmine#970 連携画面からの連携が"計算式１"に出来ない
+    ''' 　2014.01.29 連携画面からの連携が"計算式１"に出来ない
     ''' </history>
     Private Sub frmJigHoshou01_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
@@ -125,7 +125,7 @@ Partial Public Class frmJigHoshou01
     ''' <remarks>
     ''' </remarks>
     ''' <history>
-    ''' 　2014.01.29 Redmine#970 連携画面からの連携が"計算式２"に出来ない
+    ''' 　2014.01.29 連携画面からの連携が"計算式２"に出来ない
     ''' </history>
     Private Function SetRenkeiKingakuData() As Boolean
 
@@ -413,7 +413,6 @@ Partial Public Class frmJigHoshou01
     ''' <remarks>
     ''' </remarks>
     ''' <history>
-    ''' 　2013.02.20 Redmine#1134
     ''' </history>
     Private Function CreateComboNensu() As Boolean
 
@@ -455,7 +454,7 @@ Partial Public Class frmJigHoshou01
     ''' <remarks>
     ''' </remarks>
     ''' <history>
-    ''' 　2014.03.27 Redmine#1135 使用値・年数の表示箇所がずれている
+    ''' 　2014.03.27 使用値・年数の表示箇所がずれている
     ''' </history>
     Private Function CreateComboUseValue() As Boolean
 
@@ -502,7 +501,6 @@ Partial Public Class frmJigHoshou01
     ''' <remarks>
     ''' </remarks>
     ''' <history>
-    ''' 　2012.07.05 Mantis#821
     ''' </history>
     Private Sub numSiki1_ValueChanged(sender As Object, e As System.EventArgs) _
         Handles numSiki1_01.ValueChanged, numSiki1_03.ValueChanged, numSiki1_02.ValueChanged
@@ -572,7 +570,6 @@ Partial Public Class frmJigHoshou01
     ''' <remarks>
     ''' </remarks>
     ''' <history>
-    ''' 　2012.07.05 Mantis#821
     ''' </history>
     Private Sub numSiki2_ValueChanged(sender As Object, e As System.EventArgs) _
         Handles numSiki2_01.ValueChanged, numSiki2_03.ValueChanged, _
@@ -612,10 +609,10 @@ Partial Public Class frmJigHoshou01
     ''' <remarks>
     ''' </remarks>
     ''' <history>
-    '''   2014.02.06 REDMINE#974 計算式2で処理した場合の端数処理
+    '''   2014.02.06 計算式2で処理した場合の端数処理
     ''' </history>
     Private Sub ProcSiki2()
-        'Redmine#974 TruncからMathFloor変更
+        'TruncからMathFloor変更
         numSiki2_05.Value = AdjustToMaxMin( _
                             MathFloor(numSiki2_01.Value * numSiki2_02.Value + _
                                       numSiki2_03.Value * numSiki2_04.Value, 0), mintKeta, 0)

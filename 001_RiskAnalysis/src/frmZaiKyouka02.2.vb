@@ -16,7 +16,7 @@ Partial Public Class frmZaiKyouka02
 #Region " 変数 "
 
     '項目設定の項目数
-    'MOD Start 2017/07/19 #30
+    'MOD Start 2017/07/19
     Private Shared ReadOnly mcaryKmkRiekiSuii_Type1()() As String = New String()() _
     {New String() {"1", "9", "10", "14", "15", "16", "19", "20", "21", "22", "23", "24", "25"}, _
      New String() {"1", "1", "1", "1", "1", "1", "1", "1", "1", "1", "1", "1", "1"}}
@@ -60,7 +60,7 @@ Partial Public Class frmZaiKyouka02
     {New String() {"6", "22", "23", "24", "4", "5"}, New String() {"2", "1", "1", "1", "2", "2"}}
     Private Shared ReadOnly mcaryKmkKaiyakuSonsitu_Type3()() As String = New String()() _
     {New String() {"6", "23", "999", "23", "4", "999"}, New String() {"2", "1", "2", "1", "2", "2"}}
-    'MOD End  2017/07/19 #30
+    'MOD End  2017/07/19
 
 #End Region
 
@@ -263,10 +263,10 @@ Partial Public Class frmZaiKyouka02
             'シミュレーション推移の再計算処理
             Call CalcSimulationSuii(mdecJikkouZeiRitu)
 
-            'MOD Start 2017/07/19 #30
+            'MOD Start 2017/07/19
             '解約返戻金・損失の再計算処理
             Call CalcKaiyakuSonsitu(mdecJikkouZeiRitu)
-            'MOD End 2017/07/19 #30
+            'MOD End 2017/07/19
 
         Catch ex As Exception
             Common.ShowExErrorMsg(ex)
