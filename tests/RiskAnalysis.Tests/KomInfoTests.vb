@@ -4,7 +4,7 @@ Imports RiskAnalysis
 
 Namespace RiskAnalysis.Tests
 
-    ' J15 (simulation tops) and J16 (client information wizard, frmKomInfo), driven through the
+    ' The simulation tops and the client information wizard (frmKomInfo), driven through the
     ' analysis window's own buttons and menus under Xvfb; message boxes are answered by Answer.
     Public Class KomInfoTests
         Implements IDisposable
@@ -129,7 +129,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub Top01OpensTheWizardWhoseSixPagesSaveWithTheirTotalsAndWhoseLastNextOpensTop02()
-            Dim p As FormParams = TestData.NewManualAnalysis("J16ウィザード")
+            Dim p As FormParams = TestData.NewManualAnalysis("ウィザード")
             Dim main As frmAnalysisMain = Open(p)
             Assert.False(main.cmdMenu2.Visible)                 ' a new analysis starts on TOP01, menus off
             Dim k As frmKomInfo = FillFirstFivePages(main)
@@ -178,7 +178,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub Top02TicksTheSimulationsWithSavedResultsAndItsEditMenuOpensAPage()
-            Dim p As FormParams = TestData.NewManualAnalysis("J15TOP2")
+            Dim p As FormParams = TestData.NewManualAnalysis("TOP2")
             Dim main As frmAnalysisMain = Open(p)
             Answer(Sub() Press(FillFirstFivePages(main).btnNext), DialogResult.OK)
             main.Close()
@@ -196,7 +196,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub EachPageRefusesAnEmptyRequiredFieldOrABadDate()
-            Dim main As frmAnalysisMain = Open(TestData.NewManualAnalysis("J16検査"))
+            Dim main As frmAnalysisMain = Open(TestData.NewManualAnalysis("検査"))
             Press(Hosted(Of frmSimulationTop01)(main).cmdFunction11)
             Dim k As frmKomInfo = Hosted(Of frmKomInfo)(main)
             k.datCalcKijyunYmd.Text = ""
@@ -245,7 +245,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub LeavingAPageWithUnsavedChangesAsksAndSavesOnlyOnYes()
-            Dim p As FormParams = TestData.NewManualAnalysis("J16離脱")
+            Dim p As FormParams = TestData.NewManualAnalysis("離脱")
             TestData.RegisterClient(p, "離脱前")
             Dim main As frmAnalysisMain = Open(p)
             Press(Hosted(Of frmSimulationTop01)(main).cmdFunction11)
@@ -265,7 +265,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub ChangingTheBaseDateRecomputesTheOfficersAgesAndAsksToRecalculateSimulations()
-            Dim p As FormParams = TestData.NewManualAnalysis("J16基準日")
+            Dim p As FormParams = TestData.NewManualAnalysis("基準日")
             Dim main As frmAnalysisMain = Open(p)
             Dim k As frmKomInfo = FillFirstFivePages(main)
             Answer(Sub() Press(k.btnNext), DialogResult.OK)

@@ -3,7 +3,7 @@ Imports RiskAnalysis
 
 Namespace RiskAnalysis.Tests
 
-    ' The analysis and countermeasure screens (jobs J17-J21, J25-J29): each screen is opened on an
+    ' The analysis and countermeasure screens: each screen is opened on an
     ' analysis with client data, as frmAnalysisMain.LoadForm opens it, computes in its own code and
     ' saves through its own SaveData; the rows read back are checked.
     Public Class ScreensTests
@@ -79,7 +79,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub KabuGaisanPricesTheOwnersSharesByNetAssetsAndSavesThem()
-            Dim p As FormParams = ClientAnalysis("J18")
+            Dim p As FormParams = ClientAnalysis("KabuGaisan")
             Dim f As frmKabuGaisan = Open(Of frmKabuGaisan)(p)
             Assert.Equal(200000D, f.numSisan.Value)
             ' an edit of the manual gain alone is an unsaved change
@@ -98,7 +98,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub Taishoku01ComputesTheMeritMultiplierAllowanceAndSavesIt()
-            Dim p As FormParams = ClientAnalysis("J21")
+            Dim p As FormParams = ClientAnalysis("Taishoku01")
             Dim f As frmTaishoku01 = Open(Of frmTaishoku01)(p)
             With f.grdMain
                 .SetData(1, frmTaishoku01.GridClmnMain.Yakushoku, "2")
@@ -120,7 +120,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub ZaiBunsekiComparesTheEquityRatioWithTheIndustryAndSavesIt()
-            Dim p As FormParams = ClientAnalysis("J17")
+            Dim p As FormParams = ClientAnalysis("ZaiBunseki")
             Dim f As frmZaiBunseki = Open(Of frmZaiBunseki)(p)
             Assert.True(CBool(Run(f, "Save_InputData")))
             Done(f)
@@ -132,7 +132,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub JigHoshou04ComputesTheLoanRepaymentFundsAndSavesThem()
-            Dim p As FormParams = ClientAnalysis("J19")
+            Dim p As FormParams = ClientAnalysis("JigHoshou04")
             Dim f As frmJigHoshou04 = Open(Of frmJigHoshou04)(p)
             ' borrowings 80,000 x tax consideration 1.42
             Assert.Equal(113600D, f.numHitsuyoTaisakuShikin_Ka.Value)
@@ -147,7 +147,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub JigHoshou03CoversTheUnrealisedLossAndSavesIt()
-            Dim p As FormParams = ClientAnalysis("J20")
+            Dim p As FormParams = ClientAnalysis("JigHoshou03")
             Dim f As frmJigHoshou03 = Open(Of frmJigHoshou03)(p)
             ' tangible fixed assets (row 8): book 100,000, market 60,000
             f.grdBokaJika1(8, 2) = 60000D
@@ -171,7 +171,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub ZaiKyouka01GuidesThePremiumFromTheProfitAndSavesIt()
-            Dim p As FormParams = ClientAnalysis("J25")
+            Dim p As FormParams = ClientAnalysis("ZaiKyouka01")
             Dim f As frmZaiKyouka01 = Open(Of frmZaiKyouka01)(p)
             Assert.True(CBool(Run(f, "SaveData")))
             Done(f)
@@ -183,7 +183,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub ZaiKyouka03ComputesTheStrategicFundsAndSavesThem()
-            Dim p As FormParams = ClientAnalysis("J27")
+            Dim p As FormParams = ClientAnalysis("ZaiKyouka03")
             Dim f As frmZaiKyouka03 = Open(Of frmZaiKyouka03)(p)
             f.numSiki1_02.Value = 5000D
             f.numSiki1_03.Value = 10000D
@@ -196,7 +196,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub JigHoshou01ComputesTheFourFormulasAndSavesThem()
-            Dim p As FormParams = ClientAnalysis("J28")
+            Dim p As FormParams = ClientAnalysis("JigHoshou01")
             Dim f As frmJigHoshou01 = Open(Of frmJigHoshou01)(p)
             f.numSiki2_04.Value = 6D
             ' liabilities 120,000 x 1.42 + monthly sales 50,000 x 6 months
@@ -209,7 +209,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub YakuinHoshouSavesTheCompanyShareOnClosing()
-            Dim p As FormParams = ClientAnalysis("J29")
+            Dim p As FormParams = ClientAnalysis("YakuinHoshou")
             Dim f As frmYakuinHoshou = Open(Of frmYakuinHoshou)(p)
             f.grdMain(1, 6) = 50D
             f.Close()
@@ -219,7 +219,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub ZaiKyouka02SimulatesThePremiumAndSavesIt()
-            Dim p As FormParams = ClientAnalysis("J26")
+            Dim p As FormParams = ClientAnalysis("ZaiKyouka02")
             Dim f As frmZaiKyouka02 = Open(Of frmZaiKyouka02)(p)
             f.numNenHokenryou.Value = 10000D
             ' the refund shows in the cancellation year (5) too: 5 x 10,000 x 50 %
@@ -238,12 +238,12 @@ Namespace RiskAnalysis.Tests
             Assert.True(sim.Rows.Count > 0)
         End Sub
 
-        ' J19 takes the share price of J18 by the method chosen, and floors each fund to the
+        ' JigHoshou04 takes the share price of KabuGaisan by the method chosen, and floors each fund to the
         ' display unit: 60,000 x 1.42 x 75 % = 63,900; by unrealised gain (30,000 on land, less
         ' 37 % tax) the holding is worth 74,175, and 74,175 x 1.42 x 75 % = 78,996.375 gives 78,996.
         <Fact>
         Public Sub JigHoshou04TakesTheSharePriceByTheChosenMethodAndFloorsTheFunds()
-            Dim p As FormParams = ClientAnalysis("J19m")
+            Dim p As FormParams = ClientAnalysis("JigHoshou04Kabu")
             Dim k As frmKabuGaisan = Open(Of frmKabuGaisan)(p)
             k.numHakkouKabusiki.Value = 200D
             k.numHoyuKabusiki.Value = 150D
@@ -265,7 +265,7 @@ Namespace RiskAnalysis.Tests
         ' budget against 80,000千円 closed (saved in yen; _1 is the current period).
         <Fact>
         Public Sub ZaiBunsekiTakesTheLastPeriodFromTheBudgetOnlyWhenInPeriodDataIsUsed()
-            Dim p As FormParams = ClientAnalysis("J17k")
+            Dim p As FormParams = ClientAnalysis("ZaiBunsekiKityu")
             Dim bsRows As dstKomInfo.TDRENKEIKINGAKUDataTable = Amounts(p, "1", BS)
             For Each k As dstKomInfo.TDRENKEIKINGAKURow In bsRows
                 k.RenKeiKinYosan *= 2
@@ -285,7 +285,7 @@ Namespace RiskAnalysis.Tests
         ' in 百万円 the borrowings read 80 and 80 x 1.42 = 113.6 is kept as 113 (113,000,000 yen).
         <Fact>
         Public Sub JigHoshou04ShowsAmountsInTheMoneyUnitAndSavesTheFlooredFundsInYen()
-            Dim p As FormParams = ClientAnalysis("J19u")
+            Dim p As FormParams = ClientAnalysis("JigHoshou04Tani")
             p.strKinGakuTaniCd = "4"
             Dim f As frmJigHoshou04 = Open(Of frmJigHoshou04)(p)
             Assert.Equal(80D, f.numKariireKin_Ka.Value)

@@ -82,7 +82,7 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub OfficeInfoIsSavedAndShownInTheStatusPanel()
-            Dim name As String = "J9事務所" & Now.Ticks
+            Dim name As String = "事務所" & Now.Ticks
             Dim main As frmSystemMain = ShowTopMenu()
             Answer(Sub() main.cmdSettingRiyosha.PerformClick(), _
                    OnPage(Of frmSettings01)(Sub(p)
@@ -159,7 +159,7 @@ Namespace RiskAnalysis.Tests
             Dim file As String = ListBackup(True)
             Dim before As Object = Scalar("SELECT ObjNmsl FROM tm_Jimusho")
             Dim db As New DBAccess(DBAccess.SQLTimeOutParameter.ShortTime)
-            db.DbConnect() : db.DbUpdate("UPDATE tm_Jimusho SET ObjNmsl = 'J13後'") : db.DbDispose()
+            db.DbConnect() : db.DbUpdate("UPDATE tm_Jimusho SET ObjNmsl = 'バックアップ後'") : db.DbDispose()
             Dim f As frmSettings03 = ShowBackupsSelecting(file)
             Answer(Sub() f.cmdIniBkup2.PerformClick(), OK, OK)
             Assert.Equal(before, Scalar("SELECT ObjNmsl FROM tm_Jimusho"))
@@ -178,11 +178,11 @@ Namespace RiskAnalysis.Tests
         Public Sub RestoreIsRefusedWhileAnAnalysisIsOpen()
             Dim file As String = ListBackup(True)
             Dim db As New DBAccess(DBAccess.SQLTimeOutParameter.ShortTime)
-            db.DbConnect() : db.DbUpdate("UPDATE tm_Jimusho SET ObjNmsl = 'J13開いたまま'") : db.DbDispose()
+            db.DbConnect() : db.DbUpdate("UPDATE tm_Jimusho SET ObjNmsl = '開いたまま'") : db.DbDispose()
             Dim f As frmSettings03 = ShowBackupsSelecting(file)
             Common.ptypParam = {New FormParams}
             Answer(Sub() f.cmdIniBkup2.PerformClick(), OK, OK)
-            Assert.Equal("J13開いたまま", Scalar("SELECT ObjNmsl FROM tm_Jimusho"))
+            Assert.Equal("開いたまま", Scalar("SELECT ObjNmsl FROM tm_Jimusho"))
         End Sub
 
         <Fact>

@@ -4,7 +4,7 @@ Imports RiskAnalysis
 
 Namespace RiskAnalysis.Tests
 
-    ' The proposal reports (J22 original proposal, J23 usage certificate, J24 automatic proposal):
+    ' The proposal reports (original proposal, usage certificate, automatic proposal):
     ' the data their report modules build from a saved analysis, and the pages the reports print.
     ' Needs the SQL Server stand-in that .ci/run starts.
     Public Class TeianReportTests

@@ -95,11 +95,11 @@ Namespace RiskAnalysis.Tests
             Dim main As frmSystemMain = ShowTopMenu()
             Answer(Sub() main.cmdNewFile.PerformClick(), _
                    Sub(f)
-                       DirectCast(f, frmTeianName).txtTeianName.Text = "J4手入力"
+                       DirectCast(f, frmTeianName).txtTeianName.Text = "手入力"
                        DirectCast(f, frmTeianName).cmdOk.PerformClick()
                    End Sub)
             Dim p As FormParams = OpenAnalysis().fpParams
-            Assert.Equal("J4手入力", p.strTeianshoNm)
+            Assert.Equal("手入力", p.strTeianshoNm)
             Dim where As String = " WHERE LicenseNo = '" & p.strLicenseNo & "' AND BunsekiRenban = " & p.decBunsekiRenban
             Assert.Equal("DEMO", Scalar("SELECT FenraNorKbnCd FROM td_BunsekiH" & where))
             Assert.Equal("1", Scalar("SELECT RenkeiEditKbnCd FROM td_RenkeiKomonSaki" & where))
@@ -126,7 +126,7 @@ Namespace RiskAnalysis.Tests
                    Login("pass1001"), _
                    Sub(f) DirectCast(f, frmFenraNorKomList).cmdOK.PerformClick(), _
                    Sub(f)
-                       DirectCast(f, frmTeianName).txtTeianName.Text = "J3連携"
+                       DirectCast(f, frmTeianName).txtTeianName.Text = "連携"
                        DirectCast(f, frmTeianName).cmdOk.PerformClick()
                    End Sub)
             Dim p As FormParams = OpenAnalysis().fpParams
@@ -168,19 +168,19 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub CopyMakesANewNumberWithAllRowsCopiedAndOpensIt()
-            Dim org As FormParams = TestData.NewManualAnalysis("J5元" & Now.Ticks)
-            TestData.RegisterClient(org, "J5顧問先" & Now.Ticks)
+            Dim org As FormParams = TestData.NewManualAnalysis("複写元" & Now.Ticks)
+            TestData.RegisterClient(org, "顧問先" & Now.Ticks)
             Dim main As frmSystemMain = ShowTopMenu()
             Answer(Sub() main.cmdCopyFile.PerformClick(), _
                    Pick(org), _
                    Sub(f)
-                       DirectCast(f, frmTeianName).txtTeianNameNew.Text = "J5複写"
+                       DirectCast(f, frmTeianName).txtTeianNameNew.Text = "複写"
                        DirectCast(f, frmTeianName).cmdOk.PerformClick()
                    End Sub)
             Dim p As FormParams = OpenAnalysis().fpParams
             Assert.True(p.decBunsekiRenban > org.decBunsekiRenban)
             Assert.Equal(org.strKomonsakiNm, p.strKomonsakiNm)
-            Assert.Equal("J5複写", Scalar("SELECT TeianSyoMei FROM td_BunsekiH WHERE LicenseNo = '" & p.strLicenseNo & "' AND BunsekiRenban = " & p.decBunsekiRenban))
+            Assert.Equal("複写", Scalar("SELECT TeianSyoMei FROM td_BunsekiH WHERE LicenseNo = '" & p.strLicenseNo & "' AND BunsekiRenban = " & p.decBunsekiRenban))
             For Each t As String In {"td_RenkeiKomonSaki", "td_RenkeiZenteiJoken", "td_RenkeiHoujin", "td_RenkeiKiMonth"}
                 Dim sql As String = "SELECT COUNT(*) FROM " & t & " WHERE LicenseNo = '" & p.strLicenseNo & "' AND BunsekiRenban = "
                 Assert.Equal(CInt(Scalar(sql & org.decBunsekiRenban)), CInt(Scalar(sql & p.decBunsekiRenban)))
@@ -189,8 +189,8 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub CopyThatFailsHalfwayLeavesNoNewAnalysis()
-            Dim org As FormParams = TestData.NewManualAnalysis("J5失敗元" & Now.Ticks)
-            TestData.RegisterClient(org, "J5失敗" & Now.Ticks)
+            Dim org As FormParams = TestData.NewManualAnalysis("失敗元" & Now.Ticks)
+            TestData.RegisterClient(org, "失敗" & Now.Ticks)
             Dim main As frmSystemMain = ShowTopMenu()
             ' a stray month row under the number the copy will get makes its td_RenkeiKiMonth insert fail
             Dim nextNo As Long = CLng(Scalar("SELECT MAX(BunsekiRenban) FROM td_BunsekiH WHERE LicenseNo = '" & org.strLicenseNo & "'")) + 1
@@ -200,7 +200,7 @@ Namespace RiskAnalysis.Tests
                 Answer(Sub() main.cmdCopyFile.PerformClick(), _
                        Pick(org), _
                        Sub(f)
-                           DirectCast(f, frmTeianName).txtTeianNameNew.Text = "J5失敗複写"
+                           DirectCast(f, frmTeianName).txtTeianNameNew.Text = "失敗複写"
                            DirectCast(f, frmTeianName).cmdOk.PerformClick()
                        End Sub, _
                        Reply(DialogResult.OK))
@@ -214,10 +214,10 @@ Namespace RiskAnalysis.Tests
 
         <Fact>
         Public Sub EditOpensTheChosenAnalysisWithItsClient()
-            Dim org As FormParams = TestData.NewManualAnalysis("J6編集" & Now.Ticks)
-            TestData.RegisterClient(org, "J6顧問先" & Now.Ticks)
+            Dim org As FormParams = TestData.NewManualAnalysis("編集" & Now.Ticks)
+            TestData.RegisterClient(org, "顧問先" & Now.Ticks)
             ' same client, closed before its client information was registered
-            Dim closed As FormParams = TestData.NewManualAnalysis("J6未登録" & Now.Ticks)
+            Dim closed As FormParams = TestData.NewManualAnalysis("未登録" & Now.Ticks)
             Dim main As frmSystemMain = ShowTopMenu()
             Answer(Sub() main.cmdEditFile.PerformClick(), Pick(org, closed.strTeianshoNm))
             Dim p As FormParams = OpenAnalysis().fpParams
