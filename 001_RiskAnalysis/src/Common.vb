@@ -1196,7 +1196,7 @@ Module Common
 
                     strStr = LTrim(aryRead(i))
                     '指定されたentryと一致するか
-                    If CStr(Left(strStr, Len(strEntry))) = strEntry Then
+                    If Left(strStr, Len(strEntry)) = strEntry Then
                         strWorks = Split(strStr, "=", 2)
                         If Trim(strWorks(0)) = strEntry Then
                             If UBound(strWorks) = 1 Then

@@ -363,12 +363,12 @@ Module basOmakaseReport
             Dim lngBaseZaimuShihyoKikanMonth As Long = CType(Mid(dtRenHojin(0).KessanYmdEnd, 6, 2), Long)
             Dim lngMaxBaseKi As Long
             Dim lngMaxBaseYear As Long
-            If lngBaseZaimuShihyoKikanYearS = CType(lngBaseZaimuShihyoYear, Long) Then
+            If lngBaseZaimuShihyoKikanYearS = lngBaseZaimuShihyoYear Then
                 lngMaxBaseYear = lngBaseZaimuShihyoKikanYearS
             Else
                 ' Steps back from the base date by the closing month number and takes the year.
                 ' For example, closing month 3 with a base date in month 2 of year Y gives Y-1.
-                lngMaxBaseYear = CDate(DateAdd("m", lngBaseZaimuShihyoKikanMonth * -1, dtCalcKijyunYmd)).Year
+                lngMaxBaseYear = DateAdd("m", lngBaseZaimuShihyoKikanMonth * -1, dtCalcKijyunYmd).Year
             End If
             If lngMaxBaseYear = lngBaseZaimuShihyoKikanYearS Then
                 lngMaxBaseKi = CType(strKiSuu, Long)
@@ -1818,7 +1818,7 @@ Module basOmakaseReport
                 strSql = " ZaimuShihyoKbn = '" & ChgZaimuShihyoKbn(rdtZaiBunseki(intLoopCnt).ZaimuShihyoKbn) & "' "
                 ' intCnt 0 to 4 looks up Nendo mintStartNen+1 down to mintStartNen-3. With start
                 ' year Y, _1 gets year Y+1 and _5 gets year Y-3.
-                strSql = strSql & " and Nendo = '" & (CType(vintStartNen - intCnt + 1, Integer)).ToString & "' "
+                strSql = strSql & " and Nendo = '" & (vintStartNen - intCnt + 1).ToString & "' "
                 strSql = strSql & " and GyoushuCd = '" & vstrGyoushuCd & "' "
                 drWork = vdtZaiSho.Select(strSql)
                 ' Only the first matching master row is used.
@@ -2393,7 +2393,7 @@ Module basOmakaseReport
             ' year is taken. With closing month 3 and a calculation date in month 5 of year Y, the
             ' result falls in month 2 of Y, giving Y. From month 2 of Y it falls in month 11 of
             ' Y-1, giving Y-1.
-            lngY = CDate(DateAdd("m", lngKessanEndMonth * -1, vprmFormParams.datCalcKijyunYmd)).Year
+            lngY = DateAdd("m", lngKessanEndMonth * -1, vprmFormParams.datCalcKijyunYmd).Year
         End If
         ' This is a module field, so it keeps the previous run's value until this line runs again.
         mintStartNen = CType(lngY, Integer)
@@ -2753,7 +2753,7 @@ Module basOmakaseReport
                         .AveShiyouNensu = strSiyouNensu
                         .MinShiyouNensu = strSiyouNensu
                         '行番号
-                        .RowNo = CInt(intloop)
+                        .RowNo = intloop
                         '最高値のリターン額
                         .MaxRieki = ChgTaniKingaku(ChgYenTaniKingaku(vdecRiekiMax(intloop - 1), vprmFormParams.strKinGakuTaniCd), "2")
                         '平均値のリターン額

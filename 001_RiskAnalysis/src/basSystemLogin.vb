@@ -304,7 +304,7 @@ Module basSystemLogin
         ' gives 2 characters and 2 bytes, so the result is False. "A漢" gives 2 characters and 3
         ' bytes, so the result is True.
         intByteCount = System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(Value)
-        Return CBool(Len(Value) <> intByteCount)
+        Return Len(Value) <> intByteCount
     End Function
 
 

@@ -980,11 +980,11 @@ Public Class frmJigHoshou03
 					   row <> GridRowSisan.SisanGokei Then
 
 						If Me.CompareGridValue(.Cols(GridClmnBkJk.Jika)(row), Common.ChgTaniKingaku(mdtRkJigBkJkMeiOrg(row - 1).Jika, fpParams.strKinGakuTaniCd)) Then
-							Common.SetGridColorStyle(grdBokaJika1, CInt(row), CInt(GridClmnBkJk.Jika), Common.penmSetGridStyle.Change)
+							Common.SetGridColorStyle(grdBokaJika1, row, CInt(GridClmnBkJk.Jika), Common.penmSetGridStyle.Change)
 						End If
 
 						If Me.CompareGridValue(.Cols(GridClmnBkJk.HyokaWari)(row), mdtRkJigBkJkMeiOrg(row - 1).HyoukaWariai) Then
-							Common.SetGridColorStyle(grdBokaJika1, CInt(row), CInt(GridClmnBkJk.HyokaWari), Common.penmSetGridStyle.Change)
+							Common.SetGridColorStyle(grdBokaJika1, row, CInt(GridClmnBkJk.HyokaWari), Common.penmSetGridStyle.Change)
 						End If
 					End If
 				Next
@@ -996,11 +996,11 @@ Public Class frmJigHoshou03
 					   row <> GridRowFusai.JunSisanGokei Then
 						If Me.CompareGridValue(.Cols(GridClmnBkJk.Jika)(row), Common.ChgTaniKingaku(mdtRkJigBkJkMeiOrg(row + 13 - 1).Jika, fpParams.strKinGakuTaniCd)) Then
 
-							Common.SetGridColorStyle(grdBokaJika2, CInt(row), CInt(GridClmnBkJk.Jika), Common.penmSetGridStyle.Change)
+							Common.SetGridColorStyle(grdBokaJika2, row, CInt(GridClmnBkJk.Jika), Common.penmSetGridStyle.Change)
 						End If
 						If Me.CompareGridValue(.Cols(GridClmnBkJk.HyokaWari)(row), mdtRkJigBkJkMeiOrg(row + 13 - 1).HyoukaWariai) Then
 
-							Common.SetGridColorStyle(grdBokaJika2, CInt(row), CInt(GridClmnBkJk.HyokaWari), Common.penmSetGridStyle.Change)
+							Common.SetGridColorStyle(grdBokaJika2, row, CInt(GridClmnBkJk.HyokaWari), Common.penmSetGridStyle.Change)
 						End If
 					End If
 				Next
@@ -1317,9 +1317,9 @@ Public Class frmJigHoshou03
 				Case grdBokaJika1.Name
 					' Marks the edited cell with ConfigStyle. This handler runs on AfterEdit
 					' alongside grdBokaJika_CellChanged.
-					Common.SetGridColorStyle(grdBokaJika1, CInt(e.Row), CInt(e.Col), Common.penmSetGridStyle.ConfigStyle)
+					Common.SetGridColorStyle(grdBokaJika1, e.Row, e.Col, Common.penmSetGridStyle.ConfigStyle)
 				Case grdBokaJika2.Name
-					Common.SetGridColorStyle(grdBokaJika2, CInt(e.Row), CInt(e.Col), Common.penmSetGridStyle.ConfigStyle)
+					Common.SetGridColorStyle(grdBokaJika2, e.Row, e.Col, Common.penmSetGridStyle.ConfigStyle)
 			End Select
 
 			fpParams.blnChangedValue = True

@@ -34,7 +34,7 @@ Partial Public Class frmKomInfo
 
         '直接DBに紐付く必要のない表示用日付型データをここで準備する
         If DateTime.TryParse(vstrDate, dtmDate) Then
-            strRet = CDate(dtmDate).ToString("yyyy年MM月dd日")
+            strRet = dtmDate.ToString("yyyy年MM月dd日")
 
             Return strRet
         End If
@@ -55,7 +55,7 @@ Partial Public Class frmKomInfo
 
         'しかし、システム上保持している日付け型のデータと表示用の日付け型データは統一してここで準備する
         If DateTime.TryParse(vstrDate, dtmDate) Then
-            strRet = CDate(dtmDate).ToString("yyyy/MM/dd")
+            strRet = dtmDate.ToString("yyyy/MM/dd")
 
             Return strRet
         End If

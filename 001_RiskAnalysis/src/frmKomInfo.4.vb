@@ -223,7 +223,7 @@ Partial Public Class frmKomInfo
         Try
             ' Return moves down one row instead of the grid's default handling. On the last row
             ' the position does not change.
-            If e.KeyChar = CChar(ChrW(Keys.Return)) Then
+            If e.KeyChar = ChrW(Keys.Return) Then
                 With CType(sender, C1.Win.C1FlexGrid.C1FlexGrid)
                     e.Handled = True
                     If .Row < .Rows.Count - 1 Then .Row += 1

@@ -393,7 +393,7 @@ Partial Public Class frmKomInfo
 			End If
 
 			'範囲チェック（期数）
-			If CType(numKiSuu.Value, Decimal?) < 1 Then
+			If numKiSuu.Value < 1 Then
 				Call ShowChkMsg_Hani("期数", 1, 999)
 				Call numKiSuu.Focus()
 				Return (False)

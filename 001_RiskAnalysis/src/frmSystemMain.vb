@@ -697,7 +697,7 @@ Public Class frmSystemMain
             pudtParamRec.OutputZeroRec = 1
             '顧問先会計内部数値を経済＋から取得
             If Not PracticeKaikeiData(vstrServerPath, _
-                                      CInt(vintYearLoopCnt), _
+                                      vintYearLoopCnt, _
                                       pudtParamRec, _
                                       pudtKiKaikeiData(vintYearLoopCnt).udtKaikeiData, _
                                       pudtKiKaikeiData(vintYearLoopCnt).intKaikeiDataCnt) Then Return False
