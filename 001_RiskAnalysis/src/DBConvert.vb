@@ -90,15 +90,12 @@ Public Class DBConvert
     ''' <param name="vstrSQL">変更対象の文字列</param>
     ''' <returns>整形済みの文字列</returns>
     Public Shared Function SQL(ByVal vstrSQL As String) As String
-        Dim strString As String
-
         ' Only single quotes are doubled, so the result belongs between quotes in SQL text.
         ' Nothing equals "" in VB and also returns "".
         If vstrSQL = "" Then
             Return ""
         End If
-        strString = vstrSQL.Replace("'", "''")
-        Return strString
+        Return vstrSQL.Replace("'", "''")
     End Function
     ''' <summary>
     ''' Objectをstringに変換する

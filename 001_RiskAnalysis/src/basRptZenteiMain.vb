@@ -198,7 +198,6 @@ Friend Module basRptZenteiMain
     ''' <remarks>変換不可能な場合は、引数をそのまま返す</remarks>
     Private Function Conv_DispYmd(ByVal vstrDate As String) As String
 
-        Dim strReturn As String = ""
         Dim dtmDate As DateTime
 
         '変換可能な場合のみ変換後の文字列を返す
@@ -206,9 +205,7 @@ Friend Module basRptZenteiMain
 
             ' Month and day are zero-padded. For example, the yyyy/MM/dd text produced by SQL
             ' style 111 becomes yyyy年MM月dd日.
-            strReturn = dtmDate.ToString("yyyy年MM月dd日")
-
-            Return strReturn
+            Return dtmDate.ToString("yyyy年MM月dd日")
 
         End If
 

@@ -30,13 +30,10 @@ Partial Public Class frmKomInfo
     ''' <remarks></remarks>
     Private Function Conv_DispYmd(ByVal vstrDate As String) As String
         Dim dtmDate As DateTime
-        Dim strRet As String = ""
 
         '直接DBに紐付く必要のない表示用日付型データをここで準備する
         If DateTime.TryParse(vstrDate, dtmDate) Then
-            strRet = dtmDate.ToString("yyyy年MM月dd日")
-
-            Return strRet
+            Return dtmDate.ToString("yyyy年MM月dd日")
         End If
 
         Return vstrDate
@@ -51,13 +48,10 @@ Partial Public Class frmKomInfo
     ''' <remarks></remarks>
     Private Function Conv_InputYmd(ByVal vstrDate As String) As String
         Dim dtmDate As DateTime
-        Dim strRet As String = ""
 
         'しかし、システム上保持している日付け型のデータと表示用の日付け型データは統一してここで準備する
         If DateTime.TryParse(vstrDate, dtmDate) Then
-            strRet = dtmDate.ToString("yyyy/MM/dd")
-
-            Return strRet
+            Return dtmDate.ToString("yyyy/MM/dd")
         End If
 
         Return vstrDate
