@@ -88,10 +88,8 @@ Partial Public Class frmKomInfo
             ' **************************************
 
             ' 変動費合計を算出する
-            decKg = 0 : decKg += GetGridValDec(grdPL, 6, 7) : decKg += GetGridValDec(grdPL, 7, 7) : decKg += GetGridValDec(grdPL, 8, 7) : decKg += GetGridValDec(grdPL, 9, 7) : decKg += GetGridValDec(grdPL, 10, 7) : decKg += GetGridValDec(grdPL, mcintYakuiMaxRow, 7) : decKg += GetGridValDec(grdPL, 12, 7) : decKg = Common.AdjustToMaxMin(decKg, intKgKetaSeisu, intKgKetaShosu)
-            ' Clinic layout: row 13 sums rows 6 to 12. Row 11 is reached through mcintYakuiMaxRow,
-            ' whose value is 11. Changing that constant changes which row is added here, in
-            ' CalcZaimuSumKmk_PL2_IgyoHiyo and in CalcZaimuSumKmk_PL1_HankanhiKei.
+            decKg = 0 : decKg += GetGridValDec(grdPL, 6, 7) : decKg += GetGridValDec(grdPL, 7, 7) : decKg += GetGridValDec(grdPL, 8, 7) : decKg += GetGridValDec(grdPL, 9, 7) : decKg += GetGridValDec(grdPL, 10, 7) : decKg += GetGridValDec(grdPL, GridRowZmPLIryo2.Keihi, 7) : decKg += GetGridValDec(grdPL, 12, 7) : decKg = Common.AdjustToMaxMin(decKg, intKgKetaSeisu, intKgKetaShosu)
+            ' Clinic layout: row 13 sums rows 6 to 12.
             grdPL.SetData(13, 7, decKg.ToString("#,0"), False)
             Common.SetGridColorStyle(grdPL, 13, 7, Common.penmSetGridStyle.Lock)
             ' 数量・単価分析モードじゃない場合
@@ -275,7 +273,7 @@ Partial Public Class frmKomInfo
             ' **************************************
 
             ' 販売費及び一般管理費の計算
-            decKg = 0 : decKg += GetGridValDec(grdPL, mcintYakuiMaxRow, 7) : decKg += GetGridValDec(grdPL, 12, 7) : decKg += GetGridValDec(grdPL, 13, 7) : decKg = Common.AdjustToMaxMin(decKg, intKgKetaSeisu, intKgKetaShosu)
+            decKg = 0 : decKg += GetGridValDec(grdPL, GridRowZmPLHjn.Hanbaihi, 7) : decKg += GetGridValDec(grdPL, 12, 7) : decKg += GetGridValDec(grdPL, 13, 7) : decKg = Common.AdjustToMaxMin(decKg, intKgKetaSeisu, intKgKetaShosu)
             ' Row 14 sums rows 11 to 13 only.
             grdPL.SetData(14, 7, decKg.ToString("#,0"), False)
             Common.SetGridColorStyle(grdPL, 14, 7, Common.penmSetGridStyle.Lock)
@@ -625,7 +623,7 @@ Partial Public Class frmKomInfo
         ' 【診療所】医業費用のセット
         ' ********************************
         ' 医業費用の計算
-        decKg = 0 : decKg += GetGridValDec(grdPL, 6, intTarget) : decKg += GetGridValDec(grdPL, 7, intTarget) : decKg += GetGridValDec(grdPL, 8, intTarget) : decKg += GetGridValDec(grdPL, 9, intTarget) : decKg += GetGridValDec(grdPL, 10, intTarget) : decKg += GetGridValDec(grdPL, mcintYakuiMaxRow, intTarget) : decKg += GetGridValDec(grdPL, 12, intTarget) : decKg = Common.AdjustToMaxMin(decKg, intKgKetaSeisu, intKgKetaShosu)
+        decKg = 0 : decKg += GetGridValDec(grdPL, 6, intTarget) : decKg += GetGridValDec(grdPL, 7, intTarget) : decKg += GetGridValDec(grdPL, 8, intTarget) : decKg += GetGridValDec(grdPL, 9, intTarget) : decKg += GetGridValDec(grdPL, 10, intTarget) : decKg += GetGridValDec(grdPL, GridRowZmPLIryo2.Keihi, intTarget) : decKg += GetGridValDec(grdPL, 12, intTarget) : decKg = Common.AdjustToMaxMin(decKg, intKgKetaSeisu, intKgKetaShosu)
         grdPL.SetData(13, intTarget, decKg.ToString("#,0"), False)
 
     End Sub
@@ -746,7 +744,7 @@ Partial Public Class frmKomInfo
     End Sub
 
     ''' <summary>
-    ''' Row 14 = rows 11 to 13. Row 11 is read through mcintYakuiMaxRow.
+    ''' Row 14 = rows 11 to 13.
     ''' </summary>
     Private Sub CalcZaimuSumKmk_PL1_HankanhiKei(ByVal intTarget As Integer, ByVal intKgKetaSeisu As Integer, ByVal intKgKetaShosu As Integer)
 
@@ -756,7 +754,7 @@ Partial Public Class frmKomInfo
         ' 【診療所など以外】販売費及び一般管理費計のセット
         ' ********************************
         ' 販売費及び一般管理費の計算
-        decKg = 0 : decKg += GetGridValDec(grdPL, mcintYakuiMaxRow, intTarget) : decKg += GetGridValDec(grdPL, 12, intTarget) : decKg += GetGridValDec(grdPL, 13, intTarget) : decKg = Common.AdjustToMaxMin(decKg, intKgKetaSeisu, intKgKetaShosu)
+        decKg = 0 : decKg += GetGridValDec(grdPL, GridRowZmPLHjn.Hanbaihi, intTarget) : decKg += GetGridValDec(grdPL, 12, intTarget) : decKg += GetGridValDec(grdPL, 13, intTarget) : decKg = Common.AdjustToMaxMin(decKg, intKgKetaSeisu, intKgKetaShosu)
         grdPL.SetData(14, intTarget, decKg.ToString("#,0"), False)
 
     End Sub

@@ -130,9 +130,8 @@ Partial Public Class frmKomInfo
 	'************************************************************************************************
 	Private Sub CalcZaimuSumKmk_BS_KoteiSisanKei(ByVal intTarget As Integer, ByVal intKgKetaSeisu As Integer, ByVal intKgKetaShosu As Integer)
 
-		' The fixed-asset total is written to row mcintYakuiMaxRow, not to a literal row number.
-		' CalcZaimuSumKmk_BS_SisanKei reads that same row, so both methods must keep using the
-		' same constant.
+		' The fixed-asset total is written to row GridRowZmBS.KoteiSisanKei, which
+		' CalcZaimuSumKmk_BS_SisanKei reads.
 		Dim dcSum As Decimal = 0
 
 		dcSum += GetGridValDec(grdBS, 8, intTarget)
@@ -140,7 +139,7 @@ Partial Public Class frmKomInfo
 		dcSum += GetGridValDec(grdBS, 10, intTarget)
 
 		dcSum = Common.AdjustToMaxMin(dcSum, intKgKetaSeisu, intKgKetaShosu)
-		grdBS.SetData(mcintYakuiMaxRow, intTarget, dcSum.ToString("#,0"), False)
+		grdBS.SetData(GridRowZmBS.KoteiSisanKei, intTarget, dcSum.ToString("#,0"), False)
 
 	End Sub
 	'************************************************************************************************
@@ -151,12 +150,12 @@ Partial Public Class frmKomInfo
 	'************************************************************************************************
 	Private Sub CalcZaimuSumKmk_BS_SisanKei(ByVal intTarget As Integer, ByVal intKgKetaSeisu As Integer, ByVal intKgKetaShosu As Integer)
 
-		' Rows 7 and mcintYakuiMaxRow are written by the current-asset and fixed-asset totals, so
+		' Rows 7 and 11 are written by the current-asset and fixed-asset totals, so
 		' run those first for this column.
 		Dim dcSum As Decimal = 0
 
 		dcSum += GetGridValDec(grdBS, 7, intTarget)
-		dcSum += GetGridValDec(grdBS, mcintYakuiMaxRow, intTarget)
+		dcSum += GetGridValDec(grdBS, GridRowZmBS.KoteiSisanKei, intTarget)
 		dcSum += GetGridValDec(grdBS, 12, intTarget)
 
 		dcSum = Common.AdjustToMaxMin(dcSum, intKgKetaSeisu, intKgKetaShosu)

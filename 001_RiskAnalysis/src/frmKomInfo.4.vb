@@ -373,9 +373,8 @@ Partial Public Class frmKomInfo
                 '---------- 貸借対照表 ----------
                 ' 編集モード設定
                 For intRow = 1 To 25
-                    ' These rows are computed items and are skipped. Row 11 is included through
-                    ' mcintYakuiMaxRow, whose value is 11.
-                    If intRow = 7 Or intRow = mcintYakuiMaxRow Or intRow = 13 Or intRow = 18 Or intRow = 21 Or intRow = 23 Or intRow = 25 Then
+                    ' These rows are computed items and are skipped.
+                    If intRow = 7 Or intRow = GridRowZmBS.KoteiSisanKei Or intRow = 13 Or intRow = 18 Or intRow = 21 Or intRow = 23 Or intRow = 25 Then
                         ' LOGIC項目は何もしない処理を行う
                     Else
                         CType(grdBS.Rows(intRow), C1.Win.C1FlexGrid.RowCol).AllowEditing = True         ' 行の編集許可
@@ -483,7 +482,7 @@ Partial Public Class frmKomInfo
                     Common.SetGridColorStyle(grdBS, intRow, 7, Common.penmSetGridStyle.Lock)
                     CType(grdBS.Rows(intRow), C1.Win.C1FlexGrid.RowCol).AllowEditing = False
 
-                    If intRow = 7 Or intRow = mcintYakuiMaxRow Or intRow = 13 Or intRow = 18 Or intRow = 21 Or intRow = 23 Or intRow = 25 Then
+                    If intRow = 7 Or intRow = GridRowZmBS.KoteiSisanKei Or intRow = 13 Or intRow = 18 Or intRow = 21 Or intRow = 23 Or intRow = 25 Then
                         ' LOGIC項目は何もしない処理を行う
                     Else
                         CType(grdBS.Rows(intRow), C1.Win.C1FlexGrid.RowCol).AllowEditing = True         ' 行の編集許可

@@ -280,8 +280,8 @@ Partial Public Class frmKomInfo
             grdBS.Rows(7).AllowEditing = False
             Call Common.SetGridColorStyle(grdBS, 7, 7, Common.penmSetGridStyle.Lock)
             '有価証券（合計）を設定
-            grdBS.Rows(mcintYakuiMaxRow).AllowEditing = False
-            Call Common.SetGridColorStyle(grdBS, mcintYakuiMaxRow, 7, Common.penmSetGridStyle.Lock)
+            grdBS.Rows(GridRowZmBS.KoteiSisanKei).AllowEditing = False
+            Call Common.SetGridColorStyle(grdBS, GridRowZmBS.KoteiSisanKei, 7, Common.penmSetGridStyle.Lock)
             grdBS.Rows(13).AllowEditing = False
             Call Common.SetGridColorStyle(grdBS, 13, 7, Common.penmSetGridStyle.Lock)
             grdBS.Rows(18).AllowEditing = False
@@ -335,7 +335,7 @@ Partial Public Class frmKomInfo
 
             '計算行をBOLD
             Call Common.SetGridColorStyle(grdBS, 7, 0, Common.penmSetGridStyle.RowHeadBold) '流動資産（合計）
-            Call Common.SetGridColorStyle(grdBS, mcintYakuiMaxRow, 0, Common.penmSetGridStyle.RowHeadBold) '有価証券（合計）
+            Call Common.SetGridColorStyle(grdBS, GridRowZmBS.KoteiSisanKei, 0, Common.penmSetGridStyle.RowHeadBold) '有価証券（合計）
             Call Common.SetGridColorStyle(grdBS, 21, 0, Common.penmSetGridStyle.RowHeadBold) '投資その他の資産（合計）
             Call Common.SetGridColorStyle(grdBS, 23, 0, Common.penmSetGridStyle.RowHeadBold) '固定資産（合計）
             Call Common.SetGridColorStyle(grdBS, 25, 0, Common.penmSetGridStyle.RowHeadBold) '繰延資産（合計）
