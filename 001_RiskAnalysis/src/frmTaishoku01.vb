@@ -22,7 +22,6 @@ Public Class frmTaishoku01
 
     ''' <summary>
     ''' Column indexes of grdMain; they must match the column layout in the form's resources.
-    ''' PrintKbn must stay 0, because the check state is read and set with a literal column 0.
     ''' </summary>
     Public Enum GridClmnMain
         PrintKbn = 0
@@ -301,10 +300,10 @@ Public Class frmTaishoku01
                 grdMain.SetData(i + 1, GridClmnMain.GoukeiC, (drY.TaishokuKin + drY.KoroKasanKin + drY.ChoiKinGyomuGai).ToString("#,0"))    '後半部分 合計
 
                 ' Only PrintKbn 1 checks the box, and Save_InputData writes back 1 or 0.
-                If drY.PrintKbn = 1 Then
-                    grdMain.SetCellCheck(i + 1, 0, CheckEnum.Checked)  'チェックボックス
+                If drY.PrintKbn = mcintCheckOn Then
+                    grdMain.SetCellCheck(i + 1, GridClmnMain.PrintKbn, CheckEnum.Checked)  'チェックボックス
                 Else
-                    grdMain.SetCellCheck(i + 1, 0, CheckEnum.Unchecked)  'チェックボックス
+                    grdMain.SetCellCheck(i + 1, GridClmnMain.PrintKbn, CheckEnum.Unchecked)  'チェックボックス
                 End If
 
                 ' Every loop treats a blank YakuinRenBan as the end of the officer rows. Officers
@@ -1027,7 +1026,7 @@ Public Class frmTaishoku01
             If GetGridValStr(grdMain, i, GridClmnMain.YakuinRenBan).Equals(String.Empty) Then Exit For
 
             '印刷チェックがＯＮの場合にのみ集計する
-            If grdMain.GetCellCheck(i, 0) = C1.Win.C1FlexGrid.CheckEnum.Checked Then
+            If grdMain.GetCellCheck(i, GridClmnMain.PrintKbn) = C1.Win.C1FlexGrid.CheckEnum.Checked Then
                 decTotal_1 = decTotal_1 + GetGridValDec(grdMain, i, GridClmnMain.TaishokuKin)
                 decTotal_2 = decTotal_2 + GetGridValDec(grdMain, i, GridClmnMain.KoroKasanKin)
                 decTotal_3 = decTotal_3 + GetGridValDec(grdMain, i, GridClmnMain.GoukeiA)
@@ -1143,10 +1142,10 @@ Public Class frmTaishoku01
             drY.KoroKasanKin = ChgYenTaniKingaku(GetGridValDec(grdMain, intRow, GridClmnMain.KoroKasanKin), fpParams.strKinGakuTaniCd)       '功労加算金額
             drY.ChoiKinGyomuChu = ChgYenTaniKingaku(GetGridValDec(grdMain, intRow, GridClmnMain.ChoiKinGyomuChu), fpParams.strKinGakuTaniCd) '退職慰労金(業務中)
             drY.ChoiKinGyomuGai = ChgYenTaniKingaku(GetGridValDec(grdMain, intRow, GridClmnMain.ChoiKinGyomuGai), fpParams.strKinGakuTaniCd) '退職慰労金(業務外)
-            If grdMain.GetCellCheck(intRow, 0) = C1.Win.C1FlexGrid.CheckEnum.Checked Then
-                drY.PrintKbn = 1
+            If grdMain.GetCellCheck(intRow, GridClmnMain.PrintKbn) = C1.Win.C1FlexGrid.CheckEnum.Checked Then
+                drY.PrintKbn = mcintCheckOn
             Else
-                drY.PrintKbn = 0
+                drY.PrintKbn = mcintCheckOff
             End If
             ' Taken from the same row of grdAvg.
             drY.IchinenGaku = GetGridValDec(grdAvg, intRow, GridClmnAvg.IchinenGaku)
