@@ -358,7 +358,7 @@ Public Class DBAccess
                 clsParameter = clsParameters.Item(clsBindData.Key)
                 ' Entries are visited in the order added, so a nonzero status returns before any
                 ' later output entries are updated; earlier ones already hold new values.
-                If clsParameter.ParameterName = ProcParaRetValName AndAlso clsParameter.Value <> 0 Then
+                If clsParameter.ParameterName = ProcParaRetValName AndAlso clsParameter.Value <> ProcParaRetValTrue Then
                     Return CInt(clsParameter.Value)
                 End If
                 If IsDBNull(clsParameter.Value) Then
