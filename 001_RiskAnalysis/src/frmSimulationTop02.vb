@@ -16,7 +16,7 @@ Public Class frmSimulationTop02
     ''' FunctionID value that ticks chkJigyoKani. The string value, not the constant's name, is what
     ''' has to agree with the state table.
     ''' </summary>
-    Const mcstrIDJigHoshou01 As String = "JigHoshou04"
+    Const mcstrIDJigHoshou04 As String = "JigHoshou04"
     Const mcstrIDJigHoshou03 As String = "JigHoshou03"
     Const mcstrIDTaishoku01 As String = "Taishoku01"
     Const mcstrIDZaiKyouka01 As String = "ZaiKyouka01"
@@ -91,7 +91,7 @@ Public Class frmSimulationTop02
                     chkZaiBunseki.Checked = True
                 End If
 
-                If dstBunsekiStateAll(i).FunctionID = mcstrIDJigHoshou01 And _
+                If dstBunsekiStateAll(i).FunctionID = mcstrIDJigHoshou04 And _
                    dstBunsekiStateAll(i).ReCalcKbnCd = "2" Then
                     chkJigyoKani.Checked = True
                 End If

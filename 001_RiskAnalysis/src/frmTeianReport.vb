@@ -32,7 +32,7 @@ Public Class frmTeianReport
     Private mblnIsLoadError As Boolean = False
     Private mblnYakuinCnt As Boolean = False                        '3人目以上役員の有無（True：有、False：無）
     Private Const mcstrIDZaiBunseki As String = "ZaiBunseki"               '財務分析シミュレーション
-    Private Const mcstrIDJigHoshou01 As String = "JigHoshou04"             '事業保障対策【簡易式】
+    Private Const mcstrIDJigHoshou04 As String = "JigHoshou04"             '事業保障対策【簡易式】
     Private Const mcstrIDJigHoshou03 As String = "JigHoshou03"             '事業保障対策【簿価時価】
     Private Const mcstrIDTaishoku01 As String = "Taishoku01"               '役員退職金対策
     Private Const mcstrIDZaiKyouka01 As String = "ZaiKyouka01"             '財務強化対策
@@ -207,7 +207,7 @@ Public Class frmTeianReport
                     '財務分析シミュレーション
                     rec5 = dtState(i).ReCalcKbnCd
                 End If
-                If dtState(i).FunctionID = mcstrIDJigHoshou01 Then
+                If dtState(i).FunctionID = mcstrIDJigHoshou04 Then
                     '事業継続保障対策【簡易式】
                     rec8 = dtState(i).ReCalcKbnCd
                 End If
