@@ -12,18 +12,18 @@ mkdir -p "$home/data"
 # (C:\RiskAnalysisInstTemp\RiskAnalysis.ini, which mono resolves under the working folder).
 if [ ! -f "$home/data/RiskAnalysis.db" ]; then
   mkdir -p "$home/C:/RiskAnalysisInstTemp"
-  cp "$repo/001_RiskAnalysis/setup/RiskAnalysis.ini" "$home/C:/RiskAnalysisInstTemp/RiskAnalysis.ini"
+  cp "$repo/RiskAnalysis/setup/RiskAnalysis.ini" "$home/C:/RiskAnalysisInstTemp/RiskAnalysis.ini"
 fi
 if ! (exec 3<>/dev/tcp/127.0.0.1/$port) 2>/dev/null; then
   mono "$repo/stubs/SqlServer/bin/Debug/net48/SqlServer.exe" --port "$port" --data "$home/data" \
-       --db "$repo/001_RiskAnalysis/db" --root "$home" > "$home/sqlserver.log" 2>&1 &
+       --db "$repo/RiskAnalysis/db" --root "$home" > "$home/sqlserver.log" 2>&1 &
   for i in $(seq 1 100); do grep -q ready "$home/sqlserver.log" 2>/dev/null && break; sleep 0.2; done
 fi
 cd "$home"
 # The help file App.config names is relative to the working folder.
-ln -sfn "$repo/001_RiskAnalysis/src/bin/Debug/net48/Help" "$home/Help"
+ln -sfn "$repo/RiskAnalysis/src/bin/Debug/net48/Help" "$home/Help"
 export MONO_IOMAP=all
-exe="$repo/001_RiskAnalysis/src/bin/Debug/net48/RiskAnalysis.exe"
+exe="$repo/RiskAnalysis/src/bin/Debug/net48/RiskAnalysis.exe"
 # The process is named after the binary that runs it: run mono under the name RiskAnalysis, as the
 # updater looks for a process of that name.
 m=$(readlink -f "$(command -v mono)"); mkdir -p "$home/bin"

@@ -3,5 +3,5 @@
 set -u
 repo=$(cd "$(dirname "$0")" && pwd)
 export MONO_IOMAP=all
-exe="$repo/002_RiskAnalysisUpdate/src/bin/Debug/net48/RiskAnalysisUpdate.exe"
+exe="$repo/RiskAnalysisUpdate/src/bin/Debug/net48/RiskAnalysisUpdate.exe"
 if [ -n "${DISPLAY:-}" ]; then exec mono "$exe" "$@"; else exec xvfb-run -a mono "$exe" "$@"; fi

@@ -3,7 +3,7 @@
 ' System.Data.SqlClient uses (see TdsSession.vb) and hands every statement to SQLite through
 ' Mono.Data.Sqlite after rewriting the T-SQL forms the program uses (see TSql.vb).
 ' Arguments: --listen ADDR (127.0.0.1)  --port N (14330)  --data DIR (data folder beside the exe)
-'            --db DIR (001_RiskAnalysis/db found above the exe)  --root DIR (folder holding "C:" of "C:\..." paths, the working folder)
+'            --db DIR (RiskAnalysis/db found above the exe)  --root DIR (folder holding "C:" of "C:\..." paths, the working folder)
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -34,10 +34,10 @@ Namespace SqlServerStandIn
             Next
             If scriptDir Is Nothing Then
                 Dim d As New DirectoryInfo(exeDir)
-                While d IsNot Nothing AndAlso Not Directory.Exists(Path.Combine(d.FullName, "001_RiskAnalysis", "db"))
+                While d IsNot Nothing AndAlso Not Directory.Exists(Path.Combine(d.FullName, "RiskAnalysis", "db"))
                     d = d.Parent
                 End While
-                If d IsNot Nothing Then scriptDir = Path.Combine(d.FullName, "001_RiskAnalysis", "db")
+                If d IsNot Nothing Then scriptDir = Path.Combine(d.FullName, "RiskAnalysis", "db")
             End If
 
             Db = New Database(Path.Combine(dataDir, "RiskAnalysis.db"), scriptDir)

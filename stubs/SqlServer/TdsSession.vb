@@ -1,6 +1,6 @@
 ' Stand-in for SQL Server's TDS endpoint: one client connection of Mono's System.Data.SqlClient.
 ' Handles PRELOGIN (no encryption), LOGIN7, SQL batches, RPC (sp_executesql and stored procedures
-' read from 001_RiskAnalysis/db/procedures), transaction manager requests (as SQLite savepoints),
+' read from RiskAnalysis/db/procedures), transaction manager requests (as SQLite savepoints),
 ' attention, and reports failures as ERROR tokens so the client throws SqlException with a number.
 Imports System.Globalization
 Imports System.IO

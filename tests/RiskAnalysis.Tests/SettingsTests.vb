@@ -65,7 +65,7 @@ Namespace RiskAnalysis.Tests
             mstrTaxRate = CStr(Scalar("SELECT JikkouZeiRitu FROM tm_ZenteiJoken"))
             If CInt(Scalar("SELECT COUNT(*) FROM tm_Kihon")) > 0 Then Return
             Directory.CreateDirectory("C:/RiskAnalysisInstTemp")
-            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../001_RiskAnalysis/setup/RiskAnalysis.ini"), _
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../RiskAnalysis/setup/RiskAnalysis.ini"), _
                       "C:/RiskAnalysisInstTemp/RiskAnalysis.ini", True)
             Assert.True(basSystemLogin.InsertSystemInfo())
             Directory.Delete("C:/RiskAnalysisInstTemp", True)

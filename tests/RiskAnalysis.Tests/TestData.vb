@@ -9,7 +9,7 @@ Namespace RiskAnalysis.Tests
     ' the answering of the modal windows a job shows.
     Public Module TestData
 
-        ' the licence number of the install file sample (001_RiskAnalysis/setup/RiskAnalysis.ini)
+        ' the licence number of the install file sample (RiskAnalysis/setup/RiskAnalysis.ini)
         Public Const LicenseNo As String = "0000000001"
 
         ''' <summary>Creates an empty manual analysis named vstrName; returns its FormParams.</summary>

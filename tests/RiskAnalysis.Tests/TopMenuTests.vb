@@ -24,7 +24,7 @@ Namespace RiskAnalysis.Tests
         ' The install file where the first start looks for it (under the working folder on Linux).
         Private Shared Sub PlaceInstallFile()
             Directory.CreateDirectory(mcstInstDir)
-            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../001_RiskAnalysis/setup/RiskAnalysis.ini"), _
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../RiskAnalysis/setup/RiskAnalysis.ini"), _
                       mcstInstDir & "/RiskAnalysis.ini", True)
         End Sub
 
