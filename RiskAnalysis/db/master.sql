@@ -1,5 +1,5 @@
 -- RiskAnalysis master rows (tm_*), plain SQLite, run once after schema.sql when the database is created.
--- Codes follow the constants the program compares against (ConstDef.vb, CalcKmkKingaku.vb, frmKomInfo.13.vb,
+-- Codes follow the constants the program compares against (ConstDef.vb, CalcKmkKingaku.vb, frmKomInfo.GridEnumsMouse.vb,
 -- frmJigHoshou03.vb, basOmakaseReport.vb ...). tm_Kihon and tm_Jimusho are filled by the first-run setup, the
 -- td_* tables by the program.
 -- The industry standard values (tm_ZaimuShihyo, tm_ZaimuShihyoChuBunrui), the surrender-return rates
@@ -47,7 +47,7 @@ INSERT INTO tm_ChuBunrui (GyoushuCd, ObjCd, ObjNml) VALUES
 INSERT INTO tm_Juugyouinsu (ObjCd, ObjNml) VALUES
  ('1', '5人以下'), ('2', '6～20人'), ('3', '21～50人'), ('4', '51人以上'), ('5', '不明');
 
--- 財務指標区分: the twelve indicators of the analysis screen (frmZaiBunseki.5.vb, basOmakaseReport.vb)
+-- 財務指標区分: the twelve indicators of the analysis screen (frmZaiBunseki.IndicatorValues.vb, basOmakaseReport.vb)
 INSERT INTO tm_ZaimuShihyoKbn (ObjCd, ObjNmsl, ObjNml, ObjNmm, ObjGrpNm) VALUES
  ('1', '純資産', '自己資本額', '自己資本額（百万円）', '１．資本の充実度　'),
  ('2', '自己資本÷総資本×100', '自己資本比率', '自己資本比率（％）', '２．財務の安全性　'),
@@ -112,8 +112,8 @@ INSERT INTO tm_HoujinKettei (BsPlKbnCd, HoujinKbnCd, KouekiHoujinKbnCd, HoujinSe
  ('2', '6', '99', '8'), ('2', '7', '99', '7'), ('2', '8', '99', '3'), ('2', '9', '99', '7');
 
 -- 要約科目 (summary accounts) per layout. BsPlKbnCd "1" B/S, "2" P/L. YouyakuKasanKmkKbnCd "2" marks the
--- total rows the program computes (frmKomInfo.11/12 CalcZaimuSumKmk_*), "1" the others.
--- B/S, the same 25 rows for both B/S layouts (frmKomInfo.13 GridRowZmBS, frmJigHoshou03 GridRowSisan/Fusai)
+-- total rows the program computes (frmKomInfo.FinanceTotals/FinanceTotalsToolTips CalcZaimuSumKmk_*), "1" the others.
+-- B/S, the same 25 rows for both B/S layouts (frmKomInfo.GridEnumsMouse GridRowZmBS, frmJigHoshou03 GridRowSisan/Fusai)
 INSERT INTO tm_YouyakuKmk (HoujinSelKbnCd, BsPlKbnCd, YouyakuKmkCd, ObjNml, YouyakuKasanKmkKbnCd)
 SELECT s.column1, '1', b.column1, CASE WHEN s.column1 = '2' AND b.column3 IS NOT NULL THEN b.column3 ELSE b.column2 END, b.column4
   FROM (VALUES ('1'), ('2')) AS s
@@ -128,7 +128,7 @@ SELECT s.column1, '1', b.column1, CASE WHEN s.column1 = '2' AND b.column3 IS NOT
                     ('24', '評価・換算差額等', NULL, '1'), ('25', '負債・純資産合計', NULL, '2')) AS b;
 
 -- P/L for layouts 3, 4, 5 (25 rows) and 7, 8 (rows 1-23; row 23 is the net profit there),
--- frmKomInfo.13 GridRowZmPLHjn; basOmakaseReport reads 1, 10, 14, 15, 16, 17, 20, 23/25 from it
+-- frmKomInfo.GridEnumsMouse GridRowZmPLHjn; basOmakaseReport reads 1, 10, 14, 15, 16, 17, 20, 23/25 from it
 INSERT INTO tm_YouyakuKmk (HoujinSelKbnCd, BsPlKbnCd, YouyakuKmkCd, ObjNml, YouyakuKasanKmkKbnCd)
 SELECT s.column1, '2', p.column1,
        CASE WHEN s.column1 = '4' AND p.column3 IS NOT NULL THEN p.column3
@@ -147,7 +147,7 @@ SELECT s.column1, '2', p.column1,
                     ('25', '当期純利益', NULL, '2')) AS p
  WHERE s.column1 IN ('3', '4', '5') OR CAST(p.column1 AS INTEGER) <= 23;
 
--- P/L for layout 6 (病院会計準則, 24 rows), frmKomInfo.13 GridRowZmPLIryo2
+-- P/L for layout 6 (病院会計準則, 24 rows), frmKomInfo.GridEnumsMouse GridRowZmPLIryo2
 INSERT INTO tm_YouyakuKmk (HoujinSelKbnCd, BsPlKbnCd, YouyakuKmkCd, ObjNml, YouyakuKasanKmkKbnCd) VALUES
  ('6', '2', '1', '入院診療収益', '1'), ('6', '2', '2', '室料差額収益', '1'), ('6', '2', '3', '外来診療収益', '1'),
  ('6', '2', '4', 'その他の医業収益', '1'), ('6', '2', '5', '医業収益計', '2'), ('6', '2', '6', '材料費', '1'),
