@@ -54,8 +54,8 @@ Public Class frmYakuinHoshou
   Private Sub frmYakuinHoshou_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) _
     Handles Me.FormClosing
 
-    ' Runs on every close path, including OK, Cancel and the title bar. Changes are therefore
-    ' saved even when the user cancels.
+    ' Runs on every close path, but only a close by OK saves: Cancel and the title bar discard
+    ' the edits.
     Dim dttYHOSHOHED As New dstYakuinHoshou.TDYAKUINHOSHOHEDDataTable             '一般テーブル
     Dim dttNYAKUINHOSHOMEIKANI As New dstYakuinHoshou.TDYAKUINHOSHOMEIKANIDataTable      '役員保障割合（家族以外の遺族）
     Dim dttYAKUINHOSHOMEIBKJK As New dstYakuinHoshou.TDYAKUINHOSHOMEIBKJKDataTable       '役員保障割合（家族）
@@ -70,7 +70,8 @@ Public Class frmYakuinHoshou
       Dim introw2 As Integer
 
       '取得した役員データの行数分ループ
-      If mblnIsLoadError OrElse mdttGetYakuin Is Nothing OrElse mdttGetYakuin.Rows.Count <= 0 Then
+      If mblnIsLoadError OrElse Me.DialogResult <> System.Windows.Forms.DialogResult.OK OrElse _
+         mdttGetYakuin Is Nothing OrElse mdttGetYakuin.Rows.Count <= 0 Then
         Exit Sub
       End If
 

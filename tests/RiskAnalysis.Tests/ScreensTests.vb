@@ -208,12 +208,16 @@ Namespace RiskAnalysis.Tests
         End Sub
 
         <Fact>
-        Public Sub YakuinHoshouSavesTheCompanyShareOnClosing()
+        Public Sub YakuinHoshouSavesTheCompanyShareOnOKButNotOnCancel()
             Dim p As FormParams = ClientAnalysis("YakuinHoshou")
             Dim f As frmYakuinHoshou = Open(Of frmYakuinHoshou)(p)
             f.grdMain(1, 6) = 50D
-            f.Close()
+            f.cmdOK.PerformClick()
             ' the proposal report reads the saved share back
+            Assert.Equal(50D, CDec(basRptJigKani.funcSelectYakuinMeiKani(p.strLicenseNo, CInt(p.decBunsekiRenban), "2")(0)("FutanWari")))
+            f = Open(Of frmYakuinHoshou)(p)
+            f.grdMain(1, 6) = 80D
+            f.cmdCancel.PerformClick()
             Assert.Equal(50D, CDec(basRptJigKani.funcSelectYakuinMeiKani(p.strLicenseNo, CInt(p.decBunsekiRenban), "2")(0)("FutanWari")))
         End Sub
 
