@@ -68,6 +68,13 @@ Partial Public Class rptJigyoBokaJika
         Try
             Dim subrpt As New rptYakuinSubBkJk '役員貸付金明細
 
+            ' The designer hides the officer list; it prints when SubDataYakuin holds rows.
+            If _SubDataTableYakuin IsNot Nothing AndAlso _SubDataTableYakuin.Rows.Count > 0 Then
+                subrpt.DataSource = _SubDataTableYakuin
+                subRep.Report = subrpt
+                subRep.Visible = True
+            End If
+
             ' ページカッコ書き「X/XXX」の設定
             Me.txtPage.Text = _mintPageCnt.ToString + "/" + _mintPageTotal.ToString
 

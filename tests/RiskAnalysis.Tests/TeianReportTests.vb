@@ -81,6 +81,13 @@ Namespace RiskAnalysis.Tests
                 Assert.Equal({"2", "13"}, (From row In dtSisan Select CStr(row("kmkcd"))).ToArray())
                 Assert.Equal({"16", "25"}, (From row In dtFusai Select CStr(row("kmkcd"))).ToArray())
                 Assert.Equal(7000D, CDec(dtSisan(0)("jika")))
+                ' the page's footer lists the officers handed in as SubDataYakuin
+                Dim dtYakuin As New dstRptJigBkJk.TDYAKUINHOSHOMEIBKJKDataTable
+                dtYakuin.Rows.Add(1D, "代表 太郎", "男性", 71D, "代表取締役社長", 100D, 5000D)
+                Dim rpt As New rptJigyoBokaJika
+                rpt.SubDataSisan = dtSisan : rpt.SubDataFusai = dtFusai : rpt.SubDataYakuin = dtYakuin
+                rpt.Run(False)
+                Assert.Contains("代表 太郎", PageText(rpt))
             Finally
                 Exec("DELETE FROM td_JigyohoshoBkJkMei WHERE LicenseNo = @p0", License)
                 Exec("DELETE FROM td_BunsekiH WHERE LicenseNo = @p0", License)
