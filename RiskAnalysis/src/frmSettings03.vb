@@ -130,7 +130,9 @@ Public Class frmSettings03
             If Environment.OSVersion.Platform = PlatformID.Win32NT Then
             Dim dirinfo As New System.IO.DirectoryInfo(strBkupDir)
             Dim ds As System.Security.AccessControl.DirectorySecurity = dirinfo.GetAccessControl()
-            Dim fs As New System.Security.AccessControl.FileSystemAccessRule("Everyone", _
+            ' Only the service of the SQL Server instance in DBAccess's connection strings (.\SQLANALYSIS),
+            ' which writes and reads the .bak files here, is given the folder.
+            Dim fs As New System.Security.AccessControl.FileSystemAccessRule("NT SERVICE\MSSQL$SQLANALYSIS", _
                 System.Security.AccessControl.FileSystemRights.FullControl, _
                 System.Security.AccessControl.InheritanceFlags.ContainerInherit, _
                 System.Security.AccessControl.PropagationFlags.None, _
